@@ -1,0 +1,56 @@
+Partial Class main2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents شروعToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents امنیتاطلاعاتToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents گزارشاتToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbl_time As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ایجادنسخهپشتیبانToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents بازسازیاطلاعاتToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents مدیریتکاربریToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents تغییراطلاعاتکاربریToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents مدیریتکاربرانToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbl_reminder As System.Windows.Forms.Label
+    Friend WithEvents lbl_mande As System.Windows.Forms.Label
+    Friend WithEvents lbl_semat As System.Windows.Forms.Label
+    Friend WithEvents lbl_user As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents دربارهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbl_date As System.Windows.Forms.Label
+    Friend WithEvents تغییرکاربرToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ریزجسابصندوقToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents شرحچکToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents نتایجقرعهکشیToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lbl_name_gharzolhasane As System.Windows.Forms.Label
+    Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource
+    Friend WithEvents نمودارمنابعصندوقToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents فعالسازیToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ترازصندوقToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ترازمالیاعضاToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbl_up As System.Windows.Forms.Label
+    Friend WithEvents آToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents دریافتراهنماینرمافزارToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ریزحسابصندوقToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ریزحساباعضاToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ریزحسابواریزوبرداشتخاصToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ترازصندوقAlt7ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ترازمالیاعضاToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents لیستاعضاToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ماندهبانکAlt8ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,51 @@
+Partial Class main2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents لیستکارمزدهاToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents لیستوامهایپرداختیToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents لیستوامهایاعضاToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents گزارشریزماندهحسابهاToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents پشتیبانیآنلاینToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents لیستاقساطمعوقToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents لیستچکToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents لیستچکهایصندوقToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ریزحسابچکهایموثردرحسابصندوقToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents چاپکارتعضویتToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents چاپدفترچهحسابToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents خلاصهدفترچهحسابToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ترازمالیهمهاعضاToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents وامنگرفتهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents تالارگفتگوToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbl_mande_vam As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents DataSet1 As gharzolhasane.DataSet1
+    Friend WithEvents View_pardakht_vamTableAdapter As gharzolhasane.DataSet1TableAdapters.view_pardakht_vamTableAdapter
+    Friend WithEvents lbl_sarmaye As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents لیستوامهایتسویهشدهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents چاپدفترچهاقساطToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBar2 As System.Windows.Forms.TrackBar
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents لیستوامهایجاریToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents لیستضامنینوامهاToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents وضعیتواریزیاعToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents اToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer4 As System.Windows.Forms.Timer
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+End Class
