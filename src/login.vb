@@ -246,6 +246,8 @@ Public Class login
 
                 main.lbl_user.Text = name_read.Text + " " + family_read.Text
                 main.lbl_semat.Text = semat_read.Text
+                main2.lbl_user.Text = name_read.Text + " " + family_read.Text
+                main2.lbl_semat.Text = semat_read.Text
 
                 main.Show()
                 main.Hide()

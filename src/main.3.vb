@@ -106,7 +106,7 @@ Partial Public Class main
                 If data_set.Tables(0).Rows(0).Item(4) <> "False" Then
                     MessageBox.Show("Error 20010883XHS ", "20010883XHSbasedataerrortable", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Timer1.Stop()
-                    variz_vam.Show()
+                    activation.Show()
                 End If
 
             End If

@@ -177,10 +177,10 @@ Partial Public Class main
     Private Sub فعالسازیToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles فعالسازیToolStripMenuItem.Click
 
         Try
-            variz_vam.Show()
+            activation.Show()
             ' Setting Normal also undoes a maximized state, so the form always reopens at its
             ' normal size.
-            variz_vam.WindowState = FormWindowState.Normal
+            activation.WindowState = FormWindowState.Normal
         Catch ex As Exception
 
         End Try
@@ -280,7 +280,7 @@ Partial Public Class main
     End Sub
 
     Private Sub lbl_noskhe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_noskhe.Click
-        variz_vam.Show()
+        activation.Show()
     End Sub
 
 

@@ -110,7 +110,7 @@ Partial Public Class main2
                 If Table.Tables(0).Rows(0).Item(4) <> "False" Then
                     MessageBox.Show("Error 20010883XHS ", "20010883XHSbasedataerrortable", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Timer1.Stop()
-                    variz_vam.Show()
+                    activation.Show()
                 End If
             End If
             ' A disabled activation item marks the full edition. This is the only place the

@@ -7,11 +7,11 @@ Partial Public Class main2
     End Sub
 
     Private Sub فعالسازیToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles فعالسازیToolStripMenuItem1.Click
-        ' Any exception while showing or restoring variz_vam is ignored, and nothing is shown to
+        ' Any exception while showing or restoring activation is ignored, and nothing is shown to
         ' the user.
         Try
-            variz_vam.Show()
-            variz_vam.WindowState = FormWindowState.Normal
+            activation.Show()
+            activation.WindowState = FormWindowState.Normal
         Catch ex As Exception
         End Try
     End Sub

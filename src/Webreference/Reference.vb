@@ -559,6 +559,9 @@ Namespace Webreference
     ''' made the call.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0")>  _
+    Public Delegate Sub registeruserCompletedEventHandler(ByVal sender As Object, ByVal e As registeruserCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0")>  _
     Public Delegate Sub SendMultiSMSCompletedEventHandler(ByVal sender As Object, ByVal e As SendMultiSMSCompletedEventArgs)
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0")>  _
@@ -566,6 +569,12 @@ Namespace Webreference
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0")>  _
     Public Delegate Sub GetCreditCompletedEventHandler(ByVal sender As Object, ByVal e As GetCreditCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0")>  _
+    Public Delegate Sub detailsCompletedEventHandler(ByVal sender As Object, ByVal e As detailsCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0")>  _
+    Public Delegate Sub getpermCompletedEventHandler(ByVal sender As Object, ByVal e As getpermCompletedEventArgs)
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0")>  _
     Public Delegate Sub GetLastSendCompletedEventHandler(ByVal sender As Object, ByVal e As GetLastSendCompletedEventArgs)
