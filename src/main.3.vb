@@ -37,6 +37,15 @@ Partial Public Class main
         ' Queries compare these strings directly.
         Return Format(p.GetYear(d1), "0000") & "/" & Format(p.GetMonth(d1), "00") & "/" & Format(p.GetDayOfMonth(d1), "00")
     End Function
+    Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        lbl_date.Text = persian_date()
+        Timer2.Start()
+        load_base_data()
+        load_mande_sandoogh()
+        load_mande_vam()
+        load_moavaghat()
+        load_reminder()
+    End Sub
     Private Sub main_FormClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
         login.Show()
         ' The password is cleared so it is not prefilled when login is shown again.

@@ -37,6 +37,18 @@ Partial Public Class main2
         Return Format(pdtime.GetYear(dt), "0000") & "/" & Format(pdtime.GetMonth(dt), "00") & "/" & Format(pdtime.GetDayOfMonth(dt), "00")
     End Function
 
+    Private Sub main2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        lbl_date.Text = persian_date()
+        updates()
+        load_base_data()
+        load_mande_sandoogh()
+        load_mande_vam()
+        load_moavaghat()
+        load_reminder()
+        load_cheq()
+        Timer2.Start()
+    End Sub
+
     Private Sub main_FormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed
         ' The registry value and settings are written only when the activation item shows the
         ' hardware-lock text. The login form is closed either way.

@@ -104,28 +104,27 @@ Partial Public Class main2
     ''' </summary>
     Private mPrevPos As Point
     ''' <summary>
-    ''' Dim at class level declares Private fields. Like the other fields below, this one is Nothing
-    ''' until code assigns it. Calling Open on a connection that is already open throws
-    ''' InvalidOperationException, so code that opens it must also close it before opening again.
+    ''' Dim at class level declares Private fields. Calling Open on a connection that is already open
+    ''' throws InvalidOperationException, so code that opens it must also close it before opening again.
     ''' </summary>
-    Dim con As OleDbConnection
+    Dim con As New OleDbConnection
     ''' <summary>
     ''' This plain DataSet is separate from the typed DataSet1 component above. Filling an existing
     ''' table again appends rows, or merges them when the table has a primary key, so repeated loads
     ''' need the table cleared first or rows pile up.
     ''' </summary>
-    Dim ds As DataSet
+    Dim ds As New DataSet
     ''' <summary>
     ''' The OLE DB provider binds parameters by position, not by name: each ? in the command text
     ''' takes the next item in Parameters, so the order of Parameters.Add calls must match the order
     ''' of the placeholders.
     ''' </summary>
-    Dim cmd As OleDbCommand
+    Dim cmd As New OleDbCommand
     ''' <summary>
     ''' Fill opens the connection itself when it is closed and closes it again afterwards. When the
     ''' connection is already open, Fill leaves it open.
     ''' </summary>
-    Dim sda As OleDbDataAdapter
+    Dim sda As New OleDbDataAdapter
     ''' <summary>
     ''' An ArrayList stores Object, so value types are boxed on Add and must be cast back when read.
     ''' A wrong cast fails at run time, not at compile time.

@@ -41,6 +41,9 @@ Public NotInheritable Class Ui
                          For Each open In Application.OpenForms.Cast(Of Form).ToArray()
                              open.Dispose()
                          Next
+                         For Each instance In Forms.GetType().GetProperties()
+                             instance.SetValue(Forms, Nothing)
+                         Next
                          Said.Clear()
                          Typed.Clear()
                          Settings.Reset()
