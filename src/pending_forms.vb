@@ -174,14 +174,6 @@ Public Class rep_zamen
     Inherits Form
 End Class
 
-Public Class send_sms
-    Inherits Form
-End Class
-
-Public Class sms_setting
-    Inherits Form
-End Class
-
 Public Class sood
     Inherits Form
 End Class
