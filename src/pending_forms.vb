@@ -76,27 +76,6 @@ Public Class daftarche_aghsat
     End Sub
 End Class
 
-Public Class eftetah
-    Inherits Form
-    Friend WithEvents PictureBox1 As New PictureBox
-    Friend WithEvents btn_del As New Button
-    Friend WithEvents btn_save As New Button
-    Friend WithEvents lbl_hesab_no As New Label
-    Friend WithEvents lbl_moshtari_id As New Label
-    Friend WithEvents lbl_moshtari_moshakhasat As New Label
-    Public Sub load_data()
-    End Sub
-End Class
-
-Public Class email_aza
-    Inherits Form
-    Friend WithEvents btn_save As New Button
-    Friend WithEvents lbl_moshtari_id As New Label
-    Friend WithEvents lbl_moshtari_moshakhasat As New Label
-    Public Sub load_data()
-    End Sub
-End Class
-
 Public Class eslahiye
     Inherits Form
 End Class
@@ -114,19 +93,6 @@ Public Class mail_setup
 End Class
 
 Public Class mande_bank
-    Inherits Form
-End Class
-
-Public Class mobile_sabt
-    Inherits Form
-    Friend WithEvents btn_save As New Button
-    Friend WithEvents lbl_moshtari_id As New Label
-    Friend WithEvents lbl_moshtari_moshakhasat As New Label
-    Public Sub load_data()
-    End Sub
-End Class
-
-Public Class moshtari
     Inherits Form
 End Class
 
@@ -196,13 +162,6 @@ End Class
 
 Public Class user_accounts
     Inherits Form
-End Class
-
-Public Class vam_nobat
-    Inherits Form
-    Friend WithEvents btn_save As New Button
-    Friend WithEvents lbl_moshtari_id As New Label
-    Friend WithEvents lbl_moshtari_moshakhasat As New Label
 End Class
 
 Public Class vam_pardakht

@@ -1,0 +1,239 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class eftetah
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btn_search = New System.Windows.Forms.Button()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.lbl_moshtari_id = New System.Windows.Forms.Label()
+        Me.lbl_moshtari_moshakhasat = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Combo_noe_hesab = New System.Windows.Forms.ComboBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.lbl_hesab_no = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.txt_tozihat = New System.Windows.Forms.TextBox()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.btn_vaziyat = New System.Windows.Forms.Button()
+        Me.btn_save = New System.Windows.Forms.Button()
+        Me.btn_del = New System.Windows.Forms.Button()
+        Me.lbl_id = New System.Windows.Forms.Label()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'btn_search
+        '
+        Me.btn_search.Location = New System.Drawing.Point(640, 10)
+        Me.btn_search.Name = "btn_search"
+        Me.btn_search.Size = New System.Drawing.Size(110, 30)
+        Me.btn_search.TabIndex = 0
+        Me.btn_search.Text = "انتخاب عضو"
+        Me.btn_search.UseVisualStyleBackColor = True
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(660, 50)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "شماره عضو:"
+        '
+        'lbl_moshtari_id
+        '
+        Me.lbl_moshtari_id.AutoSize = True
+        Me.lbl_moshtari_id.Font = New System.Drawing.Font("Tahoma", 10.25!, System.Drawing.FontStyle.Bold)
+        Me.lbl_moshtari_id.ForeColor = System.Drawing.Color.Navy
+        Me.lbl_moshtari_id.Location = New System.Drawing.Point(580, 50)
+        Me.lbl_moshtari_id.Name = "lbl_moshtari_id"
+        Me.lbl_moshtari_id.Text = "-"
+        '
+        'lbl_moshtari_moshakhasat
+        '
+        Me.lbl_moshtari_moshakhasat.Font = New System.Drawing.Font("Tahoma", 10.25!, System.Drawing.FontStyle.Bold)
+        Me.lbl_moshtari_moshakhasat.ForeColor = System.Drawing.Color.Navy
+        Me.lbl_moshtari_moshakhasat.Location = New System.Drawing.Point(145, 80)
+        Me.lbl_moshtari_moshakhasat.Name = "lbl_moshtari_moshakhasat"
+        Me.lbl_moshtari_moshakhasat.Size = New System.Drawing.Size(605, 24)
+        Me.lbl_moshtari_moshakhasat.Text = "-"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(670, 118)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Text = "نوع حساب:"
+        '
+        'Combo_noe_hesab
+        '
+        Me.Combo_noe_hesab.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Combo_noe_hesab.Items.AddRange(New Object() {"پس انداز", "پس انداز ویژه", "پس انداز قرض الحسنه", "جاری", "کوتاه مدت", "بلند مدت 1 ساله", "بلند مدت 2 ساله", "بلند مدت 3 ساله", "بلند مدت 5 ساله"})
+        Me.Combo_noe_hesab.Location = New System.Drawing.Point(470, 115)
+        Me.Combo_noe_hesab.Name = "Combo_noe_hesab"
+        Me.Combo_noe_hesab.Size = New System.Drawing.Size(190, 24)
+        Me.Combo_noe_hesab.TabIndex = 1
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(360, 118)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Text = "شماره حساب:"
+        '
+        'lbl_hesab_no
+        '
+        Me.lbl_hesab_no.AutoSize = True
+        Me.lbl_hesab_no.Font = New System.Drawing.Font("Tahoma", 10.25!, System.Drawing.FontStyle.Bold)
+        Me.lbl_hesab_no.ForeColor = System.Drawing.Color.Navy
+        Me.lbl_hesab_no.Location = New System.Drawing.Point(240, 118)
+        Me.lbl_hesab_no.Name = "lbl_hesab_no"
+        Me.lbl_hesab_no.Text = "00000000000"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(670, 151)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Text = "توضیحات:"
+        '
+        'txt_tozihat
+        '
+        Me.txt_tozihat.Location = New System.Drawing.Point(240, 148)
+        Me.txt_tozihat.MaxLength = 120
+        Me.txt_tozihat.Name = "txt_tozihat"
+        Me.txt_tozihat.Size = New System.Drawing.Size(420, 24)
+        Me.txt_tozihat.TabIndex = 2
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
+        Me.PictureBox1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox1.Location = New System.Drawing.Point(10, 10)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(125, 140)
+        Me.PictureBox1.TabStop = False
+        '
+        'btn_vaziyat
+        '
+        Me.btn_vaziyat.Enabled = False
+        Me.btn_vaziyat.Location = New System.Drawing.Point(145, 178)
+        Me.btn_vaziyat.Name = "btn_vaziyat"
+        Me.btn_vaziyat.Size = New System.Drawing.Size(150, 32)
+        Me.btn_vaziyat.TabIndex = 5
+        Me.btn_vaziyat.Text = "بستن / گشودن حساب"
+        Me.btn_vaziyat.UseVisualStyleBackColor = True
+        '
+        'btn_save
+        '
+        Me.btn_save.BackgroundImage = My.Resources.Resources.Actions_document_save_as_icon
+        Me.btn_save.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
+        Me.btn_save.Enabled = False
+        Me.btn_save.Location = New System.Drawing.Point(48, 178)
+        Me.btn_save.Name = "btn_save"
+        Me.btn_save.Size = New System.Drawing.Size(35, 32)
+        Me.btn_save.TabIndex = 3
+        Me.btn_save.UseVisualStyleBackColor = True
+        '
+        'btn_del
+        '
+        Me.btn_del.BackgroundImage = My.Resources.Resources.Trash_empty_icon
+        Me.btn_del.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
+        Me.btn_del.Enabled = False
+        Me.btn_del.Location = New System.Drawing.Point(10, 178)
+        Me.btn_del.Name = "btn_del"
+        Me.btn_del.Size = New System.Drawing.Size(35, 32)
+        Me.btn_del.TabIndex = 4
+        Me.btn_del.UseVisualStyleBackColor = True
+        '
+        'lbl_id
+        '
+        Me.lbl_id.AutoSize = True
+        Me.lbl_id.Location = New System.Drawing.Point(10, 50)
+        Me.lbl_id.Name = "lbl_id"
+        Me.lbl_id.Text = "-"
+        Me.lbl_id.Visible = False
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(241, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Location = New System.Drawing.Point(10, 215)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView1.Size = New System.Drawing.Size(740, 255)
+        Me.DataGridView1.TabIndex = 6
+        Me.DataGridView1.TabStop = False
+        '
+        'eftetah
+        '
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(241, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(760, 480)
+        Me.Controls.Add(Me.btn_search)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lbl_moshtari_id)
+        Me.Controls.Add(Me.lbl_moshtari_moshakhasat)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Combo_noe_hesab)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.lbl_hesab_no)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.txt_tozihat)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.btn_vaziyat)
+        Me.Controls.Add(Me.btn_save)
+        Me.Controls.Add(Me.btn_del)
+        Me.Controls.Add(Me.lbl_id)
+        Me.Controls.Add(Me.DataGridView1)
+        Me.Font = New System.Drawing.Font("Tahoma", 10.25!)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.Name = "eftetah"
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "افتتاح حساب"
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents btn_search As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_moshtari_id As System.Windows.Forms.Label
+    Friend WithEvents lbl_moshtari_moshakhasat As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Combo_noe_hesab As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lbl_hesab_no As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txt_tozihat As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents btn_vaziyat As System.Windows.Forms.Button
+    Friend WithEvents btn_save As System.Windows.Forms.Button
+    Friend WithEvents btn_del As System.Windows.Forms.Button
+    Friend WithEvents lbl_id As System.Windows.Forms.Label
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+End Class
