@@ -1,0 +1,150 @@
+Imports System.Reflection
+
+' Members and their accounts (issue 5): moshtari, eftetah, email_aza, mobile_sabt and vam_nobat, each
+' opened from main2's own button, with members picked through moshtari_search.
+Public Class MembersTests
+    Private Const Incomplete = "لطفا اطلاعات را بصورت کامل وارد نمایید"
+
+    Private Shared Sub AddMember(name As String, family As String, pedar As String, cod_melli As String)
+        Ui.Sql("INSERT into tbl_moshtari (name,family,pedar,sh_sh,cod_melli,old_hesab_no) values (@a,@b,@c,'1',@d,'-')", name, family, pedar, cod_melli)
+    End Sub
+
+    Private Shared Sub Deposit(sh_hesab As Long, mablagh As Integer)
+        Ui.Sql("INSERT into tbl_variz_bardasht (sh_hesab,date_tarakonesh,mablagh,noe_variz,tozihat,tbl_bank_name_id,moshtari) values (@a,'1402/01/01',@b,'واریز به حساب','-','1','-')", sh_hesab, mablagh)
+    End Sub
+
+    Private Shared Sub Raise(grid As DataGridView, handler As String, row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index)
+        GetType(DataGridView).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
+    ' Double-clicks the member's row in moshtari_search, which the form under test has opened.
+    Private Shared Sub Pick(id As Integer)
+        Dim grid = Ui.Forms.moshtari_search.DataGridView1
+        Assert.True(Ui.Forms.moshtari_search.Visible)
+        Raise(grid, "OnCellDoubleClick", grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = id).Index)
+        Assert.False(Ui.Forms.moshtari_search.Visible)
+    End Sub
+
+    Private Shared Function Report(viewer As Control) As DataTable
+        Return CType(CType(viewer.Controls("DataSet1"), DataGridView).DataSource, BindingSource).List.Cast(Of DataRowView)().First().DataView.ToTable()
+    End Function
+
+    <Fact>
+    Public Sub Member_is_registered_edited_and_deleted_then_found_and_listed()
+        Ui.Run(Sub()
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripButton1.PerformClick()
+                   Dim form = Ui.Forms.moshtari
+                   form.btn_save.PerformClick()
+                   Assert.Equal({Incomplete}, Ui.Said)
+                   For Each member In {({"علی", "رضایی", "حسن", "123", "0012345678", "55"}), ({"مریم", "احمدی", "", "", "", ""})}
+                       form.txt_name.Text = member(0) : form.txt_family.Text = member(1) : form.txt_pedar.Text = member(2)
+                       form.txt_sh_sh.Text = member(3) : form.txt_cod_melli.Text = member(4) : form.txt_old_hesab_no.Text = member(5)
+                       form.btn_save.PerformClick()
+                   Next
+                   Raise(form.DataGridView1, "OnCellClick", 1)
+                   Assert.Equal("علی", form.txt_name.Text)
+                   form.txt_pedar.Text = "محمد"
+                   form.btn_edit.PerformClick()
+                   Raise(form.DataGridView1, "OnCellClick", 0)
+                   form.btn_del.PerformClick()
+                   Assert.Equal({Incomplete, msg_str.save_msg, msg_str.save_msg, msg_str.edit_msg, msg_str.del_msg, msg_str.del_ok}, Ui.Said)
+                   Assert.Equal({1L, "علی", "رضایی", "محمد", "123", "0012345678", "55"}, Ui.Sql("SELECT * FROM tbl_moshtari").Rows.Cast(Of DataRow).Single().ItemArray)
+                   Assert.Equal(1, form.DataGridView1.RowCount)
+
+                   Ui.Forms.moshtari_search.Show()
+                   Ui.Forms.moshtari_search.txt_family.Text = "رضایی"
+                   Assert.Equal("محمد", Ui.Forms.moshtari_search.DataGridView1.Item(3, 0).Value)
+                   Ui.Forms.main2.ToolStripMenuItem7.PerformClick()
+                   Assert.Equal("0012345678", Report(Ui.Forms.rep_list_aza.ReportViewer1).Rows.Cast(Of DataRow).Single()("cod_melli"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Account_is_opened_for_a_picked_member_closed_and_deleted_and_then_reported()
+        Ui.Run(Sub()
+                   AddMember("علی", "رضایی", "حسن", "0012345678")
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripButton2.PerformClick()
+                   Dim form = Ui.Forms.eftetah
+                   form.btn_search.PerformClick()
+                   Pick(1)
+                   Assert.Equal("علی رضایی فرزند حسن - کد ملی : 0012345678", form.lbl_moshtari_moshakhasat.Text)
+                   form.Combo_noe_hesab.SelectedIndex = 2
+                   form.btn_save.PerformClick()
+                   form.btn_save.PerformClick()
+                   Assert.Equal("3000010002", form.lbl_hesab_no.Text)
+                   Raise(form.DataGridView1, "OnCellClick", 0)
+                   form.btn_vaziyat.PerformClick()
+                   Raise(form.DataGridView1, "OnCellClick", 1)
+                   form.btn_del.PerformClick()
+                   Assert.Equal({msg_str.save_msg, msg_str.save_msg, msg_str.edit_msg, msg_str.del_msg, msg_str.del_ok}, Ui.Said)
+                   Assert.Equal({1D, 3000010001D, "پس انداز قرض الحسنه", Ui.Forms.main.lbl_date.Text, "-", "بسته"}, Ui.Sql("SELECT moshtari_id,sh_hesab,noe_hesab,date_eftetah,tozihat,vaziyat FROM tbl_eftetah").Rows.Cast(Of DataRow).Single().ItemArray)
+                   Assert.Equal(1, form.DataGridView1.RowCount)
+
+                   ' hesab_search lists tbl_eftetah joined to tbl_moshtari; a deposit (variz_bardasht's job) puts the account in rep_list_hesab.
+                   Assert.Equal("رضایی", Ui.Sql("SELECT tbl_eftetah.sh_hesab, tbl_moshtari.family FROM tbl_eftetah INNER JOIN tbl_moshtari ON tbl_eftetah.moshtari_id = tbl_moshtari.id WHERE tbl_eftetah.sh_hesab = 3000010001").Rows(0)(1))
+                   Deposit(3000010001, 500000)
+                   Ui.Forms.main2.گزارشریزماندهحسابهاToolStripMenuItem1.PerformClick()
+                   Ui.Forms.rep_list_hesab.Button1.PerformClick()
+                   Dim row = Report(Ui.Forms.rep_list_hesab.ReportViewer1).Rows.Cast(Of DataRow).Single()
+                   Assert.Equal({3000010001D, 500000D}, {CDec(row("hesab")), CDec(row("SumOfmablagh"))})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Email_address_is_saved_for_a_picked_member_and_send_mail_lists_it()
+        Ui.Run(Sub()
+                   AddMember("علی", "رضایی", "حسن", "0012345678")
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripButton18.PerformClick()
+                   Dim form = Ui.Forms.email_aza
+                   form.btn_search.PerformClick()
+                   Pick(1)
+                   form.txt_mail.Text = "ali@example.com"
+                   form.btn_save.PerformClick()
+                   Assert.Equal("ali@example.com", form.DataGridView1.Item(1, 0).Value)
+                   Ui.Forms.main2.ToolStripMenuItem3.PerformClick()
+                   Assert.Equal({"رضایی", "ali@example.com"}, {Ui.Forms.send_mail.DataGridView1.Item(3, 0).Value, Ui.Forms.send_mail.DataGridView1.Item(7, 0).Value})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Mobile_number_is_saved_for_a_picked_member_and_an_empty_one_is_refused()
+        Ui.Run(Sub()
+                   AddMember("علی", "رضایی", "حسن", "0012345678")
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripButton17.PerformClick()
+                   Dim form = Ui.Forms.mobile_sabt
+                   form.btn_search.PerformClick()
+                   Pick(1)
+                   form.btn_save.PerformClick()
+                   form.txt_mobile.Text = "09121234567"
+                   form.btn_save.PerformClick()
+                   Assert.Equal({Incomplete, msg_str.save_msg}, Ui.Said)
+                   Assert.Equal({1, "09121234567"}, Ui.Sql("SELECT moshtari_id,mobile FROM tbl_moshtari_mobile").Rows.Cast(Of DataRow).Single().ItemArray)
+                   Assert.Equal("09121234567", form.DataGridView1.Item(1, 0).Value)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Picked_members_get_turns_in_the_loan_queue()
+        Ui.Run(Sub()
+                   AddMember("علی", "رضایی", "حسن", "0012345678")
+                   AddMember("مریم", "احمدی", "رضا", "0087654321")
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripButton12.PerformClick()
+                   Dim form = Ui.Forms.vam_nobat
+                   For Each id In {2, 1}
+                       form.btn_search.PerformClick()
+                       Pick(id)
+                       form.btn_save.PerformClick()
+                   Next
+                   Assert.False(form.btn_save.Enabled)
+                   Assert.Equal({"مریم احمدی-رضا-0087654321", "1", "علی رضایی-حسن-0012345678", "2"},
+                                {form.DataGridView1.Item(2, 0).Value, form.DataGridView1.Item(3, 0).Value, form.DataGridView1.Item(2, 1).Value, form.DataGridView1.Item(3, 1).Value})
+                   Assert.Equal({1, "2", "-"}, Ui.Sql("SELECT moshtari_id,nobat_vam,vaziyat FROM tbl_nobat_vam WHERE moshtari_id = 1").Rows(0).ItemArray)
+               End Sub)
+    End Sub
+End Class
