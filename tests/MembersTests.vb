@@ -147,4 +147,56 @@ Public Class MembersTests
                    Assert.Equal({1, "2", "-"}, Ui.Sql("SELECT moshtari_id,nobat_vam,vaziyat FROM tbl_nobat_vam WHERE moshtari_id = 1").Rows(0).ItemArray)
                End Sub)
     End Sub
+    <Fact>
+    Public Sub Account_numbers_go_by_type_and_member_are_not_given_twice_and_every_reader_takes_them()
+        Ui.Run(Sub()
+                   AddMember("علی", "رضایی", "حسن", "0012345678")
+                   AddMember("مریم", "احمدی", "رضا", "0087654321")
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripButton2.PerformClick()
+                   Dim form = Ui.Forms.eftetah
+                   Dim numbers As New List(Of String)
+                   For Each account In {({1, -1}), ({1, 0}), ({2, 8}), ({2, 8})}
+                       form.btn_search.PerformClick()
+                       Pick(account(0))
+                       form.Combo_noe_hesab.SelectedIndex = account(1)
+                       form.btn_save.PerformClick()
+                       numbers.Add(form.lbl_hesab_no.Text)
+                   Next
+                   Assert.Equal({"00000000000", "1000010001", "9000020001", "9000020002"}, numbers)
+                   Assert.Equal(Incomplete, Ui.Said(0))
+                   ' The deleted account's number stays in the ledger, so the next one of its kind goes past it.
+                   Deposit(9000020002, 100000)
+                   Raise(form.DataGridView1, "OnCellClick", 1)
+                   form.btn_del.PerformClick()
+                   form.btn_save.PerformClick()
+                   Assert.Equal("9000020003", form.lbl_hesab_no.Text)
+
+                   Deposit(1000010001, 300000)
+                   Deposit(9000020001, 200000)
+                   Ui.Forms.main2.ToolStripMenuItem14.PerformClick()
+                   Ui.Forms.rep_taraz_aza.Button1.PerformClick()
+                   Pick(1)
+                   Assert.Equal("300000", Ui.Forms.rep_taraz_aza.TextBox1.Text)
+                   Ui.Forms.main2.ToolStripMenuItem13.PerformClick()
+                   Ui.Forms.rep_taraz_standard.Button6.PerformClick()
+                   Assert.Equal(600000, CInt(Ui.Forms.rep_taraz_standard.lbl_variz.Text.Replace(",", "").Replace("،", "")))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Next_loan_turn_follows_the_largest_turn_and_a_turn_is_taken_out_of_the_queue()
+        Ui.Run(Sub()
+                   Ui.Sql("INSERT into tbl_nobat_vam (moshtari_id,moshtari,nobat_vam,vaziyat) values (1,'-','9','-')")
+                   Ui.Sql("INSERT into tbl_nobat_vam (moshtari_id,moshtari,nobat_vam,vaziyat) values (2,'-','10','-')")
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripButton12.PerformClick()
+                   Dim form = Ui.Forms.vam_nobat
+                   Assert.Equal("11", form.lbl_nobat.Text)
+                   Raise(form.DataGridView1, "OnCellClick", 1)
+                   form.btn_del.PerformClick()
+                   Assert.Equal({"9"}, Ui.Sql("SELECT nobat_vam FROM tbl_nobat_vam").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+                   Assert.Equal("10", form.lbl_nobat.Text)
+               End Sub)
+    End Sub
 End Class
