@@ -218,9 +218,6 @@ Public Class vam_pardakht
     End Sub
 End Class
 
-Public Class variz_bardasht
-    Inherits Form
-End Class
 
 Public Class variz_bardasht_group
     Inherits Form

@@ -1,0 +1,77 @@
+Imports System.Reflection
+
+' Deposits, withdrawals, transfers and the fund's own accounts (issue 6), each started from main2.
+Public Class MoneyTests
+    Const Variz = "واریز به حساب", Bardasht = "برداشت از حساب", Naghes = "لطفا اطلاعات را بصورت کامل وارد نمایید", BishAzMande = "مبلغ درخواستی از موجودی حساب بیشتر می باشد"
+
+    ' Two members; Ali has a savings and a special account (500,000 in the first), Reza one savings
+    ' account (300,000); a second bank account of the fund, Mellat (id 2).
+    Private Shared Sub Seed()
+        Ui.Sql("insert into tbl_moshtari (name, family) values ('علی', 'احمدی'), ('رضا', 'کریمی')")
+        Ui.Sql("insert into tbl_eftetah (moshtari_id, sh_hesab, noe_hesab, date_eftetah, tozihat, vaziyat) values (1, 10000100001, 'پس انداز', '1403/01/01', '-', '-'), (1, 20000100001, 'پس انداز ویژه', '1403/01/01', '-', '-'), (2, 10000200001, 'پس انداز', '1403/01/01', '-', '-')")
+        Ui.Sql("insert into tbl_variz_bardasht (sh_hesab, date_tarakonesh, mablagh, noe_variz, tozihat, tbl_bank_name_id, moshtari) values (10000100001, '1403/01/01', 500000, @a, '-', '1', 'علی احمدی'), (10000200001, '1403/01/01', 300000, @b, '-', '1', 'رضا کریمی')", Variz, Variz)
+        Ui.Sql("insert into tbl_bank_name (bank_name, bank_hesab_no) values ('ملت', '123')")
+    End Sub
+
+    ' The ledger rows written after the seed, as "sh_hesab|mablagh|noe_variz|tozihat|bank|moshtari".
+    Private Shared Function NewRows(Optional after As Integer = 2) As String()
+        Return Ui.Sql("select * from tbl_variz_bardasht where id > @id order by id", after).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray.Skip(1).Where(Function(v, i) i <> 1))).ToArray()
+    End Function
+
+    Private Shared Sub Raise(target As Object, method As String, args As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+    End Sub
+
+    ' Clicks (or double-clicks) the grid row whose column holds the value, as the user does.
+    Private Shared Sub Pick(grid As DataGridView, column As String, value As Object, Optional eventName As String = "OnCellClick")
+        Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(column).Value.ToString = value.ToString)
+        grid.CurrentCell = row.Cells(column)
+        Raise(grid, eventName, New DataGridViewCellEventArgs(row.Cells(column).ColumnIndex, row.Index))
+    End Sub
+
+    <Fact>
+    Public Sub Single_deposit_and_withdrawal_on_a_chosen_account_of_the_member()
+        Ui.Run(Sub()
+                   Seed()
+                   Ui.LogIn()
+                   Dim failure As Exception = Nothing, listed As String() = Nothing
+                   Dim drive As New Windows.Forms.Timer With {.Interval = 100}
+                   AddHandler drive.Tick, Sub()
+                                              drive.Stop()
+                                              Dim form = Ui.Forms.variz_bardasht
+                                              Try
+                                                  form.txt_jostoju.Text = "احمدی"
+                                                  listed = form.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("sh_hesab").Value.ToString).ToArray()
+                                                  Pick(form.DataGridView1, "sh_hesab", 20000100001)
+                                                  form.btn_save.PerformClick()
+                                                  form.txt_mablagh.Text = "250000"
+                                                  form.Combo_bank.SelectedIndex = 1
+                                                  form.btn_save.PerformClick()
+                                                  form.Combo_noe_tarakonesh.SelectedIndex = 1
+                                                  form.txt_mablagh.Text = "1,100,000"
+                                                  Raise(form.txt_mablagh, "OnLeave", EventArgs.Empty)
+                                                  form.btn_save.PerformClick()
+                                                  form.txt_mablagh.Text = "50000"
+                                                  form.txt_tozihat.Text = "نقدی"
+                                                  form.Combo_bank.SelectedIndex = 0
+                                                  form.btn_save.PerformClick()
+                                              Catch ex As Exception
+                                                  failure = ex
+                                              Finally
+                                                  form.Close()
+                                              End Try
+                                          End Sub
+                   drive.Start()
+                   Ui.Forms.main2.ToolStripButton24.PerformClick()
+                   If failure IsNot Nothing Then Throw failure
+                   Assert.Equal({"10000100001", "20000100001"}, listed)
+                   Assert.Equal({"20000100001|250000|" & Variz & "|-|2|علی احمدی", "20000100001|-50000|" & Bardasht & "|نقدی|1|علی احمدی"}, NewRows())
+                   Assert.Equal(Naghes, Ui.Said(0))
+                   Assert.StartsWith("مبلغ بیشتر از موجودی صندوق میباشد", Ui.Said(2))
+                   Assert.Equal(BishAzMande, Ui.Said(3))
+                   Assert.Equal("1,000,000", Ui.Forms.main2.lbl_mande.Text)
+                   Assert.Equal("1,000,000", Ui.Forms.main.lbl_mande.Text)
+                   Ui.Forms.variz_bardasht.Dispose()
+               End Sub)
+    End Sub
+End Class
