@@ -219,13 +219,7 @@ Public Class vam_pardakht
 End Class
 
 
-Public Class variz_bardasht_group
-    Inherits Form
-End Class
 
-Public Class variz_bardasht_group2
-    Inherits Form
-End Class
 
 Public Class variz_bardasht_sandogh
     Inherits Form

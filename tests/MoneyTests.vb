@@ -74,4 +74,46 @@ Public Class MoneyTests
                    Ui.Forms.variz_bardasht.Dispose()
                End Sub)
     End Sub
+    ' Ticks the account's row in a group form's list and types its amount.
+    Private Shared Sub Tick(grid As DataGridView, sh_hesab As String, Optional amount As String = "", Optional tick As Boolean = True)
+        Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("sh_hesab").Value.ToString = sh_hesab)
+        row.Cells("entekhab").Value = tick
+        If amount <> "" Then row.Cells("mablagh_variz").Value = amount
+    End Sub
+
+    <Fact>
+    Public Sub Group_deposit_gives_each_ticked_account_its_own_amount()
+        Ui.Run(Sub()
+                   Seed()
+                   Ui.LogIn()
+                   Ui.Forms.main2.گروهیToolStripMenuItem.PerformClick()
+                   Dim form = Ui.Forms.variz_bardasht_group
+                   Tick(form.DataGridView1, "10000100001", "100,000")
+                   Tick(form.DataGridView1, "10000200001", "200000")
+                   form.txt_tozihat.Text = "شهریه"
+                   form.btn_save.PerformClick()
+                   Assert.Equal({"10000100001|100000|" & Variz & "|شهریه|1|علی احمدی", "10000200001|200000|" & Variz & "|شهریه|1|رضا کریمی"}, NewRows())
+                   Assert.Equal("1,100,000", Ui.Forms.main2.lbl_mande.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Group_withdrawal_with_a_default_amount_is_refused_while_one_account_lacks_it()
+        Ui.Run(Sub()
+                   Seed()
+                   Ui.LogIn()
+                   Ui.Forms.main2.گروهیبامبلغپیشفرضToolStripMenuItem.PerformClick()
+                   Dim form = Ui.Forms.variz_bardasht_group2
+                   Assert.False(form.DataGridView1.Columns("mablagh_variz").Visible)
+                   form.CheckBox_hame.Checked = True
+                   form.Combo_noe_tarakonesh.SelectedIndex = 1
+                   form.btn_save.PerformClick()
+                   form.txt_mablagh.Text = "100000"
+                   form.btn_save.PerformClick()
+                   Tick(form.DataGridView1, "20000100001", tick:=False)
+                   form.btn_save.PerformClick()
+                   Assert.Equal({Naghes & Environment.NewLine & "10000100001", BishAzMande & Environment.NewLine & "20000100001"}, Ui.Said.Take(2))
+                   Assert.Equal({"10000100001|-100000|" & Bardasht & "|-|1|علی احمدی", "10000200001|-100000|" & Bardasht & "|-|1|رضا کریمی"}, NewRows())
+               End Sub)
+    End Sub
 End Class
