@@ -221,6 +221,3 @@ End Class
 
 
 
-Public Class variz_bardasht_sandogh
-    Inherits Form
-End Class

@@ -116,4 +116,25 @@ Public Class MoneyTests
                    Assert.Equal({"10000100001|-100000|" & Bardasht & "|-|1|علی احمدی", "10000200001|-100000|" & Bardasht & "|-|1|رضا کریمی"}, NewRows())
                End Sub)
     End Sub
+    <Fact>
+    Public Sub Fund_income_and_expense_go_to_the_special_account_and_its_statement()
+        Ui.Run(Sub()
+                   Seed()
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripButton6.PerformClick()
+                   Dim form = Ui.Forms.variz_bardasht_sandogh
+                   form.txt_mablagh.Text = "400000"
+                   form.txt_moshtari.Text = "اجاره"
+                   form.btn_save.PerformClick()
+                   form.Combo_noe_tarakonesh.SelectedIndex = 1
+                   form.txt_mablagh.Text = "150000"
+                   form.txt_tozihat.Text = "قبض برق"
+                   form.btn_save.PerformClick()
+                   Assert.Equal({"19900098000|400000|" & Variz & "|-|1|اجاره", "19900098000|-150000|" & Bardasht & "|قبض برق|1|هزینه"}, NewRows())
+                   Assert.Equal(2, form.DataGridView1.RowCount)
+                   Ui.Forms.main2.ریزحسابواریزوبرداشتخاصToolStripMenuItem.PerformClick()
+                   Dim report = CType(Ui.Forms.rep_aza_tarakonesh.ReportViewer1.Controls("DataSet1"), DataGridView)
+                   Assert.Equal({"-150000", "400000"}, report.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("mablagh").Value.ToString).OrderBy(Function(m) m))
+               End Sub)
+    End Sub
 End Class
