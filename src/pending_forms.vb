@@ -5,9 +5,6 @@ Public Class about
     Inherits Form
 End Class
 
-Public Class aza_transfer
-    Inherits Form
-End Class
 
 Public Class bank_search
     Inherits Form

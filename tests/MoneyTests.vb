@@ -137,4 +137,25 @@ Public Class MoneyTests
                    Assert.Equal({"-150000", "400000"}, report.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("mablagh").Value.ToString).OrderBy(Function(m) m))
                End Sub)
     End Sub
+    <Fact>
+    Public Sub Transfer_between_members_writes_a_withdrawal_and_a_deposit_of_the_same_amount()
+        Ui.Run(Sub()
+                   Seed()
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripMenuItem6.PerformClick()
+                   Dim form = Ui.Forms.aza_transfer
+                   Pick(form.DataGridView1, "sh_hesab", 10000100001)
+                   form.Button1.PerformClick()
+                   Pick(form.DataGridView1, "sh_hesab", 10000200001)
+                   form.Button2.PerformClick()
+                   form.txt_mablagh.Text = "600000"
+                   form.btn_save.PerformClick()
+                   form.txt_mablagh.Text = "200000"
+                   form.txt_tozihat.Text = "قرض"
+                   form.btn_save.PerformClick()
+                   Assert.Equal(BishAzMande, Ui.Said(0))
+                   Assert.Equal({"10000100001|-200000|" & Bardasht & "|انتقال بین حساب اعضا-قرض|1|علی احمدی", "10000200001|200000|" & Variz & "|انتقال بین حساب اعضا-قرض|1|رضا کریمی"}, NewRows())
+                   Assert.Equal("300,000", form.lbl_mande.Text)
+               End Sub)
+    End Sub
 End Class
