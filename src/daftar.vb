@@ -36,14 +36,15 @@ Module daftar
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Writes one ledger row: a deposit is positive and a withdrawal negative, whatever sign was typed;
-    ''' an empty note is stored as "-".
-    ''' </summary>
+    ' A withdrawal is stored negative and a deposit positive, whatever sign was typed.
+    Public Function ba_alamat(mablagh As Double, noe_variz As String) As Double
+        Return If(noe_variz = bardasht, -1, 1) * Math.Abs(mablagh)
+    End Function
+
+    ' Writes one ledger row, signed by its type; an empty note is stored as "-".
     Public Sub sabt(sh_hesab As String, tarikh As String, mablagh As Double, noe_variz As String, tozihat As String, bank_id As String, moshtari As String)
-        mablagh = If(noe_variz = bardasht, -1, 1) * Math.Abs(mablagh)
         ejra("INSERT into tbl_variz_bardasht (sh_hesab,date_tarakonesh,mablagh,noe_variz,tozihat,tbl_bank_name_id,moshtari) values (@sh_hesab,@date_tarakonesh,@mablagh,@noe_variz,@tozihat,@tbl_bank_name_id,@moshtari)",
-             sh_hesab, tarikh, mablagh, noe_variz, If(Trim(tozihat) = "", "-", tozihat), bank_id, moshtari)
+             sh_hesab, tarikh, ba_alamat(mablagh, noe_variz), noe_variz, If(Trim(tozihat) = "", "-", tozihat), bank_id, moshtari)
     End Sub
 
     Public Function mande(sh_hesab As String) As Double

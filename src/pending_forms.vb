@@ -94,9 +94,6 @@ Public Class email_aza
     End Sub
 End Class
 
-Public Class eslahiye
-    Inherits Form
-End Class
 
 Public Class font_set
     Inherits Form

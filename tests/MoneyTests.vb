@@ -158,4 +158,26 @@ Public Class MoneyTests
                    Assert.Equal("300,000", form.lbl_mande.Text)
                End Sub)
     End Sub
+    <Fact>
+    Public Sub Correcting_an_account_edits_its_row_with_sign_and_marker_and_deletes_one()
+        Ui.Run(Sub()
+                   Seed()
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripButton13.PerformClick()
+                   Dim form = Ui.Forms.eslahiye
+                   Pick(form.DataGridView1, "sh_hesab", 10000100001)
+                   Assert.Equal(1, form.DataGridView2.RowCount)
+                   Pick(form.DataGridView2, "id", 1, "OnCellDoubleClick")
+                   Assert.Equal("500,000", form.txt_mablagh.Text)
+                   form.Combo_noe_tarakonesh.SelectedIndex = 1
+                   form.txt_mablagh.Text = "450000"
+                   form.Combo_bank.SelectedIndex = 1
+                   form.btn_save.PerformClick()
+                   Pick(form.DataGridView1, "sh_hesab", 10000200001)
+                   Pick(form.DataGridView2, "id", 2, "OnCellDoubleClick")
+                   form.btn_del.PerformClick()
+                   Assert.Equal({"10000100001|-450000|" & Bardasht & "|-*سند اصلاح شده*|2|علی احمدی"}, NewRows(0))
+                   Assert.Equal("-450,000", Ui.Forms.main2.lbl_mande.Text)
+               End Sub)
+    End Sub
 End Class
