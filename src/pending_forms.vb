@@ -176,9 +176,6 @@ Public Class sms_setting
     Inherits Form
 End Class
 
-Public Class sood
-    Inherits Form
-End Class
 
 Public Class start
     Inherits Form

@@ -180,4 +180,20 @@ Public Class MoneyTests
                    Assert.Equal("-450,000", Ui.Forms.main2.lbl_mande.Text)
                End Sub)
     End Sub
+    <Fact>
+    Public Sub Profit_is_shared_in_proportion_to_positive_balances_and_paid_from_the_fund()
+        Ui.Run(Sub()
+                   Seed()
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripButton8.PerformClick()
+                   Dim form = Ui.Forms.sood
+                   form.btn_save.PerformClick()
+                   Assert.Equal({Naghes}, Ui.Said)
+                   form.txt_mablagh.Text = "100001"
+                   form.btn_save.PerformClick()
+                   Dim note = "تسهیم سود-"
+                   Assert.Equal({"10000100001|62500|" & Variz & "|" & note & "|1|علی احمدی", "10000200001|37500|" & Variz & "|" & note & "|1|رضا کریمی", "19900098000|-100000|" & Bardasht & "|" & note & "|1|تسهیم سود"}, NewRows())
+                   Assert.Equal("800,000", Ui.Forms.main2.lbl_mande.Text)
+               End Sub)
+    End Sub
 End Class
