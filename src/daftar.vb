@@ -64,7 +64,7 @@ Module daftar
     End Function
 
     Public Sub onvan_ha(grid As DataGridView)
-        Dim onvan As New Dictionary(Of String, String) From {{"sh_hesab", "شماره حساب"}, {"noe_hesab", "نوع حساب"}, {"name", "نام"}, {"family", "نام خانوادگی"}, {"moshtari_id", "شماره مشتری"}, {"mande", "مانده"}, {"date_tarakonesh", "تاریخ"}, {"mablagh", "مبلغ"}, {"noe_variz", "نوع تراکنش"}, {"tozihat", "توضیحات"}, {"moshtari", "مشتری"}, {"tbl_bank_name_id", "حساب بانکی"}, {"id", "شناسه"}, {"bank_name", "نام بانک"}, {"bank_hesab_no", "شماره حساب بانک"}}
+        Dim onvan As New Dictionary(Of String, String) From {{"sh_hesab", "شماره حساب"}, {"noe_hesab", "نوع حساب"}, {"name", "نام"}, {"family", "نام خانوادگی"}, {"moshtari_id", "شماره مشتری"}, {"mande", "مانده"}, {"date_tarakonesh", "تاریخ"}, {"date_variz", "تاریخ"}, {"noe_tarakonesh", "نوع تراکنش"}, {"mablagh", "مبلغ"}, {"noe_variz", "نوع تراکنش"}, {"tozihat", "توضیحات"}, {"moshtari", "مشتری"}, {"tbl_bank_name_id", "حساب بانکی"}, {"id", "شناسه"}, {"bank_name", "نام بانک"}, {"bank_hesab_no", "شماره حساب بانک"}}
         For Each column As DataGridViewColumn In grid.Columns
             If onvan.ContainsKey(column.Name) Then column.HeaderText = onvan(column.Name)
             If column.Name = "mande" Or column.Name = "mablagh" Then column.DefaultCellStyle.Format = "N0"

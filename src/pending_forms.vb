@@ -124,9 +124,6 @@ Public Class moshtari
     Inherits Form
 End Class
 
-Public Class motofareghe
-    Inherits Form
-End Class
 
 Public Class rep_aghsat_moavagh
     Inherits Form

@@ -196,4 +196,26 @@ Public Class MoneyTests
                    Assert.Equal("800,000", Ui.Forms.main2.lbl_mande.Text)
                End Sub)
     End Sub
+    <Fact>
+    Public Sub Miscellaneous_box_keeps_signed_rows_refuses_overdraw_and_deletes()
+        Ui.Run(Sub()
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripButton7.PerformClick()
+                   Dim form = Ui.Forms.motofareghe
+                   form.txt_mablagh.Text = "90000"
+                   form.btn_save.PerformClick()
+                   form.Combo_noe_tarakonesh.SelectedIndex = 1
+                   form.txt_mablagh.Text = "100000"
+                   form.btn_save.PerformClick()
+                   form.txt_mablagh.Text = "30000"
+                   form.txt_tozihat.Text = "پذیرایی"
+                   form.btn_save.PerformClick()
+                   Assert.Equal("60,000", form.lbl_mande.Text)
+                   Assert.Equal(BishAzMande, Ui.Said(1))
+                   Pick(form.DataGridView1, "mablagh", "-30000")
+                   form.btn_del.PerformClick()
+                   Assert.Equal({"1|90000|" & Variz & "|-"}, Ui.Sql("select id, mablagh, noe_tarakonesh, tozihat from tbl_sandoogh_motofareghe").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+                   Assert.Equal("90,000", form.lbl_mande.Text)
+               End Sub)
+    End Sub
 End Class
