@@ -86,7 +86,6 @@ Public Class bank_transfer
                 Me.lbl_mande.Text = tat
 
             Next
-            Me.Label3.Text = Me.DataGridView1.RowCount
 
 
         Catch ex As Exception

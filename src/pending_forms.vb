@@ -6,13 +6,7 @@ Public Class about
 End Class
 
 
-Public Class bank_search
-    Inherits Form
-End Class
 
-Public Class banks
-    Inherits Form
-End Class
 
 Public Class base_data
     Inherits Form
@@ -107,9 +101,6 @@ Public Class mail_setup
     Inherits Form
 End Class
 
-Public Class mande_bank
-    Inherits Form
-End Class
 
 Public Class mobile_sabt
     Inherits Form

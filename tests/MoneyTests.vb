@@ -218,4 +218,79 @@ Public Class MoneyTests
                    Assert.Equal("90,000", form.lbl_mande.Text)
                End Sub)
     End Sub
+    <Fact>
+    Public Sub Bank_accounts_are_added_edited_and_deleted_unless_the_ledger_uses_them()
+        Ui.Run(Sub()
+                   Seed()
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripButton16.PerformClick()
+                   Dim form = Ui.Forms.banks
+                   form.txt_bank_name.Text = "صادرات"
+                   form.txt_bank_hesab_no.Text = "456"
+                   form.btn_save.PerformClick()
+                   Pick(form.DataGridView1, "id", 2)
+                   form.txt_bank_name.Text = "ملت مرکزی"
+                   form.btn_save.PerformClick()
+                   Pick(form.DataGridView1, "id", 1)
+                   form.btn_del.PerformClick()
+                   Pick(form.DataGridView1, "id", 3)
+                   form.btn_del.PerformClick()
+                   Assert.Equal("این حساب دارای تراکنش میباشد و قادر به حذف آن نمیباشید", Ui.Said(3))
+                   Assert.Equal({"1|حساب اصلي|0", "2|ملت مرکزی|123"}, Ui.Sql("select * from tbl_bank_name").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Bank_balances_sum_the_ledger_per_bank_account()
+        Ui.Run(Sub()
+                   Seed()
+                   Ui.Sql("insert into tbl_variz_bardasht (sh_hesab, date_tarakonesh, mablagh, noe_variz, tozihat, tbl_bank_name_id, moshtari) values (19900098000, '1403/01/02', 70000, @a, '-', '2', '-')", Variz)
+                   Ui.LogIn()
+                   Ui.Forms.main2.ماندهحسابهایبانکیToolStripMenuItem.PerformClick()
+                   Dim form = Ui.Forms.mande_bank
+                   Assert.Equal({800000.0, 70000.0}, form.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CDbl(r.Cells("mande").Value)))
+                   Assert.Equal("870,000", form.lbl_jam.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Bank_transfer_picks_both_accounts_through_bank_search_and_refuses_more_than_the_source_holds()
+        Ui.Run(Sub()
+                   Seed()
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripMenuItem5.PerformClick()
+                   Dim form = Ui.Forms.bank_transfer, search = Ui.Forms.bank_search
+                   form.Button2.PerformClick()
+                   Assert.False(search.Visible)
+                   form.Button1.PerformClick()
+                   Pick(search.DataGridView1, "id", 1, "OnCellDoubleClick")
+                   form.Button2.PerformClick()
+                   Pick(search.DataGridView1, "id", 2, "OnCellDoubleClick")
+                   Assert.False(search.Visible)
+                   Assert.Equal({"حساب اصلي", "1", "800000", "ملت", "2", "به حساب:"}, {form.lbl_hesab_1.Text, form.lbl_hesab_id_1.Text, form.lbl_mande.Text, form.lbl_hesab_2.Text, form.lbl_hesab_id2.Text, form.Label3.Text})
+                   form.CheckBox1.Checked = True
+                   form.txt_mablagh.Text = "900000"
+                   form.Button3.PerformClick()
+                   form.txt_mablagh.Text = "300000"
+                   form.Button3.PerformClick()
+                   Assert.Equal("مبلغ درخواستی از موجودی حساب بانک بیشتر می باشد", Ui.Said(0))
+                   Assert.Equal({"9090909090|-300000|" & Bardasht & "|انتقال بین حساب های صندوق-|1|حساب اصلي", "9090909091|300000|" & Variz & "|انتقال بین حساب های صندوق-|2|ملت"}, NewRows())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Eslahe_kols_bank_button_picks_through_bank_search()
+        Ui.Run(Sub()
+                   Seed()
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripButton14.PerformClick()
+                   Dim form = Ui.Forms.eslahe_kol
+                   Pick(form.DataGridView1, "id", 1, "OnCellDoubleClick")
+                   form.btn_bank.PerformClick()
+                   Pick(Ui.Forms.bank_search.DataGridView1, "id", 2, "OnCellDoubleClick")
+                   Assert.Equal({"2", "ملت"}, {form.lbl_bank_id.Text, form.lbl_bank_name.Text})
+                   form.btn_save.PerformClick()
+                   Assert.Equal("2", Ui.Sql("select tbl_bank_name_id from tbl_variz_bardasht where id = 1").Rows(0)(0))
+               End Sub)
+    End Sub
 End Class
