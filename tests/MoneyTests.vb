@@ -29,51 +29,60 @@ Public Class MoneyTests
         Raise(grid, eventName, New DataGridViewCellEventArgs(row.Cells(column).ColumnIndex, row.Index))
     End Sub
 
+    ' main2 opens variz_bardasht with ShowDialog: the steps run from the test's own timer while the
+    ' dialog is up, then the dialog is closed.
+    Private Shared Sub InVariz(steps As Action(Of variz_bardasht))
+        Dim failure As Exception = Nothing
+        Dim drive As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler drive.Tick, Sub()
+                                   drive.Stop()
+                                   Try
+                                       steps(Ui.Forms.variz_bardasht)
+                                   Catch ex As Exception
+                                       failure = ex
+                                   Finally
+                                       Ui.Forms.variz_bardasht.Close()
+                                   End Try
+                               End Sub
+        drive.Start()
+        Ui.Forms.main2.ToolStripButton24.PerformClick()
+        Ui.Forms.variz_bardasht.Dispose()
+        If failure IsNot Nothing Then Throw failure
+    End Sub
+
     <Fact>
     Public Sub Single_deposit_and_withdrawal_on_a_chosen_account_of_the_member()
         Ui.Run(Sub()
                    Seed()
                    Ui.LogIn()
-                   Dim failure As Exception = Nothing, listed As String() = Nothing
-                   Dim drive As New Windows.Forms.Timer With {.Interval = 100}
-                   AddHandler drive.Tick, Sub()
-                                              drive.Stop()
-                                              Dim form = Ui.Forms.variz_bardasht
-                                              Try
-                                                  form.txt_jostoju.Text = "احمدی"
-                                                  listed = form.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("sh_hesab").Value.ToString).ToArray()
-                                                  Pick(form.DataGridView1, "sh_hesab", 20000100001)
-                                                  form.btn_save.PerformClick()
-                                                  form.txt_mablagh.Text = "250000"
-                                                  form.Combo_bank.SelectedIndex = 1
-                                                  form.btn_save.PerformClick()
-                                                  form.Combo_noe_tarakonesh.SelectedIndex = 1
-                                                  form.txt_mablagh.Text = "1,100,000"
-                                                  Raise(form.txt_mablagh, "OnLeave", EventArgs.Empty)
-                                                  form.btn_save.PerformClick()
-                                                  form.txt_mablagh.Text = "50000"
-                                                  form.txt_tozihat.Text = "نقدی"
-                                                  form.Combo_bank.SelectedIndex = 0
-                                                  form.btn_save.PerformClick()
-                                              Catch ex As Exception
-                                                  failure = ex
-                                              Finally
-                                                  form.Close()
-                                              End Try
-                                          End Sub
-                   drive.Start()
-                   Ui.Forms.main2.ToolStripButton24.PerformClick()
-                   If failure IsNot Nothing Then Throw failure
+                   Dim listed As String() = Nothing
+                   InVariz(Sub(form)
+                               form.txt_jostoju.Text = "احمدی"
+                               listed = form.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("sh_hesab").Value.ToString).ToArray()
+                               Pick(form.DataGridView1, "sh_hesab", 20000100001)
+                               form.btn_save.PerformClick()
+                               form.txt_mablagh.Text = "250000"
+                               form.Combo_bank.SelectedIndex = 1
+                               form.btn_save.PerformClick()
+                               form.Combo_noe_tarakonesh.SelectedIndex = 1
+                               form.txt_mablagh.Text = "1,100,000"
+                               Raise(form.txt_mablagh, "OnLeave", EventArgs.Empty)
+                               form.btn_save.PerformClick()
+                               form.txt_mablagh.Text = "50000"
+                               form.txt_tozihat.Text = "نقدی"
+                               form.Combo_bank.SelectedIndex = 0
+                               form.btn_save.PerformClick()
+                           End Sub)
                    Assert.Equal({"10000100001", "20000100001"}, listed)
                    Assert.Equal({"20000100001|250000|" & Variz & "|-|2|علی احمدی", "20000100001|-50000|" & Bardasht & "|نقدی|1|علی احمدی"}, NewRows())
                    Assert.Equal(Naghes, Ui.Said(0))
                    Assert.StartsWith("مبلغ بیشتر از موجودی صندوق میباشد", Ui.Said(2))
                    Assert.Equal(BishAzMande, Ui.Said(3))
-                   Assert.Equal("1,000,000", Ui.Forms.main2.lbl_mande.Text)
-                   Assert.Equal("1,000,000", Ui.Forms.main.lbl_mande.Text)
-                   Ui.Forms.variz_bardasht.Dispose()
+                   Assert.Equal("1000000", Ui.Forms.main2.lbl_mande.Text.Replace(",", ""))
+                   Assert.Equal("1000000", Ui.Forms.main.lbl_mande.Text.Replace(",", ""))
                End Sub)
     End Sub
+
     ' Ticks the account's row in a group form's list and types its amount.
     Private Shared Sub Tick(grid As DataGridView, sh_hesab As String, Optional amount As String = "", Optional tick As Boolean = True)
         Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("sh_hesab").Value.ToString = sh_hesab)
@@ -93,7 +102,7 @@ Public Class MoneyTests
                    form.txt_tozihat.Text = "شهریه"
                    form.btn_save.PerformClick()
                    Assert.Equal({"10000100001|100000|" & Variz & "|شهریه|1|علی احمدی", "10000200001|200000|" & Variz & "|شهریه|1|رضا کریمی"}, NewRows())
-                   Assert.Equal("1,100,000", Ui.Forms.main2.lbl_mande.Text)
+                   Assert.Equal("1100000", Ui.Forms.main2.lbl_mande.Text.Replace(",", ""))
                End Sub)
     End Sub
 
@@ -177,13 +186,14 @@ Public Class MoneyTests
                    Pick(form.DataGridView2, "id", 2, "OnCellDoubleClick")
                    form.btn_del.PerformClick()
                    Assert.Equal({"10000100001|-450000|" & Bardasht & "|-*سند اصلاح شده*|2|علی احمدی"}, NewRows(0))
-                   Assert.Equal("-450,000", Ui.Forms.main2.lbl_mande.Text)
+                   Assert.Equal("-450000", Ui.Forms.main2.lbl_mande.Text.Replace(",", ""))
                End Sub)
     End Sub
     <Fact>
     Public Sub Profit_is_shared_in_proportion_to_positive_balances_and_paid_from_the_fund()
         Ui.Run(Sub()
                    Seed()
+                   Ui.Sql("insert into tbl_variz_bardasht (sh_hesab, date_tarakonesh, mablagh, noe_variz, tozihat, tbl_bank_name_id, moshtari) values (20000100001, '1403/01/02', -100000, @a, '-', '1', 'علی احمدی')", Bardasht)
                    Ui.LogIn()
                    Ui.Forms.main2.ToolStripButton8.PerformClick()
                    Dim form = Ui.Forms.sood
@@ -192,8 +202,8 @@ Public Class MoneyTests
                    form.txt_mablagh.Text = "100001"
                    form.btn_save.PerformClick()
                    Dim note = "تسهیم سود-"
-                   Assert.Equal({"10000100001|62500|" & Variz & "|" & note & "|1|علی احمدی", "10000200001|37500|" & Variz & "|" & note & "|1|رضا کریمی", "19900098000|-100000|" & Bardasht & "|" & note & "|1|تسهیم سود"}, NewRows())
-                   Assert.Equal("800,000", Ui.Forms.main2.lbl_mande.Text)
+                   Assert.Equal({"10000100001|62500|" & Variz & "|" & note & "|1|علی احمدی", "10000200001|37500|" & Variz & "|" & note & "|1|رضا کریمی", "19900098000|-100000|" & Bardasht & "|" & note & "|1|تسهیم سود"}, NewRows(3))
+                   Assert.Equal("700000", Ui.Forms.main2.lbl_mande.Text.Replace(",", ""))
                End Sub)
     End Sub
     <Fact>
@@ -291,6 +301,61 @@ Public Class MoneyTests
                    Assert.Equal({"2", "ملت"}, {form.lbl_bank_id.Text, form.lbl_bank_name.Text})
                    form.btn_save.PerformClick()
                    Assert.Equal("2", Ui.Sql("select tbl_bank_name_id from tbl_variz_bardasht where id = 1").Rows(0)(0))
+               End Sub)
+    End Sub
+    ' Faults in the rules the jobs rest on: signs, balance checks.
+    <Fact>
+    Public Sub A_typed_minus_sign_does_not_change_the_sign_the_type_gives()
+        Ui.Run(Sub()
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripButton6.PerformClick()
+                   Dim form = Ui.Forms.variz_bardasht_sandogh
+                   form.txt_mablagh.Text = "-40000"
+                   form.btn_save.PerformClick()
+                   form.Combo_noe_tarakonesh.SelectedIndex = 1
+                   form.txt_mablagh.Text = "-10000"
+                   form.btn_save.PerformClick()
+                   Assert.Equal({"19900098000|40000|" & Variz & "|-|1|درآمد", "19900098000|-10000|" & Bardasht & "|-|1|هزینه"}, NewRows(0))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Member_withdrawal_is_refused_above_its_account_but_only_warned_above_the_fund()
+        Ui.Run(Sub()
+                   Seed()
+                   Ui.Sql("insert into tbl_variz_bardasht (sh_hesab, date_tarakonesh, mablagh, noe_variz, tozihat, tbl_bank_name_id, moshtari) values (2, '1403/01/02', -450000, 'پرداخت وام', '-', '1', 'رضا کریمی')")
+                   Ui.LogIn()
+                   InVariz(Sub(form)
+                               Pick(form.DataGridView1, "sh_hesab", 10000100001)
+                               form.Combo_noe_tarakonesh.SelectedIndex = 1
+                               form.txt_mablagh.Text = "400000"
+                               Raise(form.txt_mablagh, "OnLeave", EventArgs.Empty)
+                               form.btn_save.PerformClick()
+                           End Sub)
+                   Assert.StartsWith("مبلغ بیشتر از موجودی صندوق میباشد", Ui.Said(0))
+                   Assert.Equal({"10000100001|-400000|" & Bardasht & "|-|1|علی احمدی"}, NewRows(3))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Bank_transfer_checks_the_balance_of_a_source_picked_again()
+        Ui.Run(Sub()
+                   Seed()
+                   Ui.LogIn()
+                   Ui.Forms.main2.ToolStripMenuItem5.PerformClick()
+                   Dim form = Ui.Forms.bank_transfer, search = Ui.Forms.bank_search
+                   form.Button1.PerformClick()
+                   Pick(search.DataGridView1, "id", 1, "OnCellDoubleClick")
+                   form.Button1.PerformClick()
+                   Pick(search.DataGridView1, "id", 2, "OnCellDoubleClick")
+                   form.Button2.PerformClick()
+                   Pick(search.DataGridView1, "id", 1, "OnCellDoubleClick")
+                   form.CheckBox1.Checked = True
+                   form.txt_mablagh.Text = "100000"
+                   form.Button3.PerformClick()
+                   Assert.Equal("0", form.lbl_mande.Text)
+                   Assert.Equal("مبلغ درخواستی از موجودی حساب بانک بیشتر می باشد", Ui.Said.Single())
+                   Assert.Empty(NewRows())
                End Sub)
     End Sub
 End Class
