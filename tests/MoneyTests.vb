@@ -72,6 +72,11 @@ Public Class MoneyTests
                                form.txt_tozihat.Text = "نقدی"
                                form.Combo_bank.SelectedIndex = 0
                                form.btn_save.PerformClick()
+                               Assert.True(form.Modal)
+                               form.btn_print.PerformClick()
+                               Assert.True(Ui.Forms.rep_daftarche_hesab.Visible)
+                               Assert.Equal("20000100001", Ui.Forms.rep_daftarche_hesab.LBL_HESAB_NO.Text)
+                               Ui.Forms.rep_daftarche_hesab.Close()
                            End Sub)
                    Assert.Equal({"10000100001", "20000100001"}, listed)
                    Assert.Equal({"20000100001|250000|" & Variz & "|-|2|علی احمدی", "20000100001|-50000|" & Bardasht & "|نقدی|1|علی احمدی"}, NewRows())
