@@ -5,18 +5,6 @@ Public Class about
     Inherits Form
 End Class
 
-Public Class aza_transfer
-    Inherits Form
-End Class
-
-Public Class bank_search
-    Inherits Form
-End Class
-
-Public Class banks
-    Inherits Form
-End Class
-
 Public Class base_data
     Inherits Form
 End Class
@@ -76,10 +64,6 @@ Public Class daftarche_aghsat
     End Sub
 End Class
 
-Public Class eslahiye
-    Inherits Form
-End Class
-
 Public Class font_set
     Inherits Form
 End Class
@@ -89,14 +73,6 @@ Public Class hesab_search
 End Class
 
 Public Class mail_setup
-    Inherits Form
-End Class
-
-Public Class mande_bank
-    Inherits Form
-End Class
-
-Public Class motofareghe
     Inherits Form
 End Class
 
@@ -140,10 +116,6 @@ Public Class rep_zamen
     Inherits Form
 End Class
 
-Public Class sood
-    Inherits Form
-End Class
-
 Public Class start
     Inherits Form
 End Class
@@ -167,20 +139,4 @@ Public Class vam_pardakht
     Friend WithEvents txt_tozihat As New TextBox
     Public Sub load_data()
     End Sub
-End Class
-
-Public Class variz_bardasht
-    Inherits Form
-End Class
-
-Public Class variz_bardasht_group
-    Inherits Form
-End Class
-
-Public Class variz_bardasht_group2
-    Inherits Form
-End Class
-
-Public Class variz_bardasht_sandogh
-    Inherits Form
 End Class
