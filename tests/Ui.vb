@@ -32,18 +32,18 @@ Public NotInheritable Class Ui
         thread.SetApartmentState(ApartmentState.STA)
         thread.Start()
         ready.WaitOne()
+        ' The form thread's loop is ended before the process ends; Mono does not always end it itself.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            made.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
+                                                            thread.Join(5000)
+                                                        End Sub
         Return made
     End Function
 
     Public Shared Sub Run(steps As Action)
         Dim failure As ExceptionDispatchInfo = Nothing
         owner.Invoke(Sub()
-                         For Each open In Application.OpenForms.Cast(Of Form).ToArray()
-                             open.Dispose()
-                         Next
-                         For Each instance In Forms.GetType().GetProperties()
-                             instance.SetValue(Forms, Nothing)
-                         Next
+                         CloseAll()
                          Said.Clear()
                          Typed.Clear()
                          Settings.Reset()
@@ -57,9 +57,21 @@ Public NotInheritable Class Ui
                              failure = ExceptionDispatchInfo.Capture(ex)
                          Finally
                              answer.Dispose()
+                             CloseAll()
                          End Try
                      End Sub)
         If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    ' Disposes every form without closing it, so no FormClosing (login's backup and its message) runs
+    ' between tests or when the test process ends.
+    Private Shared Sub CloseAll()
+        For Each open In Application.OpenForms.Cast(Of Form).ToArray()
+            open.Dispose()
+        Next
+        For Each instance In Forms.GetType().GetProperties()
+            instance.SetValue(Forms, Nothing)
+        Next
     End Sub
 
     Private Shared Sub AnswerDialogs(sender As Object, e As EventArgs)
