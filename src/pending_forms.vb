@@ -134,46 +134,6 @@ Public Class motofareghe
     Inherits Form
 End Class
 
-Public Class rep_aghsat_moavagh
-    Inherits Form
-End Class
-
-Public Class rep_kart_ozviyat
-    Inherits Form
-End Class
-
-Public Class rep_kholase_daftarche
-    Inherits Form
-End Class
-
-Public Class rep_null_vam
-    Inherits Form
-End Class
-
-Public Class rep_pool_motofareghe
-    Inherits Form
-End Class
-
-Public Class rep_taraz_all
-    Inherits Form
-End Class
-
-Public Class rep_vam_jari
-    Inherits Form
-End Class
-
-Public Class rep_vam_tasvie
-    Inherits Form
-End Class
-
-Public Class rep_variz_vaziyat
-    Inherits Form
-End Class
-
-Public Class rep_zamen
-    Inherits Form
-End Class
-
 Public Class send_sms
     Inherits Form
 End Class
