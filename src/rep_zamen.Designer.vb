@@ -51,6 +51,8 @@ Partial Class rep_zamen
         'ReportViewer1
         '
         Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Size = New System.Drawing.Size(771, 400)
         ReportDataSource1.Name = "DataSet1"
         ReportDataSource1.Value = Me.zameninBindingSource
         ReportDataSource2.Name = "DataSet2"
