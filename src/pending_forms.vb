@@ -21,35 +21,7 @@ Public Class base_data
     Inherits Form
 End Class
 
-Public Class baz_pardakht
-    Inherits Form
-    Friend WithEvents PictureBox1 As New PictureBox
-    Friend WithEvents btn_save As New Button
-    Friend WithEvents lbl_ghest_sum As New Label
-    Friend WithEvents lbl_id As New Label
-    Friend WithEvents lbl_name_family As New Label
-    Friend WithEvents lbl_sh_moshtari As New Label
-    Friend WithEvents lbl_tarikh As New Label
-    Friend WithEvents lbl_vam_mablagh As New Label
-    Friend WithEvents lbl_vaziyat As New Label
-    Friend WithEvents txt_mablagh As New TextBox
-    Public Sub load_data()
-    End Sub
-    Public Sub load_mande_hesab()
-    End Sub
-    Public Sub load_sh_tel()
-    End Sub
-End Class
-
 Public Class change_pass
-    Inherits Form
-End Class
-
-Public Class cheq
-    Inherits Form
-End Class
-
-Public Class cheq_pass
     Inherits Form
 End Class
 
@@ -59,21 +31,6 @@ End Class
 
 Public Class contact
     Inherits Form
-End Class
-
-Public Class daftarche_aghsat
-    Inherits Form
-    Friend WithEvents GroupBox2 As New GroupBox
-    Friend WithEvents PictureBox1 As New PictureBox
-    Friend WithEvents lbl_mablagh As New Label
-    Friend WithEvents lbl_name_family As New Label
-    Friend WithEvents lbl_sh_moshtari As New Label
-    Friend WithEvents lbl_vam_no As New Label
-    Friend WithEvents lbl_vaziyat As New Label
-    Public Sub load_data()
-    End Sub
-    Public Sub load_sh_tel()
-    End Sub
 End Class
 
 Public Class eftetah
@@ -203,19 +160,6 @@ Public Class vam_nobat
     Friend WithEvents btn_save As New Button
     Friend WithEvents lbl_moshtari_id As New Label
     Friend WithEvents lbl_moshtari_moshakhasat As New Label
-End Class
-
-Public Class vam_pardakht
-    Inherits Form
-    Friend WithEvents PictureBox1 As New PictureBox
-    Friend WithEvents btn_save As New Button
-    Friend WithEvents btn_zamen As New Button
-    Friend WithEvents lbl_moshtari_id As New Label
-    Friend WithEvents lbl_moshtari_moshakhasat As New Label
-    Friend WithEvents txt_mablagh As New TextBox
-    Friend WithEvents txt_tozihat As New TextBox
-    Public Sub load_data()
-    End Sub
 End Class
 
 Public Class variz_bardasht
