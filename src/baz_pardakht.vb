@@ -81,11 +81,13 @@ Public Class baz_pardakht
         run_sql("INSERT into tbl_variz_bardasht (sh_hesab,date_tarakonesh,mablagh,noe_variz,tozihat,tbl_bank_name_id,moshtari) values (@sh_hesab,@date_tarakonesh,@mablagh,@noe_variz,@tozihat,@tbl_bank_name_id,@moshtari)",
                 vam_id, main.lbl_date.Text, mablagh, "بازپرداخت قسط", tozihat, "1", moshtari)
         Dim jam As Double = jam_ghest(vam_id)
+        Dim aghsat As DataTable = select_table("SELECT * From tbl_daftar_aghsat where tbl_variz_bardasht_id=@id order by date_sarresid, id", vam_id)
         Dim pardakht_shode As Double = 0
-        For Each ghest As DataRow In select_table("SELECT * From tbl_daftar_aghsat where tbl_variz_bardasht_id=@id order by date_sarresid, id", vam_id).Rows
-            If ghest("vaziyat_pardakht") = "پرداخت شده" Then
-                pardakht_shode += ghest("ghest_mablagh")
-            ElseIf pardakht_shode + ghest("ghest_mablagh") <= jam Then
+        For Each ghest As DataRow In aghsat.Rows
+            If ghest("vaziyat_pardakht") = "پرداخت شده" Then pardakht_shode += ghest("ghest_mablagh")
+        Next
+        For Each ghest As DataRow In aghsat.Rows
+            If ghest("vaziyat_pardakht") <> "پرداخت شده" And pardakht_shode + ghest("ghest_mablagh") <= jam Then
                 run_sql("update tbl_daftar_aghsat set vaziyat_pardakht='پرداخت شده', date_pardakht=@date_pardakht where id=@id", main.lbl_date.Text, ghest("id"))
                 pardakht_shode += ghest("ghest_mablagh")
             End If
