@@ -169,7 +169,7 @@ Partial Class baz_pardakht
         '
         Me.lbl_tarikh.AutoSize = True
         Me.lbl_tarikh.ForeColor = System.Drawing.Color.DarkBlue
-        Me.lbl_tarikh.Location = New System.Drawing.Point(400, 142)
+        Me.lbl_tarikh.Location = New System.Drawing.Point(380, 142)
         Me.lbl_tarikh.Name = "lbl_tarikh"
         Me.lbl_tarikh.Size = New System.Drawing.Size(10, 17)
         Me.lbl_tarikh.TabIndex = 12

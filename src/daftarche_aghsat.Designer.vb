@@ -170,18 +170,18 @@ Partial Class daftarche_aghsat
         '
         'btn_pardakht
         '
-        Me.btn_pardakht.Location = New System.Drawing.Point(180, 25)
+        Me.btn_pardakht.Location = New System.Drawing.Point(205, 25)
         Me.btn_pardakht.Name = "btn_pardakht"
-        Me.btn_pardakht.Size = New System.Drawing.Size(150, 30)
+        Me.btn_pardakht.Size = New System.Drawing.Size(185, 30)
         Me.btn_pardakht.TabIndex = 13
         Me.btn_pardakht.Text = "پرداخت قسط انتخاب شده"
         Me.btn_pardakht.UseVisualStyleBackColor = True
         '
         'btn_chap
         '
-        Me.btn_chap.Location = New System.Drawing.Point(20, 25)
+        Me.btn_chap.Location = New System.Drawing.Point(10, 25)
         Me.btn_chap.Name = "btn_chap"
-        Me.btn_chap.Size = New System.Drawing.Size(150, 30)
+        Me.btn_chap.Size = New System.Drawing.Size(185, 30)
         Me.btn_chap.TabIndex = 14
         Me.btn_chap.Text = "چاپ دفترچه اقساط"
         Me.btn_chap.UseVisualStyleBackColor = True
@@ -191,9 +191,9 @@ Partial Class daftarche_aghsat
         Me.GroupBox2.Controls.Add(Me.btn_pardakht)
         Me.GroupBox2.Controls.Add(Me.btn_chap)
         Me.GroupBox2.Enabled = False
-        Me.GroupBox2.Location = New System.Drawing.Point(450, 200)
+        Me.GroupBox2.Location = New System.Drawing.Point(400, 200)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(350, 70)
+        Me.GroupBox2.Size = New System.Drawing.Size(400, 70)
         Me.GroupBox2.TabIndex = 15
         Me.GroupBox2.Text = "قسط"
         '
