@@ -1,4 +1,3 @@
-Imports System.Globalization
 ''' <summary>
 ''' Pays out a loan to the member picked in moshtari_search: the loan row (negative, sh_hesab =
 ''' member id), its monthly instalments in tbl_daftar_aghsat, the fee row and the guarantors.
@@ -40,7 +39,7 @@ Public Class vam_pardakht
     ''' the month's end falls on its last day (1402/11/30 plus one month is 1402/12/29).
     ''' </summary>
     Private Function sarresid(tarikh As String, n As Integer) As String
-        Dim p As New PersianCalendar
+        Dim p As New Globalization.PersianCalendar
         Dim part() As String = tarikh.Split("/"c)
         Dim d As Date = p.AddMonths(p.ToDateTime(part(0), part(1), part(2), 0, 0, 0, 0), n)
         Return Format(p.GetYear(d), "0000") & "/" & Format(p.GetMonth(d), "00") & "/" & Format(p.GetDayOfMonth(d), "00")
