@@ -23,7 +23,7 @@ Public Class baz_pardakht
     Public Shared Function mobile(moshtari_id As String) As String
         mobile = "-"
         Try
-            For Each row As DataRow In select_table("SELECT mobile From tbl_moshtari_mobile where moshtari_id=@moshtari_id", moshtari_id).Rows
+            For Each row As DataRow In jadval("SELECT mobile From tbl_moshtari_mobile where moshtari_id=@moshtari_id", moshtari_id).Rows
                 mobile = If(mobile = "-", "", mobile & " - ") & row(0)
             Next
         Catch ex As Exception
@@ -35,7 +35,7 @@ Public Class baz_pardakht
     ''' </summary>
     Public Sub load_data()
         Try
-            Dim table As DataTable = select_table("SELECT * From tbl_variz_bardasht where sh_hesab=@sh_hesab and noe_variz='بازپرداخت قسط' order by id", lbl_id.Text)
+            Dim table As DataTable = jadval("SELECT * From tbl_variz_bardasht where sh_hesab=@sh_hesab and noe_variz='بازپرداخت قسط' order by id", lbl_id.Text)
             lbl_ghest_sum.Text = FormatNumber(jam_ghest(lbl_id.Text), 0)
             DataGridView1.DataSource = table
             With DataGridView1
@@ -66,11 +66,11 @@ Public Class baz_pardakht
     End Sub
 
     Public Shared Function vam(vam_id As String) As DataRow
-        Return select_table("SELECT * From tbl_variz_bardasht where id=@id and noe_variz='پرداخت وام'", vam_id).Rows(0)
+        Return jadval("SELECT * From tbl_variz_bardasht where id=@id and noe_variz='پرداخت وام'", vam_id).Rows(0)
     End Function
 
     Public Shared Function jam_ghest(vam_id As String) As Double
-        Return Val(select_table("SELECT sum(mablagh) From tbl_variz_bardasht where sh_hesab=@sh_hesab and noe_variz='بازپرداخت قسط'", vam_id).Rows(0)(0).ToString)
+        Return Val(jadval("SELECT sum(mablagh) From tbl_variz_bardasht where sh_hesab=@sh_hesab and noe_variz='بازپرداخت قسط'", vam_id).Rows(0)(0).ToString)
     End Function
 
     ''' <summary>
@@ -78,23 +78,23 @@ Public Class baz_pardakht
     ''' repayments cover them, and marks the loan 'تسویه شده' (settled) once nothing is owed.
     ''' </summary>
     Public Shared Sub sabt(vam_id As String, mablagh As Double, tozihat As String, moshtari As String)
-        run_sql("INSERT into tbl_variz_bardasht (sh_hesab,date_tarakonesh,mablagh,noe_variz,tozihat,tbl_bank_name_id,moshtari) values (@sh_hesab,@date_tarakonesh,@mablagh,@noe_variz,@tozihat,@tbl_bank_name_id,@moshtari)",
+        ejra("INSERT into tbl_variz_bardasht (sh_hesab,date_tarakonesh,mablagh,noe_variz,tozihat,tbl_bank_name_id,moshtari) values (@sh_hesab,@date_tarakonesh,@mablagh,@noe_variz,@tozihat,@tbl_bank_name_id,@moshtari)",
                 vam_id, main.lbl_date.Text, mablagh, "بازپرداخت قسط", tozihat, "1", moshtari)
         Dim jam As Double = jam_ghest(vam_id)
-        Dim aghsat As DataTable = select_table("SELECT * From tbl_daftar_aghsat where tbl_variz_bardasht_id=@id order by date_sarresid, id", vam_id)
+        Dim aghsat As DataTable = jadval("SELECT * From tbl_daftar_aghsat where tbl_variz_bardasht_id=@id order by date_sarresid, id", vam_id)
         Dim pardakht_shode As Double = 0
         For Each ghest As DataRow In aghsat.Rows
             If ghest("vaziyat_pardakht") = "پرداخت شده" Then pardakht_shode += ghest("ghest_mablagh")
         Next
         For Each ghest As DataRow In aghsat.Rows
             If ghest("vaziyat_pardakht") <> "پرداخت شده" And pardakht_shode + ghest("ghest_mablagh") <= jam Then
-                run_sql("update tbl_daftar_aghsat set vaziyat_pardakht='پرداخت شده', date_pardakht=@date_pardakht where id=@id", main.lbl_date.Text, ghest("id"))
+                ejra("update tbl_daftar_aghsat set vaziyat_pardakht='پرداخت شده', date_pardakht=@date_pardakht where id=@id", main.lbl_date.Text, ghest("id"))
                 pardakht_shode += ghest("ghest_mablagh")
             End If
         Next
         Dim vam_row As DataRow = vam(vam_id)
         If -vam_row("mablagh") <= jam And InStr(vam_row("tozihat"), "تسویه شده") = 0 Then
-            run_sql("update tbl_variz_bardasht set tozihat=@tozihat where id=@id", If(vam_row("tozihat") = "-", "", vam_row("tozihat") & " - ") & "تسویه شده", vam_id)
+            ejra("update tbl_variz_bardasht set tozihat=@tozihat where id=@id", If(vam_row("tozihat") = "-", "", vam_row("tozihat") & " - ") & "تسویه شده", vam_id)
         End If
     End Sub
 

@@ -15,7 +15,7 @@ Public Class cheq
     ''' </summary>
     Private Sub load_data()
         Try
-            DataGridView1.DataSource = select_table("SELECT top 30 * From tbl_cheq order by id desc")
+            DataGridView1.DataSource = jadval("SELECT top 30 * From tbl_cheq order by id desc")
             With DataGridView1
                 .Columns(0).Visible = False
                 .Columns(1).HeaderText = "نوع چک"
@@ -38,7 +38,7 @@ Public Class cheq
             Exit Sub
         End If
         Try
-            run_sql("INSERT into tbl_cheq (noe_cheq,sh_cheq,bank,date_daryaft,date_cheq,mablagh,tozihat,vaziyat) values (@noe_cheq,@sh_cheq,@bank,@date_daryaft,@date_cheq,@mablagh,@tozihat,'-')",
+            ejra("INSERT into tbl_cheq (noe_cheq,sh_cheq,bank,date_daryaft,date_cheq,mablagh,tozihat,vaziyat) values (@noe_cheq,@sh_cheq,@bank,@date_daryaft,@date_cheq,@mablagh,@tozihat,'-')",
                     combo_noe_cheq.Text, txt_sh_cheq.Text, txt_bank.Text, txt_date_daryaft.Text, txt_date_cheq.Text, mablagh, If(txt_tozihat.Text = "", "-", txt_tozihat.Text))
             MessageBox.Show(msg_str.save_msg, msg_str.title_msg_info)
             txt_sh_cheq.Text = ""

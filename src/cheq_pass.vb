@@ -15,7 +15,7 @@ Public Class cheq_pass
     ''' </summary>
     Private Sub load_data()
         Try
-            DataGridView1.DataSource = select_table("SELECT * From tbl_cheq where vaziyat<>'پاس شده' and sh_cheq like '%' + @sh_cheq + '%' order by date_cheq", txt_sh_cheq.Text)
+            DataGridView1.DataSource = jadval("SELECT * From tbl_cheq where vaziyat<>'پاس شده' and sh_cheq like '%' + @sh_cheq + '%' order by date_cheq", txt_sh_cheq.Text)
             With DataGridView1
                 .Columns(0).Visible = False
                 .Columns(1).HeaderText = "نوع چک"
@@ -47,11 +47,11 @@ Public Class cheq_pass
 
     Private Sub btn_save_Click(sender As Object, e As EventArgs) Handles btn_save.Click
         Try
-            Dim row As DataRow = select_table("SELECT * From tbl_cheq where id=@id", lbl_id.Text).Rows(0)
-            run_sql("update tbl_cheq set vaziyat=@vaziyat where id=@id", combo_vaziyat.Text, lbl_id.Text)
+            Dim row As DataRow = jadval("SELECT * From tbl_cheq where id=@id", lbl_id.Text).Rows(0)
+            ejra("update tbl_cheq set vaziyat=@vaziyat where id=@id", combo_vaziyat.Text, lbl_id.Text)
             If combo_vaziyat.Text = "پاس شده" Then
                 Dim daryafti As Boolean = row("noe_cheq") = "دریافتی"
-                run_sql("INSERT into tbl_variz_bardasht (sh_hesab,date_tarakonesh,mablagh,noe_variz,tozihat,tbl_bank_name_id,moshtari) values (@sh_hesab,@date_tarakonesh,@mablagh,@noe_variz,@tozihat,@tbl_bank_name_id,@moshtari)",
+                ejra("INSERT into tbl_variz_bardasht (sh_hesab,date_tarakonesh,mablagh,noe_variz,tozihat,tbl_bank_name_id,moshtari) values (@sh_hesab,@date_tarakonesh,@mablagh,@noe_variz,@tozihat,@tbl_bank_name_id,@moshtari)",
                         "19900099000", main.lbl_date.Text, If(daryafti, 1, -1) * Val(Replace(row("mablagh"), ",", "")), If(daryafti, "واریز به حساب", "برداشت از حساب"),
                         "چک " & row("noe_cheq") & " شماره " & row("sh_cheq") & " بانک " & row("bank"), "1", row("tozihat"))
                 main.load_mande_sandoogh()

@@ -21,7 +21,7 @@ Public Class daftarche_aghsat
     ''' </summary>
     Public Sub load_data()
         Try
-            DataGridView1.DataSource = select_table("SELECT * From tbl_daftar_aghsat where tbl_variz_bardasht_id=@tbl_variz_bardasht_id order by date_sarresid, id", lbl_vam_no.Text)
+            DataGridView1.DataSource = jadval("SELECT * From tbl_daftar_aghsat where tbl_variz_bardasht_id=@tbl_variz_bardasht_id order by date_sarresid, id", lbl_vam_no.Text)
             With DataGridView1
                 .Columns(0).Visible = False
                 .Columns(1).Visible = False
@@ -46,7 +46,7 @@ Public Class daftarche_aghsat
             Exit Sub
         End If
         Try
-            run_sql("update tbl_daftar_aghsat set vaziyat_pardakht='پرداخت شده', date_pardakht=@date_pardakht where id=@id", main.lbl_date.Text, DataGridView1.Item(0, i).Value)
+            ejra("update tbl_daftar_aghsat set vaziyat_pardakht='پرداخت شده', date_pardakht=@date_pardakht where id=@id", main.lbl_date.Text, DataGridView1.Item(0, i).Value)
             baz_pardakht.sabt(lbl_vam_no.Text, DataGridView1.Item(3, i).Value, "قسط سررسید " & DataGridView1.Item(2, i).Value, lbl_name_family.Text)
             MessageBox.Show(msg_str.save_msg, msg_str.title_msg_info)
             load_data()

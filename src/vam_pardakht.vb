@@ -18,7 +18,7 @@ Public Class vam_pardakht
     ''' </summary>
     Public Sub load_data()
         Try
-            DataGridView1.DataSource = select_table("SELECT * From tbl_variz_bardasht where sh_hesab=@sh_hesab and noe_variz='پرداخت وام' order by id desc", lbl_moshtari_id.Text)
+            DataGridView1.DataSource = jadval("SELECT * From tbl_variz_bardasht where sh_hesab=@sh_hesab and noe_variz='پرداخت وام' order by id desc", lbl_moshtari_id.Text)
             With DataGridView1
                 .Columns(1).Visible = False
                 .Columns(4).Visible = False
@@ -58,16 +58,16 @@ Public Class vam_pardakht
             Dim moshtari As String = lbl_moshtari_moshakhasat.Text
             Dim insert As String = "INSERT into tbl_variz_bardasht (sh_hesab,date_tarakonesh,mablagh,noe_variz,tozihat,tbl_bank_name_id,moshtari) values (@sh_hesab,@date_tarakonesh,@mablagh,@noe_variz,@tozihat,@tbl_bank_name_id,@moshtari)"
             ' An empty note is saved as "-": vam_search's "not settled" filter drops NULL notes.
-            run_sql(insert, lbl_moshtari_id.Text, tarikh, -mablagh, "پرداخت وام", If(txt_tozihat.Text = "", "-", txt_tozihat.Text), "1", moshtari)
-            lbl_vam_no.Text = select_table("SELECT max(id) From tbl_variz_bardasht where sh_hesab=@sh_hesab and noe_variz='پرداخت وام'", lbl_moshtari_id.Text).Rows(0)(0)
+            ejra(insert, lbl_moshtari_id.Text, tarikh, -mablagh, "پرداخت وام", If(txt_tozihat.Text = "", "-", txt_tozihat.Text), "1", moshtari)
+            lbl_vam_no.Text = jadval("SELECT max(id) From tbl_variz_bardasht where sh_hesab=@sh_hesab and noe_variz='پرداخت وام'", lbl_moshtari_id.Text).Rows(0)(0)
             ' Equal monthly instalments in whole rials; the last takes the remainder, so they sum to the loan.
             Dim ghest As Double = Int(mablagh / tedad)
             For i As Integer = 1 To tedad
-                run_sql("INSERT into tbl_daftar_aghsat (tbl_variz_bardasht_id,date_sarresid,ghest_mablagh,date_pardakht,tozihat,vaziyat_pardakht) values (@tbl_variz_bardasht_id,@date_sarresid,@ghest_mablagh,'-',@tozihat,'پرداخت نشده')",
+                ejra("INSERT into tbl_daftar_aghsat (tbl_variz_bardasht_id,date_sarresid,ghest_mablagh,date_pardakht,tozihat,vaziyat_pardakht) values (@tbl_variz_bardasht_id,@date_sarresid,@ghest_mablagh,'-',@tozihat,'پرداخت نشده')",
                         lbl_vam_no.Text, sarresid(tarikh, i), If(i = tedad, mablagh - ghest * (tedad - 1), ghest), "قسط " & i & " از " & tedad)
             Next
             ' The fee is the fund's income (special account 19900098000); rep_karmozd finds it by its note.
-            If karmozd > 0 Then run_sql(insert, "19900098000", tarikh, karmozd, "واریز به حساب", "کارمزد وام شماره " & lbl_vam_no.Text, "1", moshtari)
+            If karmozd > 0 Then ejra(insert, "19900098000", tarikh, karmozd, "واریز به حساب", "کارمزد وام شماره " & lbl_vam_no.Text, "1", moshtari)
             MessageBox.Show(msg_str.save_msg, msg_str.title_msg_info)
             btn_save.Enabled = False
             btn_zamen.Enabled = True
@@ -88,7 +88,7 @@ Public Class vam_pardakht
             Exit Sub
         End If
         Try
-            run_sql("INSERT into tbl_zamen (tbl_variz_bardasht_id,zamen_name,sh_hesab_zamen,tozihat) values (@tbl_variz_bardasht_id,@zamen_name,@sh_hesab_zamen,@tozihat)",
+            ejra("INSERT into tbl_zamen (tbl_variz_bardasht_id,zamen_name,sh_hesab_zamen,tozihat) values (@tbl_variz_bardasht_id,@zamen_name,@sh_hesab_zamen,@tozihat)",
                     lbl_vam_no.Text, txt_zamen_name.Text, Val(txt_zamen_hesab.Text), "-")
             MessageBox.Show(msg_str.save_msg, msg_str.title_msg_info)
             txt_zamen_name.Text = ""
