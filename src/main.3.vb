@@ -40,6 +40,20 @@ Partial Public Class main
     Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         lbl_date.Text = persian_date()
         Timer2.Start()
+        Timer3.Start()
+        ChangeToPersian()
+        TrackBar1.Value = My.Settings.nemayesh_etelaat
+        TrackBar1_Scroll_1(TrackBar1, e)
+        ' The warning about the install folder shows only when the program cannot write there.
+        Label16.Text &= My.Application.Info.DirectoryPath
+        Try
+            IO.File.Create(My.Application.Info.DirectoryPath & "\access.tmp", 1, IO.FileOptions.DeleteOnClose).Dispose()
+            Label16.Visible = False
+        Catch ex As Exception
+        End Try
+        lbl_noskhe.Text = "نسخه آزمایشی"
+        ' load_base_data stops Timer1 when it shows the activation window itself.
+        Timer1.Start()
         load_base_data()
         load_mande_sandoogh()
         load_mande_vam()

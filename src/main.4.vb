@@ -28,6 +28,33 @@ Partial Public Class main
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
+    Private Sub pic_close2_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pic_close2.MouseEnter
+        pic_close.Visible = True
+        pic_close2.Visible = False
+    End Sub
+
+    Private Sub pic_close_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pic_close.MouseLeave
+        pic_close.Visible = False
+        pic_close2.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Alt with a key opens the menu item whose caption shows that key, e.g. "پرداخت وام   Alt+2";
+    ''' nothing opens while the menu is closed.
+    ''' </summary>
+    Private Sub main_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        Dim item As ToolStripMenuItem = alt_item(MenuStrip1.Items, "Alt+" & ChrW(e.KeyCode))
+        If e.Alt And MenuStrip1.Enabled And item IsNot Nothing Then item.PerformClick()
+    End Sub
+
+    Private Function alt_item(ByVal items As ToolStripItemCollection, ByVal key As String) As ToolStripMenuItem
+        For Each item As ToolStripMenuItem In items.OfType(Of ToolStripMenuItem)()
+            Dim found As ToolStripMenuItem = If(item.Text.Trim().EndsWith(key, StringComparison.OrdinalIgnoreCase), item, alt_item(item.DropDownItems, key))
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
     Private Sub ایجادحسابجدیدToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ایجادحسابجدیدToolStripMenuItem.Click
         eftetah.Show()
     End Sub
@@ -129,7 +156,7 @@ Partial Public Class main
 
         End Try
     End Sub
-    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
+    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click, pic_close.Click
         Me.Close()
     End Sub
 
@@ -588,6 +615,18 @@ Partial Public Class main
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         lbl_time.Text = DateTime.Now.ToString("HH:mm:ss")
         lbl_date.Text = persian_date()
+    End Sub
+
+    ''' <summary>
+    ''' One tick after start the activation window counts the trial days: it minimises itself while
+    ''' 45 or more remain and closes the menu once 60 have passed.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Timer1.Stop()
+        Try
+            If My.Settings.user <> 1 Then activation.Show()
+        Catch ex As Exception
+        End Try
     End Sub
 
     Private Sub PictureBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.Click

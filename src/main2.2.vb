@@ -39,6 +39,23 @@ Partial Public Class main2
 
     Private Sub main2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         lbl_date.Text = persian_date()
+        ChangeToPersian()
+        Try
+            Panel1.BackgroundImage = Image.FromFile(My.Settings.background)
+        Catch ex As Exception
+            Panel1.BackgroundImage = My.Resources.Blue_Abstract_Wallpaper1
+        End Try
+        TrackBar1.Value = My.Settings.nemayesh_etelaat
+        TrackBar1_Scroll_1(TrackBar1, e)
+        Try
+            IO.File.Create(My.Application.Info.DirectoryPath & "\access.tmp", 1, IO.FileOptions.DeleteOnClose).Dispose()
+            Label16.Visible = False
+        Catch ex As Exception
+        End Try
+        lbl_noskhe.Text = "نسخه آزمایشی"
+        ' The corrections tab stays closed until Timer2 finds user 1 signed in.
+        ToolStrip3.Enabled = False
+        Timer1.Start()
         updates()
         load_base_data()
         load_mande_sandoogh()
@@ -51,12 +68,13 @@ Partial Public Class main2
 
     Private Sub main_FormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed
         ' The registry value and settings are written only when the activation item shows the
-        ' hardware-lock text. The login form is closed either way.
+        ' hardware-lock text. The login form is closed, and the program with it, unless a change of
+        ' user has shown it.
         If فعالسازیToolStripMenuItem.Text = "فعال شده با قفل سخت افزاری" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\jallemex\gharzolhasane", "server_root", "2")
             My.Settings.Save()
         End If
-        login.Close()
+        If Not login.Visible Then login.Close()
     End Sub
     ''' <summary>
     ''' Loads the fund balance from View_mande_sandoogh and binds its mablagh column to lbl_mande.

@@ -20,6 +20,16 @@ Partial Public Class main2
     Private Sub PictureBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.Click
         rep_aghsat_moavagh.Show()
     End Sub
+    ''' <summary>
+    ''' As main's Timer1: one tick after start the activation window counts the trial days.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Timer1.Stop()
+        Try
+            If My.Settings.user <> 1 Then activation.Show()
+        Catch ex As Exception
+        End Try
+    End Sub
     Private Sub تالارگفتگوToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles تالارگفتگوToolStripMenuItem.Click
         Process.Start("http://www.vendor-blog.example/forum")
     End Sub
@@ -264,7 +274,7 @@ Partial Public Class main2
         rep_pool_motofareghe.Show()
         rep_pool_motofareghe.Focus()
     End Sub
-    Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
         Me.Close()
     End Sub
     ''' <summary>
@@ -346,7 +356,7 @@ Partial Public Class main2
         End Try
     End Sub
 
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click, PictureBox11.Click
         cheq.Show()
         cheq.Focus()
     End Sub
@@ -367,7 +377,7 @@ Partial Public Class main2
         sood.Show()
     End Sub
 
-    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
+    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click, PictureBox10.Click
         reminder.Show()
     End Sub
 
@@ -519,7 +529,7 @@ Partial Public Class main2
         CntMenuOption.Show(point.X, point.Y + 32)
     End Sub
 
-    Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
+    Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click, لیستاعضاToolStripMenuItem.Click
         ' Fund name and date are taken from the labels on this window and saved before the report
         ' opens, so they are already stored when it loads.
         My.Settings.name_gharzolhasane = lbl_name_gharzolhasane.Text
@@ -528,37 +538,37 @@ Partial Public Class main2
         rep_list_aza.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem8.Click
+    Private Sub ToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem8.Click, چاپکارتعضویتToolStripMenuItem.Click
         rep_kart_ozviyat.Show()
     End Sub
 
-    Private Sub چاپدفترچهحسابToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles چاپدفترچهحسابToolStripMenuItem.Click
+    Private Sub چاپدفترچهحسابToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles چاپدفترچهحسابToolStripMenuItem.Click, چاپدفترچهحسابToolStripMenuItem1.Click
         rep_daftarche_hesab.Show()
     End Sub
 
-    Private Sub خلاصهدفترچهحسابToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles خلاصهدفترچهحسابToolStripMenuItem1.Click
+    Private Sub خلاصهدفترچهحسابToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles خلاصهدفترچهحسابToolStripMenuItem1.Click, خلاصهدفترچهحسابToolStripMenuItem.Click
         rep_kholase_daftarche.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
+    Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click, ریزحسابصندوقToolStripMenuItem.Click
         rep_sandogh_tarakonesh.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
+    Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click, ریزحساباعضاToolStripMenuItem1.Click
         rep_aza_tarakonesh.Show()
     End Sub
 
     ''' <summary>
     ''' Same order as the members list: the label values are saved first, then the report is shown.
     ''' </summary>
-    Private Sub گزارشریزماندهحسابهاToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles گزارشریزماندهحسابهاToolStripMenuItem1.Click
+    Private Sub گزارشریزماندهحسابهاToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles گزارشریزماندهحسابهاToolStripMenuItem1.Click, گزارشریزماندهحسابهاToolStripMenuItem.Click
         My.Settings.name_gharzolhasane = lbl_name_gharzolhasane.Text
         My.Settings.now_date = lbl_date.Text
         My.Settings.Save()
         rep_list_hesab.Show()
     End Sub
 
-    Private Sub ریزحسابواریزوبرداشتخاصToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ریزحسابواریزوبرداشتخاصToolStripMenuItem.Click
+    Private Sub ریزحسابواریزوبرداشتخاصToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ریزحسابواریزوبرداشتخاصToolStripMenuItem.Click, ریزحسابواریزوبرداشتخاصToolStripMenuItem1.Click
         ' rep_aza_tarakonesh is a shared default instance. Everything set here stays on it, so an
         ' instance that is already open is reconfigured in place, and later openings from other
         ' menu items find these settings.
@@ -580,11 +590,11 @@ Partial Public Class main2
 
     End Sub
 
-    Private Sub ماندهحسابهایبانکیToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ماندهحسابهایبانکیToolStripMenuItem.Click
+    Private Sub ماندهحسابهایبانکیToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ماندهحسابهایبانکیToolStripMenuItem.Click, ماندهبانکAlt8ToolStripMenuItem.Click
         mande_bank.Show()
     End Sub
 
-    Private Sub لیستکارمزدهاToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles لیستکارمزدهاToolStripMenuItem1.Click
+    Private Sub لیستکارمزدهاToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles لیستکارمزدهاToolStripMenuItem1.Click, لیستکارمزدهاToolStripMenuItem.Click
         rep_karmozd.Show()
     End Sub
 
@@ -598,7 +608,7 @@ Partial Public Class main2
         rep_pool_motofareghe.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem13.Click
+    Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem13.Click, ترازصندوقAlt7ToolStripMenuItem.Click
         Try
             My.Settings.now_date = lbl_date.Text
             My.Settings.name_gharzolhasane = lbl_name_gharzolhasane.Text
@@ -616,27 +626,27 @@ Partial Public Class main2
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click
+    Private Sub ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click, ترازمالیاعضاToolStripMenuItem1.Click
         rep_taraz_aza.Show()
     End Sub
 
-    Private Sub ترازمالیهمهاعضاToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ترازمالیهمهاعضاToolStripMenuItem1.Click
+    Private Sub ترازمالیهمهاعضاToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ترازمالیهمهاعضاToolStripMenuItem1.Click, ترازمالیهمهاعضاToolStripMenuItem.Click
         rep_taraz_all.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
+    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click, لیستوامهایپرداختیToolStripMenuItem1.Click
         rep_all_vam.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
+    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click, لیستوامهایاعضاToolStripMenuItem.Click
         rep_vam.Show()
     End Sub
 
-    Private Sub لیستاقساطمعوقToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles لیستاقساطمعوقToolStripMenuItem1.Click
+    Private Sub لیستاقساطمعوقToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles لیستاقساطمعوقToolStripMenuItem1.Click, لیستاقساطمعوقToolStripMenuItem.Click
         rep_aghsat_moavagh.Show()
     End Sub
 
-    Private Sub لیستافرادوامنگرفتهToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles لیستافرادوامنگرفتهToolStripMenuItem.Click
+    Private Sub لیستافرادوامنگرفتهToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles لیستافرادوامنگرفتهToolStripMenuItem.Click, وامنگرفتهToolStripMenuItem.Click
         rep_null_vam.Show()
     End Sub
 
@@ -660,7 +670,7 @@ Partial Public Class main2
         rep_zamen.Focus()
     End Sub
 
-    Private Sub ریزحسابچکToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ریزحسابچکToolStripMenuItem.Click
+    Private Sub ریزحسابچکToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ریزحسابچکToolStripMenuItem.Click, ریزحسابچکهایموثردرحسابصندوقToolStripMenuItem.Click
         ' Same setup as the special deposits and withdrawals account, for a different fixed
         ' account number. Button6 and the window title are left as the last opening set them.
         rep_aza_tarakonesh.LBL_HESAB_NO.Text = "19900099000"
@@ -677,19 +687,19 @@ Partial Public Class main2
         rep_aza_tarakonesh.Button2.PerformClick()
     End Sub
 
-    Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
+    Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click, لیستچکهایصندوقToolStripMenuItem1.Click
         rep_list_cheq.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem15.Click
+    Private Sub ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem15.Click, لیستچکToolStripMenuItem.Click
         rep_cheq.Show()
     End Sub
 
-    Private Sub ToolStripButton26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton26.Click
+    Private Sub ToolStripButton26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton26.Click, نمودارمنابعصندوقToolStripMenuItem.Click
         rep_chart.Show()
     End Sub
 
-    Private Sub ToolStripButton25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton25.Click
+    Private Sub ToolStripButton25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton25.Click, نتایجقرعهکشیToolStripMenuItem.Click
         rep_ghore.Show()
     End Sub
 
@@ -708,7 +718,7 @@ Partial Public Class main2
     ''' Both backup menu items start the same program, backup_restore.exe, from the application
     ''' folder.
     ''' </summary>
-    Private Sub ایجادپشتیبانToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ایجادپشتیبانToolStripMenuItem.Click
+    Private Sub ایجادپشتیبانToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ایجادپشتیبانToolStripMenuItem.Click, ایجادنسخهپشتیبانToolStripMenuItem.Click
         Try
             Dim appf2 As String
             appf2 = My.Application.Info.DirectoryPath
@@ -721,7 +731,7 @@ Partial Public Class main2
             Me.Close()
         End Try
     End Sub
-    Private Sub بازیابیفایلپشتیبانToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles بازیابیفایلپشتیبانToolStripMenuItem.Click
+    Private Sub بازیابیفایلپشتیبانToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles بازیابیفایلپشتیبانToolStripMenuItem.Click, بازسازیاطلاعاتToolStripMenuItem.Click
         Try
             Dim appf2 As String
             appf2 = My.Application.Info.DirectoryPath
@@ -732,11 +742,11 @@ Partial Public Class main2
         End Try
     End Sub
 
-    Private Sub دربارهToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles دربارهToolStripMenuItem1.Click
+    Private Sub دربارهToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles دربارهToolStripMenuItem1.Click, دربارهToolStripMenuItem.Click
         about.Show()
     End Sub
 
-    Private Sub دریافتراهنماینرمافزارToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles دریافتراهنماینرمافزارToolStripMenuItem1.Click
+    Private Sub دریافتراهنماینرمافزارToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles دریافتراهنماینرمافزارToolStripMenuItem1.Click, دریافتراهنماینرمافزارToolStripMenuItem.Click
         ' An address given as the file name is opened through the shell, which passes it to the
         ' default browser.
         Dim r As New Process
@@ -748,7 +758,7 @@ Partial Public Class main2
         Process.Start("http://www.vendor-blog.example/forum")
     End Sub
 
-    Private Sub پشتیبانیآنلاینToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles پشتیبانیآنلاینToolStripMenuItem1.Click
+    Private Sub پشتیبانیآنلاینToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles پشتیبانیآنلاینToolStripMenuItem1.Click, پشتیبانیآنلاینToolStripMenuItem.Click
         Dim r As New Process
         r.StartInfo.FileName = "http://vendor-site.example/پشتبانی"
         r.Start()
@@ -758,7 +768,7 @@ Partial Public Class main2
     ''' <summary>
     ''' Same switch as BtnMax. This window is hidden and the form named main is shown.
     ''' </summary>
-    Private Sub حالتقدیمیToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles حالتقدیمیToolStripMenuItem.Click
+    Private Sub حالتقدیمیToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles حالتقدیمیToolStripMenuItem.Click, ToolStripMenuItem2.Click
         Me.Hide()
         main.Show()
     End Sub

@@ -1,12 +1,12 @@
 Partial Public Class main2
     Inherits System.Windows.Forms.Form
 
-    Private Sub بروزرسانینرمافزارToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles بروزرسانینرمافزارToolStripMenuItem.Click
+    Private Sub بروزرسانینرمافزارToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles بروزرسانینرمافزارToolStripMenuItem.Click, آToolStripMenuItem.Click
         update_software.Show()
         update_software.Focus()
     End Sub
 
-    Private Sub فعالسازیToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles فعالسازیToolStripMenuItem1.Click
+    Private Sub فعالسازیToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles فعالسازیToolStripMenuItem1.Click, فعالسازیToolStripMenuItem.Click
         ' Any exception while showing or restoring activation is ignored, and nothing is shown to
         ' the user.
         Try
@@ -16,18 +16,19 @@ Partial Public Class main2
         End Try
     End Sub
 
-    Private Sub تغییرکاربرToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles تغییرکاربرToolStripMenuItem1.Click
-        Me.Close()
+    Private Sub تغییرکاربرToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles تغییرکاربرToolStripMenuItem1.Click, تغییرکاربرToolStripMenuItem.Click
+        ' login is shown first so that closing this window does not close login and end the program.
         login.Show()
+        Me.Close()
         ' Clearing the box means the next user must type a password.
         login.txt_pass.Text = ""
     End Sub
 
-    Private Sub کاربرانToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles کاربرانToolStripMenuItem.Click
+    Private Sub کاربرانToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles کاربرانToolStripMenuItem.Click, تغییراطلاعاتکاربریToolStripMenuItem.Click
         change_pass.Show()
     End Sub
 
-    Private Sub مدیریتکاربرانToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles مدیریتکاربرانToolStripMenuItem1.Click
+    Private Sub مدیریتکاربرانToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles مدیریتکاربرانToolStripMenuItem1.Click, مدیریتکاربرانToolStripMenuItem.Click
         user_accounts.Show()
     End Sub
     ''' <summary>
