@@ -186,10 +186,6 @@ Public Class sood
     Inherits Form
 End Class
 
-Public Class start
-    Inherits Form
-End Class
-
 Public Class update_software
     Inherits Form
 End Class

@@ -49,8 +49,8 @@ Public Class rep_aza_tarakonesh
 
     Private Sub rep_aza_tarakonesh_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = main.Icon
-        ' Seeds user_date at load. The date boxes are still empty at this point.
-        My.Settings.user_date = "از " + TextBox1.Text + " تا: " + TextBox2.Text
+        ' Seeds date_range at load. The date boxes are still empty at this point.
+        My.Settings.date_range = "از " + TextBox1.Text + " تا: " + TextBox2.Text
 
 
     End Sub
@@ -142,9 +142,9 @@ Public Class rep_aza_tarakonesh
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        ' user_date is rebuilt from the chosen range before the report is refreshed from
+        ' date_range is rebuilt from the chosen range before the report is refreshed from
         ' My.Settings, which is bound as DataSet2.
-        My.Settings.user_date = "از " + TextBox1.Text + " تا: " + TextBox2.Text
+        My.Settings.date_range = "از " + TextBox1.Text + " تا: " + TextBox2.Text
         Dim ms As DataSet = New DataSet
         Dim cmd As New OleDbCommand
         Dim da As New OleDbDataAdapter

@@ -18,7 +18,7 @@ Public Class rep_sandogh_tarakonesh
         ' The window opens showing the newest 100 transactions by reusing the Button1 handler.
         Button1.PerformClick()
 
-        My.Settings.user_date = "از " & TextBox1.Text & " تا: " & TextBox2.Text
+        My.Settings.date_range = "از " & TextBox1.Text & " تا: " & TextBox2.Text
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim tbl_rep_sandogh As New DataSet
@@ -133,7 +133,7 @@ Public Class rep_sandogh_tarakonesh
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         ' My.Settings is bound as the report's DataSet2, so the range caption is stored here,
         ' before RefreshReport runs.
-        My.Settings.user_date = "از " & TextBox1.Text & " تا: " & TextBox2.Text
+        My.Settings.date_range = "از " & TextBox1.Text & " تا: " & TextBox2.Text
 
         Dim tbl_rep_sandogh As New DataSet
         Dim cmd As New OleDbCommand
