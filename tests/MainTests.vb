@@ -192,6 +192,8 @@ Public Class MainTests
                    Assert.EndsWith(My.Application.Info.DirectoryPath, main.Label16.Text)
                    Ui.Click(main.pic_max)
                    Assert.True(main2.Visible And Not main.Visible)
+                   Ui.Click(main.pic_close)
+                   Assert.True(main.IsDisposed And Ui.Forms.login.Visible)
                End Sub)
     End Sub
 
@@ -253,18 +255,18 @@ Public Class MainTests
     <Fact>
     Public Sub Calculator_button_starts_calc_exe_which_starts_xcalc()
         Dim before = Process.GetProcessesByName("xcalc").Select(Function(p) p.Id).ToList(), directory = Environment.CurrentDirectory
+        ' An xcalc started since, on this test's own display.
+        Dim started = Function() Process.GetProcessesByName("xcalc").Where(Function(p) Not before.Contains(p.Id) AndAlso File.ReadAllText("/proc/" & p.Id & "/environ").Contains("DISPLAY=" & Environment.GetEnvironmentVariable("DISPLAY") & vbNullChar)).ToList()
         Try
             Environment.CurrentDirectory = Folder
             Ui.Run(Sub()
                        Ui.LogIn()
                        Ui.Forms.main2.Button34.PerformClick()
-                       Assert.True(Ui.WaitFor(Function() Process.GetProcessesByName("xcalc").Any(Function(p) Not before.Contains(p.Id)), 10000))
+                       Assert.True(Ui.WaitFor(Function() started().Any(), 10000))
                    End Sub)
         Finally
             Environment.CurrentDirectory = directory
-            For Each started In Process.GetProcessesByName("xcalc").Where(Function(p) Not before.Contains(p.Id))
-                started.Kill()
-            Next
+            started().ForEach(Sub(p) p.Kill())
         End Try
     End Sub
 
