@@ -33,10 +33,6 @@ Public Class mail_setup
     Inherits Form
 End Class
 
-Public Class start
-    Inherits Form
-End Class
-
 Public Class update_software
     Inherits Form
 End Class
