@@ -72,6 +72,10 @@ Public NotInheritable Class Ui
         For Each instance In Forms.GetType().GetProperties()
             instance.SetValue(Forms, Nothing)
         Next
+        ' The disposed forms' fonts are finalized now, while this thread waits: libgdiplus fails when
+        ' the finalizer frees fonts while this thread draws.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     Private Shared Sub AnswerDialogs(sender As Object, e As EventArgs)
