@@ -291,7 +291,7 @@ Public Class eslahe_kol
         End Try
     End Sub
     ''' <summary>
-    ''' Deletes the record whose id is in lbl_id, i.e. the last row loaded for editing.
+    ''' Deletes the record whose id is in lbl_id, which Button1 sets to the selected row.
     ''' </summary>
     Private Sub del()
         Try
@@ -324,7 +324,7 @@ Public Class eslahe_kol
             Dim r_msg As Integer = MsgBox(msg_str.del_msg, MsgBoxStyle.OkCancel, msg_str.title_msg_buzz)
             ' 1 is the OK result of MsgBox.
             If r_msg = 1 Then
-
+                lbl_id.Text = DataGridView1(1, DataGridView1.CurrentRow.Index).Value
 
                 If DataGridView1(5, DataGridView1.CurrentRow.Index).Value = "پرداخت وام" Then
                     My.Forms.baz_pardakht.Show()
@@ -353,7 +353,7 @@ Public Class eslahe_kol
         End Try
     End Sub
 
-    Private Sub DataGridView1_Sorted(sender As Object, e As EventArgs)
+    Private Sub DataGridView1_Sorted(sender As Object, e As EventArgs) Handles DataGridView1.Sorted
         set_dgv_color()
     End Sub
 

@@ -105,10 +105,6 @@ Public Class font_set
     Inherits Form
 End Class
 
-Public Class hesab_search
-    Inherits Form
-End Class
-
 Public Class mail_setup
     Inherits Form
 End Class
