@@ -1,5 +1,5 @@
 Public Class EslaheKolTests
-    Const Deposit = "واریز به حساب", Withdrawal = "برداشت از حساب", Marker = "*سند اصلاح شده*"
+    Const Marker = "*سند اصلاح شده*"
 
     <Fact>
     Public Sub Ledger_rows_are_found_edited_and_deleted()
@@ -8,7 +8,7 @@ Public Class EslaheKolTests
                    Ledger("10000100001", "1402/01/05", 1000, Deposit, moshtari:="رضا احمدی")
                    Ledger("20000200002", "1402/02/07", -500, Withdrawal, "کارمزد وام")
                    Ledger("10000100001", "1402/03/09", 3000, Deposit)
-                   Ledger("30000300003", "1402/04/11", 700, "بازپرداخت قسط")
+                   Ledger("30000300003", "1402/04/11", 700, Instalment)
                    Ui.Forms.main2.ToolStripButton14.PerformClick()
                    Dim form = Ui.Forms.eslahe_kol, grid = form.DataGridView1
                    Assert.Equal(4, grid.RowCount)
