@@ -52,7 +52,7 @@ Public Class rep_karmozd
                 .Columns(2).HeaderText = "تاریخ"
                 .Columns(3).HeaderText = "مبلغ"
                 .Columns(5).HeaderText = "توضیحات"
-                .Columns(6).HeaderText = "مشتری"
+                .Columns(7).HeaderText = "مشتری"
                 .Columns(5).Width = 315
                 .Columns(1).Width = 125
             End With

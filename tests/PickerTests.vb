@@ -61,7 +61,7 @@ Public Class PickerTests
                    Dim search = Ui.Forms.hesab_search, grid = search.DataGridView1
                    Assert.True(search.TopMost)
                    Assert.Equal(3, grid.RowCount)
-                   For Each box In {(search.txt_sh_hesab, "200002", 2), (search.txt_name, "علی", 1), (search.txt_family, "کریمی", 2)}
+                   For Each box In {(search.txt_sh_hesab, "000200", 2), (search.txt_name, "علی", 1), (search.txt_family, "کریمی", 2)}
                        box.Item1.Text = box.Item2
                        Assert.Equal(box.Item3, grid.RowCount)
                        box.Item1.Text = ""
