@@ -1,0 +1,64 @@
+Imports System.Net
+
+Public Class MailTests
+    ' Debian's exim4 as the fund's mail server on port 587: STARTTLS with a certificate it makes itself,
+    ' LOGIN with the password given, and each message kept in its spool folder.
+    Private Shared Function StartMailServer(spool As String, password As String) As Process
+        Dim config = spool & ".conf"
+        IO.File.WriteAllText(config, String.Join(vbLf, {"daemon_smtp_ports = 587", "local_interfaces = 127.0.0.1", "spool_directory = " & spool,
+            "log_file_path = " & spool & "/%slog", "queue_only = true", "tls_advertise_hosts = *", "acl_smtp_rcpt = acl_rcpt", "begin acl", "acl_rcpt:",
+            "  accept authenticated = *", "begin authenticators", "login:", "  driver = plaintext", "  public_name = LOGIN",
+            "  server_prompts = Username:: : Password::", "  server_condition = ${if eq{$auth2}{" & password & "}}", ""}))
+        Dim server = Process.Start("exim4", "-C " & config & " -bdf")
+        Assert.True(Ui.WaitFor(Function()
+                                   Try
+                                       Using client As New Sockets.TcpClient("127.0.0.1", 587)
+                                       End Using
+                                       Return True
+                                   Catch ex As Sockets.SocketException
+                                       Return False
+                                   End Try
+                               End Function, 10000))
+        Return server
+    End Function
+
+    <Fact>
+    Public Sub Each_marked_member_gets_the_statement_and_a_failed_send_shows_the_error()
+        Dim spool = "/tmp/gharzolhasane-mail-" & Guid.NewGuid().ToString("N")
+        Dim server = StartMailServer(spool, "secret")
+        ServicePointManager.ServerCertificateValidationCallback = Function(sender, certificate, chain, errors) True
+        Try
+            Ui.Run(Sub()
+                       Ui.LogIn()
+                       Fund()
+                       Ui.Sql("insert into tbl_mail (tbl_moshtari_id, mail) values (1, 'ali@members.ir'), (2, 'maryam@members.ir')")
+                       Ui.Settings.mail = "sandogh@fund.ir"
+                       Ui.Settings.mail_smtp = "localhost"
+                       For Each password In {"wrong", "secret"}
+                           Ui.Settings.mail_pass = password
+                           Ui.Forms.main2.ToolStripMenuItem3.PerformClick()
+                           Dim form = Ui.Forms.send_mail
+                           form.DataGridView1(0, 1).Value = "ارسال نشود"
+                           form.Button1.PerformClick()
+                           Assert.Equal(1, form.DataGridView2.RowCount - 1)
+                           Assert.Equal("رضایی", form.DataGridView2(2, 0).Value)
+                           Assert.StartsWith(If(password = "wrong", "خطای زیر یافت شد" & Environment.NewLine & "535", "ارسال موفقیت آمیز بود"), CStr(form.DataGridView2(0, 0).Value))
+                           form.Close()
+                       Next
+                   End Sub)
+            Dim kept = IO.Directory.GetFiles(spool & "/input", "*-D")
+            Assert.Single(kept)
+            Assert.Contains(vbLf & "ali@members.ir" & vbLf, IO.File.ReadAllText(kept(0).Replace("-D", "-H")))
+            Dim body = Text.Encoding.UTF8.GetString(Convert.FromBase64String(String.Concat(IO.File.ReadAllLines(kept(0)).Skip(1))))
+            Assert.Contains("(علی رضایی)", body)
+            Assert.Contains("مانده حساب ها: " & Environment.NewLine & "4000", body)
+            Assert.Contains("تراز مالی: " & Environment.NewLine & "2,000", body)
+        Finally
+            ServicePointManager.ServerCertificateValidationCallback = Nothing
+            server.Kill()
+            server.WaitForExit()
+            IO.Directory.Delete(spool, True)
+            IO.File.Delete(spool & ".conf")
+        End Try
+    End Sub
+End Class
