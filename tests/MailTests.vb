@@ -9,7 +9,7 @@ Public Class MailTests
             "log_file_path = " & spool & "/%slog", "queue_only = true", "tls_advertise_hosts = *", "acl_smtp_rcpt = acl_rcpt", "begin acl", "acl_rcpt:",
             "  accept authenticated = *", "begin authenticators", "login:", "  driver = plaintext", "  public_name = LOGIN",
             "  server_prompts = Username:: : Password::", "  server_condition = ${if eq{$auth2}{" & password & "}}", ""}))
-        Dim server = Process.Start("exim4", "-C " & config & " -bdf")
+        Dim server = Process.Start("/usr/sbin/exim4", "-C " & config & " -bdf")
         Assert.True(Ui.WaitFor(Function()
                                    Try
                                        Using client As New Sockets.TcpClient("127.0.0.1", 587)
