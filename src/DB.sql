@@ -6,6 +6,7 @@ create table tbl_daftar_aghsat (id COUNTER, tbl_variz_bardasht_id number, date_s
 create table tbl_cheq (id COUNTER, noe_cheq varchar(20), sh_cheq varchar(30), bank varchar(50), date_daryaft varchar(15), date_cheq varchar(15), mablagh varchar(20), tozihat varchar(50), vaziyat varchar(30));
 create table tbl_ghore_keshi (id COUNTER, name varchar(50), family varchar(50), pedar varchar(50), cod_melli varchar(15), vaziat varchar(20) default '-');
 create table tbl_reminder (id COUNTER, mozoo varchar(255), date_start varchar(10), date_end varchar(10));
+create table tbl_contact (id COUNTER, name varchar(100), tel varchar(50), tozihat varchar(150));
 create table tbl_users (id COUNTER, name varchar(50), family varchar(50), semat varchar(50), pass varchar(50));
 create table tbl_base_data (id COUNTER, name varchar(100), tel varchar(50), address varchar(255), activate varchar(20));
 create table tbl_bank_name (id COUNTER, bank_name varchar(90), bank_hesab_no varchar(50));

@@ -1,10 +1,6 @@
 ' Temporary: each missing form that other files name, with only the members its callers use, so that
 ' the whole program compiles. Each form moves out of this file into a real form; then this file goes.
 
-Public Class about
-    Inherits Form
-End Class
-
 Public Class aza_transfer
     Inherits Form
 End Class
@@ -14,10 +10,6 @@ Public Class bank_search
 End Class
 
 Public Class banks
-    Inherits Form
-End Class
-
-Public Class base_data
     Inherits Form
 End Class
 
@@ -41,23 +33,11 @@ Public Class baz_pardakht
     End Sub
 End Class
 
-Public Class change_pass
-    Inherits Form
-End Class
-
 Public Class cheq
     Inherits Form
 End Class
 
 Public Class cheq_pass
-    Inherits Form
-End Class
-
-Public Class constring
-    Inherits Form
-End Class
-
-Public Class contact
     Inherits Form
 End Class
 
@@ -101,15 +81,7 @@ Public Class eslahiye
     Inherits Form
 End Class
 
-Public Class font_set
-    Inherits Form
-End Class
-
 Public Class hesab_search
-    Inherits Form
-End Class
-
-Public Class mail_setup
     Inherits Form
 End Class
 
@@ -187,14 +159,6 @@ Public Class sood
 End Class
 
 Public Class start
-    Inherits Form
-End Class
-
-Public Class update_software
-    Inherits Form
-End Class
-
-Public Class user_accounts
     Inherits Form
 End Class
 
