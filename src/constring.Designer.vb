@@ -72,7 +72,7 @@ Partial Class constring
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(241, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(444, 88)
+        Me.ClientSize = New System.Drawing.Size(470, 88)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.btn_select)
         Me.Controls.Add(Me.btn_save)

@@ -30,9 +30,9 @@ Partial Class contact
         Me.Label2 = New System.Windows.Forms.Label()
         Me.txt_tozihat = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.btn_del = New System.Windows.Forms.Button()
-        Me.btn_edit = New System.Windows.Forms.Button()
         Me.btn_save = New System.Windows.Forms.Button()
+        Me.btn_edit = New System.Windows.Forms.Button()
+        Me.btn_del = New System.Windows.Forms.Button()
         Me.txt_search = New System.Windows.Forms.TextBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
@@ -50,10 +50,9 @@ Partial Class contact
         '
         'Label1
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(542, 8)
+        Me.Label1.Location = New System.Drawing.Point(432, 8)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(80, 17)
+        Me.Label1.Size = New System.Drawing.Size(200, 17)
         Me.Label1.TabIndex = 1
         Me.Label1.Text = "نام"
         '
@@ -67,10 +66,9 @@ Partial Class contact
         '
         'Label2
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(338, 8)
+        Me.Label2.Location = New System.Drawing.Point(298, 8)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(80, 17)
+        Me.Label2.Size = New System.Drawing.Size(130, 17)
         Me.Label2.TabIndex = 3
         Me.Label2.Text = "تلفن"
         '
@@ -84,54 +82,50 @@ Partial Class contact
         '
         'Label3
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(204, 8)
+        Me.Label3.Location = New System.Drawing.Point(114, 8)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(80, 17)
+        Me.Label3.Size = New System.Drawing.Size(180, 17)
         Me.Label3.TabIndex = 5
         Me.Label3.Text = "توضیحات"
         '
-        'btn_del
+        'btn_save
         '
-        Me.btn_del.BackgroundImage = My.Resources.Resources.Trash_empty_icon
-        Me.btn_del.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.btn_del.Location = New System.Drawing.Point(4, 22)
-        Me.btn_del.Name = "btn_del"
-        Me.btn_del.Size = New System.Drawing.Size(35, 32)
-        Me.btn_del.TabIndex = 6
-        Me.btn_del.UseVisualStyleBackColor = True
+        Me.btn_save.Location = New System.Drawing.Point(542, 60)
+        Me.btn_save.Name = "btn_save"
+        Me.btn_save.Size = New System.Drawing.Size(90, 30)
+        Me.btn_save.TabIndex = 6
+        Me.btn_save.Text = "ثبت جدید"
+        Me.btn_save.UseVisualStyleBackColor = True
         '
         'btn_edit
         '
-        Me.btn_edit.BackgroundImage = My.Resources.Resources.edit_icon
-        Me.btn_edit.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.btn_edit.Location = New System.Drawing.Point(40, 22)
+        Me.btn_edit.Location = New System.Drawing.Point(448, 60)
         Me.btn_edit.Name = "btn_edit"
-        Me.btn_edit.Size = New System.Drawing.Size(35, 32)
+        Me.btn_edit.Size = New System.Drawing.Size(90, 30)
         Me.btn_edit.TabIndex = 7
+        Me.btn_edit.Text = "ویرایش"
         Me.btn_edit.UseVisualStyleBackColor = True
         '
-        'btn_save
+        'btn_del
         '
-        Me.btn_save.BackgroundImage = My.Resources.Resources.Actions_document_save_as_icon
-        Me.btn_save.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.btn_save.Location = New System.Drawing.Point(76, 22)
-        Me.btn_save.Name = "btn_save"
-        Me.btn_save.Size = New System.Drawing.Size(35, 32)
-        Me.btn_save.TabIndex = 8
-        Me.btn_save.UseVisualStyleBackColor = True
+        Me.btn_del.Location = New System.Drawing.Point(354, 60)
+        Me.btn_del.Name = "btn_del"
+        Me.btn_del.Size = New System.Drawing.Size(90, 30)
+        Me.btn_del.TabIndex = 8
+        Me.btn_del.Text = "حذف"
+        Me.btn_del.UseVisualStyleBackColor = True
         '
         'txt_search
         '
-        Me.txt_search.Location = New System.Drawing.Point(4, 60)
+        Me.txt_search.Location = New System.Drawing.Point(4, 63)
         Me.txt_search.Name = "txt_search"
-        Me.txt_search.Size = New System.Drawing.Size(550, 24)
+        Me.txt_search.Size = New System.Drawing.Size(200, 24)
         Me.txt_search.TabIndex = 9
         '
         'Label4
         '
         Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(560, 63)
+        Me.Label4.Location = New System.Drawing.Point(210, 66)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(80, 17)
         Me.Label4.TabIndex = 10
@@ -145,7 +139,7 @@ Partial Class contact
         Me.DataGridView1.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.DataGridView1.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(241, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(4, 90)
+        Me.DataGridView1.Location = New System.Drawing.Point(4, 98)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.ReadOnly = True
         DataGridViewCellStyle2.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(115, Byte), Integer), CType(CType(170, Byte), Integer), CType(CType(244, Byte), Integer))
@@ -158,7 +152,7 @@ Partial Class contact
         'lbl_id
         '
         Me.lbl_id.AutoSize = True
-        Me.lbl_id.Location = New System.Drawing.Point(600, 60)
+        Me.lbl_id.Location = New System.Drawing.Point(4, 8)
         Me.lbl_id.Name = "lbl_id"
         Me.lbl_id.Size = New System.Drawing.Size(32, 17)
         Me.lbl_id.TabIndex = 12
@@ -169,14 +163,14 @@ Partial Class contact
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(241, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(640, 374)
+        Me.ClientSize = New System.Drawing.Size(640, 382)
         Me.Controls.Add(Me.lbl_id)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.txt_search)
-        Me.Controls.Add(Me.btn_save)
-        Me.Controls.Add(Me.btn_edit)
         Me.Controls.Add(Me.btn_del)
+        Me.Controls.Add(Me.btn_edit)
+        Me.Controls.Add(Me.btn_save)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.txt_tozihat)
         Me.Controls.Add(Me.Label2)
@@ -189,7 +183,7 @@ Partial Class contact
         Me.Name = "contact"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "دفتر تلفن"
+        Me.Text = "حذف"
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -201,9 +195,9 @@ Partial Class contact
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents txt_tozihat As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents btn_del As System.Windows.Forms.Button
-    Friend WithEvents btn_edit As System.Windows.Forms.Button
     Friend WithEvents btn_save As System.Windows.Forms.Button
+    Friend WithEvents btn_edit As System.Windows.Forms.Button
+    Friend WithEvents btn_del As System.Windows.Forms.Button
     Friend WithEvents txt_search As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView

@@ -32,9 +32,9 @@ Partial Class user_accounts
         Me.Label3 = New System.Windows.Forms.Label()
         Me.txt_pass = New System.Windows.Forms.TextBox()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.btn_del = New System.Windows.Forms.Button()
-        Me.btn_edit = New System.Windows.Forms.Button()
         Me.btn_save = New System.Windows.Forms.Button()
+        Me.btn_edit = New System.Windows.Forms.Button()
+        Me.btn_del = New System.Windows.Forms.Button()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.lbl_id = New System.Windows.Forms.Label()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -50,10 +50,9 @@ Partial Class user_accounts
         '
         'Label1
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(542, 8)
+        Me.Label1.Location = New System.Drawing.Point(492, 8)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(80, 17)
+        Me.Label1.Size = New System.Drawing.Size(140, 17)
         Me.Label1.TabIndex = 1
         Me.Label1.Text = "نام"
         '
@@ -67,10 +66,9 @@ Partial Class user_accounts
         '
         'Label2
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(398, 8)
+        Me.Label2.Location = New System.Drawing.Point(338, 8)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(80, 17)
+        Me.Label2.Size = New System.Drawing.Size(150, 17)
         Me.Label2.TabIndex = 3
         Me.Label2.Text = "نام خانوادگی"
         '
@@ -84,10 +82,9 @@ Partial Class user_accounts
         '
         'Label3
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(244, 8)
+        Me.Label3.Location = New System.Drawing.Point(204, 8)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(80, 17)
+        Me.Label3.Size = New System.Drawing.Size(130, 17)
         Me.Label3.TabIndex = 5
         Me.Label3.Text = "سمت"
         '
@@ -101,42 +98,38 @@ Partial Class user_accounts
         '
         'Label4
         '
-        Me.Label4.AutoSize = True
         Me.Label4.Location = New System.Drawing.Point(110, 8)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(80, 17)
+        Me.Label4.Size = New System.Drawing.Size(90, 17)
         Me.Label4.TabIndex = 7
         Me.Label4.Text = "رمز عبور"
         '
-        'btn_del
+        'btn_save
         '
-        Me.btn_del.BackgroundImage = My.Resources.Resources.Trash_empty_icon
-        Me.btn_del.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.btn_del.Location = New System.Drawing.Point(4, 22)
-        Me.btn_del.Name = "btn_del"
-        Me.btn_del.Size = New System.Drawing.Size(35, 32)
-        Me.btn_del.TabIndex = 8
-        Me.btn_del.UseVisualStyleBackColor = True
+        Me.btn_save.Location = New System.Drawing.Point(542, 60)
+        Me.btn_save.Name = "btn_save"
+        Me.btn_save.Size = New System.Drawing.Size(90, 30)
+        Me.btn_save.TabIndex = 8
+        Me.btn_save.Text = "ثبت جدید"
+        Me.btn_save.UseVisualStyleBackColor = True
         '
         'btn_edit
         '
-        Me.btn_edit.BackgroundImage = My.Resources.Resources.edit_icon
-        Me.btn_edit.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.btn_edit.Location = New System.Drawing.Point(40, 22)
+        Me.btn_edit.Location = New System.Drawing.Point(448, 60)
         Me.btn_edit.Name = "btn_edit"
-        Me.btn_edit.Size = New System.Drawing.Size(35, 32)
+        Me.btn_edit.Size = New System.Drawing.Size(90, 30)
         Me.btn_edit.TabIndex = 9
+        Me.btn_edit.Text = "ویرایش"
         Me.btn_edit.UseVisualStyleBackColor = True
         '
-        'btn_save
+        'btn_del
         '
-        Me.btn_save.BackgroundImage = My.Resources.Resources.Actions_document_save_as_icon
-        Me.btn_save.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.btn_save.Location = New System.Drawing.Point(76, 22)
-        Me.btn_save.Name = "btn_save"
-        Me.btn_save.Size = New System.Drawing.Size(35, 32)
-        Me.btn_save.TabIndex = 10
-        Me.btn_save.UseVisualStyleBackColor = True
+        Me.btn_del.Location = New System.Drawing.Point(354, 60)
+        Me.btn_del.Name = "btn_del"
+        Me.btn_del.Size = New System.Drawing.Size(90, 30)
+        Me.btn_del.TabIndex = 10
+        Me.btn_del.Text = "حذف"
+        Me.btn_del.UseVisualStyleBackColor = True
         '
         'DataGridView1
         '
@@ -146,7 +139,7 @@ Partial Class user_accounts
         Me.DataGridView1.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.DataGridView1.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(241, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(4, 60)
+        Me.DataGridView1.Location = New System.Drawing.Point(4, 98)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.ReadOnly = True
         DataGridViewCellStyle2.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(115, Byte), Integer), CType(CType(170, Byte), Integer), CType(CType(244, Byte), Integer))
@@ -159,7 +152,7 @@ Partial Class user_accounts
         'lbl_id
         '
         Me.lbl_id.AutoSize = True
-        Me.lbl_id.Location = New System.Drawing.Point(600, 60)
+        Me.lbl_id.Location = New System.Drawing.Point(4, 8)
         Me.lbl_id.Name = "lbl_id"
         Me.lbl_id.Size = New System.Drawing.Size(32, 17)
         Me.lbl_id.TabIndex = 12
@@ -170,12 +163,12 @@ Partial Class user_accounts
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(241, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(640, 344)
+        Me.ClientSize = New System.Drawing.Size(640, 382)
         Me.Controls.Add(Me.lbl_id)
         Me.Controls.Add(Me.DataGridView1)
-        Me.Controls.Add(Me.btn_save)
-        Me.Controls.Add(Me.btn_edit)
         Me.Controls.Add(Me.btn_del)
+        Me.Controls.Add(Me.btn_edit)
+        Me.Controls.Add(Me.btn_save)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.txt_pass)
         Me.Controls.Add(Me.Label3)
@@ -190,7 +183,7 @@ Partial Class user_accounts
         Me.Name = "user_accounts"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "مدیریت کاربران"
+        Me.Text = "حذف"
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -204,9 +197,9 @@ Partial Class user_accounts
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents txt_pass As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents btn_del As System.Windows.Forms.Button
-    Friend WithEvents btn_edit As System.Windows.Forms.Button
     Friend WithEvents btn_save As System.Windows.Forms.Button
+    Friend WithEvents btn_edit As System.Windows.Forms.Button
+    Friend WithEvents btn_del As System.Windows.Forms.Button
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents lbl_id As System.Windows.Forms.Label
 End Class
