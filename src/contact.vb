@@ -8,7 +8,7 @@ Public Class contact
     ''' <summary>
     ''' Lists the entries whose name or phone contains the search text (all of them when it is empty).
     ''' </summary>
-    Public Sub load_data()
+    Private Sub load_data()
         Try
             Dim ds As New DataSet
             Dim cmd As New OleDbCommand

@@ -5,7 +5,7 @@ Public Class user_accounts
         con.ConnectionString = connectiondb.con_str
     End Sub
 
-    Public Sub load_data()
+    Private Sub load_data()
         Try
             Dim ds As New DataSet
             Dim cmd As New OleDbCommand
