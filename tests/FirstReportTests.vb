@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 Friend Module Steps
-    Public Const Deposit = "واریز به حساب", Withdrawal = "برداشت از حساب", Instalment = "بازپرداخت قسط", Loan = "پرداخت وام"
+    Public Const Deposit = "واریز به حساب", Withdrawal = "برداشت از حساب", Instalment = "بازپرداخت قسط", LoanPayout = "پرداخت وام"
 
     ' Raises a grid's cell event as the user's click on a row does: the row becomes the current one first.
     Sub OnCell(grid As DataGridView, handler As String, row As Integer, Optional column As Integer = 1)
@@ -20,17 +20,17 @@ Friend Module Steps
 
     ' Two members with their accounts, loans, instalments, the fund's own accounts and two cheques.
     Sub Fund()
-        Member("علی", "رضایی", "حسن", "111111", "0011111111", "11111")
-        Member("مریم", "کریمی", "احمد", "222222", "0022222222", "22222")
+        NewMember("علی", "رضایی", "حسن", "111111", "0011111111", "11111")
+        NewMember("مریم", "کریمی", "احمد", "222222", "0022222222", "22222")
         For Each account In {(1, "10000100001", "پس انداز"), (2, "10000200002", "پس انداز"), (2, "10000200012", "جاری")}
             Ui.Sql("insert into tbl_eftetah (moshtari_id,sh_hesab,noe_hesab,date_eftetah,tozihat,vaziyat) values (?,?,?,'1402/01/01','-','-')", account.Item1, account.Item2, account.Item3)
         Next
         Ledger("10000100001", "1402/01/05", 5000, Deposit)
         Ledger("10000200002", "1402/01/06", 8000, Deposit)
         Ledger("10000100001", "1402/02/01", -1000, Withdrawal)
-        Ledger("1", "1402/03/01", -3000, Loan, moshtari:="علی رضایی")
+        Ledger("1", "1402/03/01", -3000, LoanPayout, moshtari:="علی رضایی")
         Ledger("4", "1402/04/01", 1000, Instalment)
-        Ledger("2", "1402/03/05", -2000, Loan, "تسویه شده", "مریم کریمی")
+        Ledger("2", "1402/03/05", -2000, LoanPayout, "تسویه شده", "مریم کریمی")
         Ledger("6", "1402/04/05", 2000, Instalment)
         Ledger("19900098000", "1402/05/01", 400, Deposit, "کارمزد وام", "علی رضایی")
         Ledger("19900098000", "1402/05/02", -150, Withdrawal)
@@ -41,7 +41,7 @@ Friend Module Steps
         Next
     End Sub
 
-    Sub Member(name As String, family As String, pedar As String, sh_sh As String, cod_melli As String, old_hesab_no As String)
+    Sub NewMember(name As String, family As String, pedar As String, sh_sh As String, cod_melli As String, old_hesab_no As String)
         Ui.Sql("insert into tbl_moshtari (name,family,pedar,sh_sh,cod_melli,old_hesab_no) values (?,?,?,?,?,?)", name, family, pedar, sh_sh, cod_melli, old_hesab_no)
     End Sub
 End Module

@@ -7,8 +7,8 @@ Public Class LotteryTests
     Public Sub A_round_draws_each_member_once_and_lists_the_winners()
         Ui.Run(Sub()
                    Ui.LogIn()
-                   Member("علی", "رضایی", "حسن", "11", "0011111111", "1")
-                   Member("مریم", "کریمی", "احمد", "22", "0022222222", "2")
+                   NewMember("علی", "رضایی", "حسن", "11", "0011111111", "1")
+                   NewMember("مریم", "کریمی", "احمد", "22", "0022222222", "2")
                    Ui.Forms.main2.ToolStripButton11.PerformClick()
                    Dim form = Ui.Forms.ghore_keshi
                    form.Button2.PerformClick()
@@ -33,8 +33,8 @@ Public Class LotteryTests
     Public Sub The_list_gains_a_member_through_moshtari_search_and_loses_one()
         Ui.Run(Sub()
                    Ui.LogIn()
-                   Member("علی", "رضایی", "حسن", "11", "0011111111", "1")
-                   Member("مریم", "کریمی", "احمد", "22", "0022222222", "2")
+                   NewMember("علی", "رضایی", "حسن", "11", "0011111111", "1")
+                   NewMember("مریم", "کریمی", "احمد", "22", "0022222222", "2")
                    Ui.Forms.main2.ToolStripButton11.PerformClick()
                    Ui.Forms.ghore_keshi.Button4.PerformClick()
                    Dim edit = Ui.Forms.ghore_keshi_edit
