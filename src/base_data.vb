@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Public Class base_data
     Dim con As New OleDbConnection
     Private Sub connect()

@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Public Class change_pass
     Dim con As New OleDbConnection
     Private Sub connect()

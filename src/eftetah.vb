@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Public Class eftetah
     Dim con As New OleDbConnection
     Dim vaziyat As String = "-"

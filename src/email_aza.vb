@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Public Class email_aza
     Dim con As New OleDbConnection
     Private Sub connect()

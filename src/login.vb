@@ -96,6 +96,10 @@ Public Class login
             semat_read.DataBindings.Clear()
             name_read.DataBindings.Clear()
             family_read.DataBindings.Clear()
+            ' With no matching row the bindings leave these as they were, so the last user's id and
+            ' password must not stay to be matched.
+            id_read.Text = ""
+            pass_read.Text = ""
             id_read.DataBindings.Add(New Binding("TEXT", BindingSource1, "id"))
             pass_read.DataBindings.Add(New Binding("TEXT", BindingSource1, "pass"))
             semat_read.DataBindings.Add(New Binding("TEXT", BindingSource1, "semat"))
@@ -235,6 +239,10 @@ Public Class login
             semat_read.DataBindings.Clear()
             name_read.DataBindings.Clear()
             family_read.DataBindings.Clear()
+            ' With no matching row the bindings leave these as they were, so the last user's id and
+            ' password must not stay to be matched.
+            id_read.Text = ""
+            pass_read.Text = ""
             id_read.DataBindings.Add(New Binding("TEXT", BindingSource1, "id"))
             pass_read.DataBindings.Add(New Binding("TEXT", BindingSource1, "pass"))
             semat_read.DataBindings.Add(New Binding("TEXT", BindingSource1, "semat"))

@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Public Class mobile_sabt
     Dim con As New OleDbConnection
     Private Sub connect()

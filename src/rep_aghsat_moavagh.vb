@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Public Class rep_aghsat_moavagh
     Dim con As New OleDbConnection
     Private Sub connect()

@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Public Class rep_vam_jari
     Dim con As New OleDbConnection
     Private Sub connect()

@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Public Class send_sms
     Dim con As New OleDbConnection
     Dim p_pass As String

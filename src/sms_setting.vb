@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Public Class sms_setting
     Dim con As New OleDbConnection
     Private Sub connect()

@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Public Class vam_nobat
     Dim con As New OleDbConnection
     Private Sub connect()

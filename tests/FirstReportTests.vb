@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 Friend Module Steps
     Public Const Deposit = "واریز به حساب", Withdrawal = "برداشت از حساب", Instalment = "بازپرداخت قسط", LoanPayout = "پرداخت وام"

@@ -1,4 +1,3 @@
-Imports System.Net
 
 Public Class MailTests
     ' Debian's exim4 as the fund's mail server on port 587: STARTTLS with a certificate it makes itself,

@@ -1,5 +1,3 @@
-Imports System.IO
-Imports Microsoft.Win32
 
 ' The jobs of the two main windows: the dashboard, the gates, the trial, leaving, switching windows,
 ' the saved choices, and the outside programs and addresses they start.

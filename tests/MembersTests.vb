@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ' Members and their accounts (issue 5): moshtari, eftetah, email_aza, mobile_sabt and vam_nobat, each
 ' opened from main2's own button, with members picked through moshtari_search.

@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ' Deposits, withdrawals, transfers and the fund's own accounts (issue 6), each started from main2.
 Public Class MoneyTests

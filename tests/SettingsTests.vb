@@ -87,8 +87,14 @@ Public Class SettingsTests
                    form.txt_pass_old.Text = "1"
                    form.btn_save.PerformClick()
                    Assert.True(form.IsDisposed)
-                   Assert.False(SignsIn("1", "1"))
-                   Assert.True(SignsIn("1", "7"))
+                   Ui.Forms.main2.تغییرکاربرToolStripMenuItem1.PerformClick()
+                   Dim login = Ui.Forms.login
+                   login.txt_pass.Text = "1"
+                   login.Button1.PerformClick()
+                   Assert.Equal(Refused, Ui.Said.Last())
+                   login.txt_pass.Text = "7"
+                   login.Button1.PerformClick()
+                   Assert.True(Ui.Forms.main2.Visible)
                End Sub)
     End Sub
 

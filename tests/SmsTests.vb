@@ -1,4 +1,3 @@
-Imports System.Net
 
 ' The text-message service stand-in (stubs/SmsService, built beside the tests) on a free port of 127.0.0.1,
 ' knowing the panel user "panel" with password "secret"; stopped after the class's tests.

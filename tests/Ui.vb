@@ -1,5 +1,3 @@
-Imports System.Runtime.ExceptionServices
-Imports System.Threading
 
 ' Runs a test's steps on the one thread that owns every form, from a fresh database and the default
 ' settings; answers each modal dialog the steps open (OK, or the text queued for an input box) and keeps

@@ -1,7 +1,6 @@
 ' Stand-in for Microsoft.Reporting.WinForms (the ReportViewer renderer, which Mono lacks): only the
 ' members the forms call. No .rdlc is rendered; RefreshReport shows the rows of each of the report's
 ' data sources in a grid, so a report can be read on screen.
-Imports System.Collections.ObjectModel
 
 Namespace Microsoft.Reporting.WinForms
 
