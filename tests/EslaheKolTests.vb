@@ -23,7 +23,7 @@ Public Class EslaheKolTests
                    form.combo_s_noe_tarakonesh.SelectedIndex = -1
                    Assert.Equal(4, grid.RowCount)
 
-                   OnCell(grid, "OnCellDoubleClick", 3)
+                   Ui.OnCell(grid, "OnCellDoubleClick", 3, 1)
                    Assert.Equal({"1", "10000100001", "1402/01/05", "1,000", Deposit, "-"}, {form.lbl_id.Text, form.txt_sh_hesab.Text, form.lbl_date.Text, form.txt_mablagh.Text, form.Combo_noe_tarakonesh.Text, form.txt_tozihat.Text})
                    form.Combo_noe_tarakonesh.SelectedIndex = 1
                    form.txt_mablagh.Text = "2500"
@@ -35,14 +35,14 @@ Public Class EslaheKolTests
                    grid.Sort(grid.Columns(1), ComponentModel.ListSortDirection.Descending)
 
                    ' The row deleted is the one selected, not the one double-clicked before.
-                   OnCell(grid, "OnCellDoubleClick", 0)
+                   Ui.OnCell(grid, "OnCellDoubleClick", 0, 1)
                    grid.CurrentCell = grid(1, 1)
                    form.Button1.PerformClick()
                    Assert.Equal({4L, 2L, 1L}, Ui.Sql("select id from tbl_variz_bardasht order by id desc").Rows.Cast(Of DataRow).Select(Function(r) CLng(r(0))))
 
                    grid(0, 0).Value = True
                    grid(0, 2).Value = True
-                   OnCell(grid, "OnCellValidated", 2, 0)
+                   Ui.OnCell(grid, "OnCellValidated", 2, 0)
                    Assert.True(form.Button2.Visible)
                    form.Button2.PerformClick()
                    Assert.Equal(2L, CLng(Ui.Sql("select id from tbl_variz_bardasht").Rows.Cast(Of DataRow).Single()(0)))

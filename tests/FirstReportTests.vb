@@ -2,17 +2,6 @@
 Friend Module Steps
     Public Const Deposit = "واریز به حساب", Withdrawal = "برداشت از حساب", Instalment = "بازپرداخت قسط", LoanPayout = "پرداخت وام"
 
-    ' Raises a grid's cell event as the user's click on a row does: the row becomes the current one first.
-    Sub OnCell(grid As DataGridView, handler As String, row As Integer, Optional column As Integer = 1)
-        grid.CurrentCell = grid(column, row)
-        GetType(DataGridView).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
-    End Sub
-
-    ' The grid in which the ReportViewer stand-in shows a report's rows (its data source DataSet1).
-    Function Shown(report As Form) As DataGridView
-        Return CType(report.Controls.Find("ReportViewer1", True)(0).Controls("DataSet1"), DataGridView)
-    End Function
-
     Sub Ledger(sh_hesab As String, day As String, mablagh As Integer, noe_variz As String, Optional tozihat As String = "-", Optional moshtari As String = "-")
         Ui.Sql("insert into tbl_variz_bardasht (sh_hesab,date_tarakonesh,mablagh,noe_variz,tozihat,tbl_bank_name_id,moshtari) values (?,?,?,?,?,'1',?)", sh_hesab, day, mablagh, noe_variz, tozihat, moshtari)
     End Sub
@@ -64,7 +53,7 @@ Public Class FirstReportTests
                    Ui.LogIn()
                    Fund()
                    Ui.Forms.main2.ToolStripMenuItem7.PerformClick()
-                   Assert.Equal({"رضایی", "کریمی"}, Column(Shown(Ui.Forms.rep_list_aza), "family"))
+                   Assert.Equal({"رضایی", "کریمی"}, Column(Ui.Report(Ui.Forms.rep_list_aza), "family"))
                End Sub)
     End Sub
 
@@ -75,9 +64,9 @@ Public Class FirstReportTests
                    Fund()
                    Dim report = Ui.Forms.rep_aza_tarakonesh
                    Ui.Forms.main2.ریزحسابواریزوبرداشتخاصToolStripMenuItem.PerformClick()
-                   Assert.Equal({-150, 400}, Column(Shown(report), "mablagh").Select(Function(v) CInt(v)))
+                   Assert.Equal({-150, 400}, Column(Ui.Report(report), "mablagh").Select(Function(v) CInt(v)))
                    Ui.Forms.main2.ریزحسابچکToolStripMenuItem.PerformClick()
-                   Assert.Equal({600}, Column(Shown(report), "mablagh").Select(Function(v) CInt(v)))
+                   Assert.Equal({600}, Column(Ui.Report(report), "mablagh").Select(Function(v) CInt(v)))
                    Assert.False(report.Button1.Visible)
                End Sub)
     End Sub
@@ -89,12 +78,12 @@ Public Class FirstReportTests
                    Fund()
                    Ui.Forms.main2.ToolStripMenuItem9.PerformClick()
                    Dim report = Ui.Forms.rep_sandogh_tarakonesh
-                   Assert.Equal(Enumerable.Range(1, 11).Reverse().Select(Function(i) CLng(i)), Column(Shown(report), "id").Select(Function(v) CLng(v)))
+                   Assert.Equal(Enumerable.Range(1, 11).Reverse().Select(Function(i) CLng(i)), Column(Ui.Report(report), "id").Select(Function(v) CLng(v)))
                    report.TextBox1.Text = "1402/02/01"
                    report.TextBox2.Text = "1402/05/31"
                    report.Combo_noe_tarakonesh.SelectedIndex = 2
                    report.Button5.PerformClick()
-                   Assert.Equal({9L, 3L}, Column(Shown(report), "id").Select(Function(v) CLng(v)))
+                   Assert.Equal({9L, 3L}, Column(Ui.Report(report), "id").Select(Function(v) CLng(v)))
                End Sub)
     End Sub
 
@@ -106,11 +95,11 @@ Public Class FirstReportTests
                    Ui.Forms.main2.گزارشریزماندهحسابهاToolStripMenuItem1.PerformClick()
                    Dim report = Ui.Forms.rep_list_hesab
                    report.Button1.PerformClick()
-                   Assert.Equal({"10000100001:4000", "10000200002:8000", "10000200012:300"}, Shown(report).Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("hesab").Value & ":" & r.Cells("SumOfmablagh").Value).OrderBy(Function(s) s))
+                   Assert.Equal({"10000100001:4000", "10000200002:8000", "10000200012:300"}, Ui.Report(report).Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("hesab").Value & ":" & r.Cells("SumOfmablagh").Value).OrderBy(Function(s) s))
                    report.CheckBox1.Checked = True
                    report.Combo_noe_hesab.Text = "جاری"
                    report.Button1.PerformClick()
-                   Assert.Equal({"10000200012"}, Column(Shown(report), "hesab").Select(Function(v) CStr(v)))
+                   Assert.Equal({"10000200012"}, Column(Ui.Report(report), "hesab").Select(Function(v) CStr(v)))
                End Sub)
     End Sub
 
@@ -137,7 +126,7 @@ Public Class FirstReportTests
                    Ui.Forms.main2.ToolStripMenuItem14.PerformClick()
                    Dim report = Ui.Forms.rep_taraz_aza
                    report.Button1.PerformClick()
-                   OnCell(Ui.Forms.moshtari_search.DataGridView1, "OnCellDoubleClick", 1)
+                   Ui.OnCell(Ui.Forms.moshtari_search.DataGridView1, "OnCellDoubleClick", 1, 1)
                    Dim before = PrintedJobs()
                    report.Button2.PerformClick()
                    Assert.True(Ui.WaitFor(Function() PrintedJobs() = before + 1, 20000))
@@ -157,7 +146,7 @@ Public Class FirstReportTests
                    report.TextBox1.Text = "1402/01/01"
                    report.TextBox2.Text = "1402/03/03"
                    report.Button5.PerformClick()
-                   Assert.Equal({"رضایی"}, Column(Shown(report), "family"))
+                   Assert.Equal({"رضایی"}, Column(Ui.Report(report), "family"))
                End Sub)
     End Sub
 
@@ -183,10 +172,10 @@ Public Class FirstReportTests
                    Fund()
                    Ui.Forms.main2.ToolStripMenuItem15.PerformClick()
                    Dim report = Ui.Forms.rep_cheq
-                   Assert.Equal({"2222"}, Column(Shown(report), "sh_cheq"))
+                   Assert.Equal({"2222"}, Column(Ui.Report(report), "sh_cheq"))
                    report.TextBox1.Text = "1111"
                    report.Button1.PerformClick()
-                   Assert.Equal({"1111"}, Column(Shown(report), "sh_cheq"))
+                   Assert.Equal({"1111"}, Column(Ui.Report(report), "sh_cheq"))
                End Sub)
     End Sub
 
@@ -196,7 +185,7 @@ Public Class FirstReportTests
                    Ui.LogIn()
                    Fund()
                    Ui.Forms.main2.ToolStripMenuItem16.PerformClick()
-                   Assert.Equal({"2222", "1111"}, Column(Shown(Ui.Forms.rep_list_cheq), "sh_cheq"))
+                   Assert.Equal({"2222", "1111"}, Column(Ui.Report(Ui.Forms.rep_list_cheq), "sh_cheq"))
                End Sub)
     End Sub
 
@@ -207,7 +196,7 @@ Public Class FirstReportTests
                    Fund()
                    Ledger("1", "1402/06/01", 5, "نوع دیگر")
                    Ui.Forms.main2.ToolStripButton26.PerformClick()
-                   Assert.Equal(11, Shown(Ui.Forms.rep_chart).RowCount)
+                   Assert.Equal(11, Ui.Report(Ui.Forms.rep_chart).RowCount)
                End Sub)
     End Sub
 End Class

@@ -1,14 +1,5 @@
 ' Loans and cheques (issue 7): each job started from main2's own button or menu item.
 Public Class LoanTests
-    Private Shared Sub DoubleClick(grid As DataGridView, row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(grid.CurrentCell.ColumnIndex, row)})
-    End Sub
-
-    Private Shared Function Report(viewer As Control, source As String) As DataGridView
-        Return viewer.Controls.OfType(Of DataGridView).Single(Function(g) g.Name = source)
-    End Function
-
     ' A member (id 1), signed in; a loan of `amount` in `count` instalments dated `day`, paid out from main2's button.
     Private Shared Function PayLoan(day As String, amount As String, count As String, Optional fee As String = "0") As vam_pardakht
         Ui.Sql("insert into tbl_moshtari (name,family,pedar,sh_sh,cod_melli,old_hesab_no) values ('علی','رضایی','حسن','12','0012345678','-')")
@@ -16,7 +7,7 @@ Public Class LoanTests
         Ui.Forms.main2.ToolStripButton3.PerformClick()
         Dim form = Ui.Forms.vam_pardakht
         form.btn_moshtari.PerformClick()
-        DoubleClick(Ui.Forms.moshtari_search.DataGridView1, 0)
+        Ui.OnCell(Ui.Forms.moshtari_search.DataGridView1, "OnCellDoubleClick", 0)
         form.txt_date.Text = day
         form.txt_mablagh.Text = amount
         form.txt_tedad.Text = count
@@ -28,7 +19,7 @@ Public Class LoanTests
     ' Picks loan `row` of vam_search for the form whose search button is given.
     Private Shared Sub PickLoan(search As Button, Optional row As Integer = 0)
         search.PerformClick()
-        DoubleClick(Ui.Forms.vam_search.DataGridView1, row)
+        Ui.OnCell(Ui.Forms.vam_search.DataGridView1, "OnCellDoubleClick", row)
     End Sub
 
     ' Repays `amount` on loan `row` of vam_search through main2's "normal repayment" item.
@@ -57,7 +48,7 @@ Public Class LoanTests
     Private Shared Sub SetState(number As String, state As Integer)
         Dim form = Ui.Forms.cheq_pass
         form.txt_sh_cheq.Text = number
-        DoubleClick(form.DataGridView1, 0)
+        Ui.OnCell(form.DataGridView1, "OnCellDoubleClick", 0)
         form.combo_vaziyat.SelectedIndex = state
         form.btn_save.PerformClick()
     End Sub
@@ -89,7 +80,7 @@ Public Class LoanTests
                    Ui.Forms.main2.ToolStripMenuItem11.PerformClick()
                    Ui.Forms.rep_all_vam.TextBox1.Text = "1400/01/01"
                    Ui.Forms.rep_all_vam.Button5.PerformClick()
-                   Assert.Equal(1, Report(Ui.Forms.rep_all_vam.ReportViewer1, "DataSet1").RowCount)
+                   Assert.Equal(1, Ui.Report(Ui.Forms.rep_all_vam).RowCount)
                    Ui.Forms.main2.بازپرداختعادیToolStripMenuItem.PerformClick()
                    Ui.Forms.baz_pardakht.btn_search.PerformClick()
                    Assert.Equal(1, Ui.Forms.vam_search.DataGridView1.Item(0, 0).Value)
@@ -119,7 +110,7 @@ Public Class LoanTests
         Ui.Run(Sub()
                    Dim payout = PayLoan("1400/01/15", "1,000,000", "2")
                    payout.btn_moshtari.PerformClick()
-                   DoubleClick(Ui.Forms.moshtari_search.DataGridView1, 0)
+                   Ui.OnCell(Ui.Forms.moshtari_search.DataGridView1, "OnCellDoubleClick", 0)
                    payout.txt_mablagh.Text = "500,000"
                    payout.btn_save.PerformClick()
                    Repay("100,000", 0)
@@ -127,7 +118,7 @@ Public Class LoanTests
                    Ui.Forms.main2.ToolStripButton14.PerformClick()
                    Dim form = Ui.Forms.eslahe_kol
                    For Each loan In {1, 2}
-                       DoubleClick(form.DataGridView1, form.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value = loan).Index)
+                       Ui.OnCell(form.DataGridView1, "OnCellDoubleClick", form.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value = loan).Index)
                        form.Button1.PerformClick()
                    Next
                    Assert.Contains(Ui.Said, Function(m) m.StartsWith("این وام دارای اقساط پرداخت شده میباشد"))
@@ -149,7 +140,7 @@ Public Class LoanTests
                    Assert.Equal({"پرداخت نشده", "پرداخت شده", "پرداخت نشده"}, Rows("select vaziyat_pardakht from tbl_daftar_aghsat order by id"))
                    Assert.Equal({"1|300000|قسط سررسید 1400/03/15"}, Rows("select sh_hesab, mablagh, tozihat from tbl_variz_bardasht where noe_variz='بازپرداخت قسط'"))
                    form.btn_chap.PerformClick()
-                   Assert.Equal(3, Report(Ui.Forms.rep_daftarche_ghest.ReportViewer1, "DataSet1").RowCount)
+                   Assert.Equal(3, Ui.Report(Ui.Forms.rep_daftarche_ghest).RowCount)
                    Assert.Equal(300000.0, Ui.Settings.mande_hesab)
                End Sub)
     End Sub
@@ -165,7 +156,7 @@ Public Class LoanTests
                    Assert.Equal({"دریافتی|123456|ملت|" & today & "|1402/05/01|5000000|از علی رضایی|-", "صادره|654321|ملی|" & today & "|1402/04/01|2000000|-|-"},
                                 Rows("select noe_cheq, sh_cheq, bank, date_daryaft, date_cheq, mablagh, tozihat, vaziyat from tbl_cheq order by id"))
                    Ui.Forms.main2.ToolStripMenuItem16.PerformClick()
-                   Assert.Equal(2, Report(Ui.Forms.rep_list_cheq.ReportViewer1, "DataSet1").RowCount)
+                   Assert.Equal(2, Ui.Report(Ui.Forms.rep_list_cheq).RowCount)
                    Dim main2 = Dashboard()
                    Assert.Equal("صادره-ملی-1402/04/01مبلغ:2000000", main2.Label12.Text)
                    Assert.Equal("دریافتی-ملت-1402/05/01مبلغ:5000000", main2.Label11.Text)
@@ -191,7 +182,7 @@ Public Class LoanTests
                    Ui.Forms.cheq_pass.txt_sh_cheq.Text = ""
                    Assert.Equal(1, Ui.Forms.cheq_pass.DataGridView1.RowCount)
                    Ui.Forms.main2.ریزحسابچکToolStripMenuItem.PerformClick()
-                   Assert.Equal(2, Report(Ui.Forms.rep_aza_tarakonesh.ReportViewer1, "DataSet1").RowCount)
+                   Assert.Equal(2, Ui.Report(Ui.Forms.rep_aza_tarakonesh).RowCount)
                End Sub)
     End Sub
 
@@ -201,7 +192,7 @@ Public Class LoanTests
                    Dim form = PayLoan("1402/11/30", "1,000,000", "3")
                    Assert.Equal({"1402/12/29|333333", "1403/01/30|333333", "1403/02/30|333334"}, Rows("select date_sarresid, ghest_mablagh from tbl_daftar_aghsat order by id"))
                    form.btn_moshtari.PerformClick()
-                   DoubleClick(Ui.Forms.moshtari_search.DataGridView1, 0)
+                   Ui.OnCell(Ui.Forms.moshtari_search.DataGridView1, "OnCellDoubleClick", 0)
                    For Each amount In {"0", "100"}
                        form.txt_mablagh.Text = amount
                        form.txt_tedad.Text = If(amount = "0", "3", "0")

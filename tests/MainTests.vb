@@ -26,9 +26,6 @@ Public Class MainTests
     End Function
 
     ' Raises a control's own event handler as the user's action does (OnScroll, OnKeyDown).
-    Private Shared Sub Raise(control As Control, method As String, args As EventArgs)
-        control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {args})
-    End Sub
 
     Private Shared Sub ClearRegistry()
         Registry.LocalMachine.CreateSubKey("SOFTWARE\jallemex\gharzolhasane").DeleteValue("server_root", False)
@@ -93,7 +90,7 @@ Public Class MainTests
                    Assert.True(Ui.WaitFor(Function() Not Ui.Forms.main.MenuStrip1.Enabled))
                    Assert.Equal(Persian(70), Ui.Settings.user_date)
                    Assert.StartsWith("فرصت استفاده رایگان از برنامه تمام شده", Ui.Forms.activation.Label8.Text)
-                   Raise(Ui.Forms.main, "OnKeyDown", New KeyEventArgs(Keys.Alt Or Keys.E))
+                   Ui.Raise(Ui.Forms.main, "OnKeyDown", New KeyEventArgs(Keys.Alt Or Keys.E))
                    Assert.False(Ui.Forms.send_mail.Visible)
                End Sub)
     End Sub
@@ -102,7 +99,7 @@ Public Class MainTests
     Public Sub Main_opens_the_menu_item_whose_caption_shows_the_Alt_key()
         Ui.Run(Sub()
                    Ui.LogIn()
-                   Raise(Ui.Forms.main, "OnKeyDown", New KeyEventArgs(Keys.Alt Or Keys.E))
+                   Ui.Raise(Ui.Forms.main, "OnKeyDown", New KeyEventArgs(Keys.Alt Or Keys.E))
                    Assert.True(Ui.Forms.send_mail.Visible)
                End Sub)
     End Sub
@@ -212,7 +209,7 @@ Public Class MainTests
                        main2.حالتقدیمیToolStripMenuItem.PerformClick()
                        Assert.False(main.Panel3.Visible)
                        main.TrackBar1.Value = 1
-                       Raise(main.TrackBar1, "OnScroll", EventArgs.Empty)
+                       Ui.Raise(main.TrackBar1, "OnScroll", EventArgs.Empty)
                        Assert.True(main.Panel3.Visible)
                        Assert.Equal("1", Ui.Settings.nemayesh_etelaat)
                    End Sub)

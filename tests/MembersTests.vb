@@ -12,21 +12,16 @@ Public Class MembersTests
         Ui.Sql("INSERT into tbl_variz_bardasht (sh_hesab,date_tarakonesh,mablagh,noe_variz,tozihat,tbl_bank_name_id,moshtari) values (@a,'1402/01/01',@b,'واریز به حساب','-','1','-')", sh_hesab, mablagh)
     End Sub
 
-    Private Shared Sub Raise(grid As DataGridView, handler As String, row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index)
-        GetType(DataGridView).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
-    End Sub
-
     ' Double-clicks the member's row in moshtari_search, which the form under test has opened.
     Private Shared Sub Pick(id As Integer)
         Dim grid = Ui.Forms.moshtari_search.DataGridView1
         Assert.True(Ui.Forms.moshtari_search.Visible)
-        Raise(grid, "OnCellDoubleClick", grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = id).Index)
+        Ui.OnCell(grid, "OnCellDoubleClick", grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = id).Index)
         Assert.False(Ui.Forms.moshtari_search.Visible)
     End Sub
 
-    Private Shared Function Report(viewer As Control) As DataTable
-        Return CType(CType(viewer.Controls("DataSet1"), DataGridView).DataSource, BindingSource).List.Cast(Of DataRowView)().First().DataView.ToTable()
+    Private Shared Function Report(form As Form) As DataTable
+        Return CType(Ui.Report(form).DataSource, BindingSource).List.Cast(Of DataRowView)().First().DataView.ToTable()
     End Function
 
     <Fact>
@@ -42,11 +37,11 @@ Public Class MembersTests
                        form.txt_sh_sh.Text = member(3) : form.txt_cod_melli.Text = member(4) : form.txt_old_hesab_no.Text = member(5)
                        form.btn_save.PerformClick()
                    Next
-                   Raise(form.DataGridView1, "OnCellClick", 1)
+                   Ui.OnCell(form.DataGridView1, "OnCellClick", 1)
                    Assert.Equal("علی", form.txt_name.Text)
                    form.txt_pedar.Text = "محمد"
                    form.btn_edit.PerformClick()
-                   Raise(form.DataGridView1, "OnCellClick", 0)
+                   Ui.OnCell(form.DataGridView1, "OnCellClick", 0)
                    form.btn_del.PerformClick()
                    Assert.Equal({Incomplete, msg_str.save_msg, msg_str.save_msg, msg_str.edit_msg, msg_str.del_msg, msg_str.del_ok}, Ui.Said)
                    Assert.Equal({1L, "علی", "رضایی", "محمد", "123", "0012345678", "55"}, Ui.Sql("SELECT * FROM tbl_moshtari").Rows.Cast(Of DataRow).Single().ItemArray)
@@ -56,7 +51,7 @@ Public Class MembersTests
                    Ui.Forms.moshtari_search.txt_family.Text = "رضایی"
                    Assert.Equal("محمد", Ui.Forms.moshtari_search.DataGridView1.Item(3, 0).Value)
                    Ui.Forms.main2.ToolStripMenuItem7.PerformClick()
-                   Assert.Equal("0012345678", Report(Ui.Forms.rep_list_aza.ReportViewer1).Rows.Cast(Of DataRow).Single()("cod_melli"))
+                   Assert.Equal("0012345678", Report(Ui.Forms.rep_list_aza).Rows.Cast(Of DataRow).Single()("cod_melli"))
                End Sub)
     End Sub
 
@@ -74,9 +69,9 @@ Public Class MembersTests
                    form.btn_save.PerformClick()
                    form.btn_save.PerformClick()
                    Assert.Equal("3000010002", form.lbl_hesab_no.Text)
-                   Raise(form.DataGridView1, "OnCellClick", 0)
+                   Ui.OnCell(form.DataGridView1, "OnCellClick", 0)
                    form.btn_vaziyat.PerformClick()
-                   Raise(form.DataGridView1, "OnCellClick", 1)
+                   Ui.OnCell(form.DataGridView1, "OnCellClick", 1)
                    form.btn_del.PerformClick()
                    Assert.Equal({msg_str.save_msg, msg_str.save_msg, msg_str.edit_msg, msg_str.del_msg, msg_str.del_ok}, Ui.Said)
                    Assert.Equal({1D, 3000010001D, "پس انداز قرض الحسنه", Ui.Forms.main.lbl_date.Text, "-", "بسته"}, Ui.Sql("SELECT moshtari_id,sh_hesab,noe_hesab,date_eftetah,tozihat,vaziyat FROM tbl_eftetah").Rows.Cast(Of DataRow).Single().ItemArray)
@@ -87,7 +82,7 @@ Public Class MembersTests
                    Deposit(3000010001, 500000)
                    Ui.Forms.main2.گزارشریزماندهحسابهاToolStripMenuItem1.PerformClick()
                    Ui.Forms.rep_list_hesab.Button1.PerformClick()
-                   Dim row = Report(Ui.Forms.rep_list_hesab.ReportViewer1).Rows.Cast(Of DataRow).Single()
+                   Dim row = Report(Ui.Forms.rep_list_hesab).Rows.Cast(Of DataRow).Single()
                    Assert.Equal({3000010001D, 500000D}, {CDec(row("hesab")), CDec(row("SumOfmablagh"))})
                End Sub)
     End Sub
@@ -166,7 +161,7 @@ Public Class MembersTests
                    Assert.Equal(Incomplete, Ui.Said(0))
                    ' The deleted account's number stays in the ledger, so the next one of its kind goes past it.
                    Deposit(9000020002, 100000)
-                   Raise(form.DataGridView1, "OnCellClick", 1)
+                   Ui.OnCell(form.DataGridView1, "OnCellClick", 1)
                    form.btn_del.PerformClick()
                    form.btn_save.PerformClick()
                    Assert.Equal("9000020003", form.lbl_hesab_no.Text)
@@ -192,7 +187,7 @@ Public Class MembersTests
                    Ui.Forms.main2.ToolStripButton12.PerformClick()
                    Dim form = Ui.Forms.vam_nobat
                    Assert.Equal("11", form.lbl_nobat.Text)
-                   Raise(form.DataGridView1, "OnCellClick", 1)
+                   Ui.OnCell(form.DataGridView1, "OnCellClick", 1)
                    form.btn_del.PerformClick()
                    Assert.Equal({"9"}, Ui.Sql("SELECT nobat_vam FROM tbl_nobat_vam").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
                    Assert.Equal("10", form.lbl_nobat.Text)

@@ -26,9 +26,7 @@ Public Class MissingReportTests
 
     ' The rows the report shows in its DataSet1 grid, each as "column=value" joined by "|".
     Private Shared Function Shown(report As Form, ParamArray columns() As String) As String()
-        Dim viewer = report.Controls.Find("ReportViewer1", False)(0)
-        Dim grid = CType(viewer.Controls("DataSet1"), DataGridView)
-        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", columns.Select(Function(c) Convert.ToString(r.Cells(c).Value)))).ToArray()
+        Return Ui.Report(report).Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", columns.Select(Function(c) Convert.ToString(r.Cells(c).Value)))).ToArray()
     End Function
 
     <Fact>

@@ -17,15 +17,11 @@ Public Class MoneyTests
         Return Ui.Sql("select * from tbl_variz_bardasht where id > @id order by id", after).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray.Skip(1).Where(Function(v, i) i <> 1))).ToArray()
     End Function
 
-    Private Shared Sub Raise(target As Object, method As String, args As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
-    End Sub
 
     ' Clicks (or double-clicks) the grid row whose column holds the value, as the user does.
     Private Shared Sub Pick(grid As DataGridView, column As String, value As Object, Optional eventName As String = "OnCellClick")
         Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(column).Value.ToString = value.ToString)
-        grid.CurrentCell = row.Cells(column)
-        Raise(grid, eventName, New DataGridViewCellEventArgs(row.Cells(column).ColumnIndex, row.Index))
+        Ui.OnCell(grid, eventName, row.Index, row.Cells(column).ColumnIndex)
     End Sub
 
     ' main2 opens variz_bardasht with ShowDialog: the steps run from the test's own timer while the
@@ -65,7 +61,7 @@ Public Class MoneyTests
                                form.btn_save.PerformClick()
                                form.Combo_noe_tarakonesh.SelectedIndex = 1
                                form.txt_mablagh.Text = "1,100,000"
-                               Raise(form.txt_mablagh, "OnLeave", EventArgs.Empty)
+                               Ui.Raise(form.txt_mablagh, "OnLeave", EventArgs.Empty)
                                form.btn_save.PerformClick()
                                form.txt_mablagh.Text = "50000"
                                form.txt_tozihat.Text = "نقدی"
@@ -146,7 +142,7 @@ Public Class MoneyTests
                    Assert.Equal({"19900098000|400000|" & Variz & "|-|1|اجاره", "19900098000|-150000|" & Bardasht & "|قبض برق|1|هزینه"}, NewRows())
                    Assert.Equal(2, form.DataGridView1.RowCount)
                    Ui.Forms.main2.ریزحسابواریزوبرداشتخاصToolStripMenuItem.PerformClick()
-                   Dim report = CType(Ui.Forms.rep_aza_tarakonesh.ReportViewer1.Controls("DataSet1"), DataGridView)
+                   Dim report = Ui.Report(Ui.Forms.rep_aza_tarakonesh)
                    Assert.Equal({"-150000", "400000"}, report.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("mablagh").Value.ToString).OrderBy(Function(m) m))
                End Sub)
     End Sub
@@ -333,7 +329,7 @@ Public Class MoneyTests
                                Pick(form.DataGridView1, "sh_hesab", 10000100001)
                                form.Combo_noe_tarakonesh.SelectedIndex = 1
                                form.txt_mablagh.Text = "400000"
-                               Raise(form.txt_mablagh, "OnLeave", EventArgs.Empty)
+                               Ui.Raise(form.txt_mablagh, "OnLeave", EventArgs.Empty)
                                form.btn_save.PerformClick()
                            End Sub)
                    Assert.StartsWith("مبلغ بیشتر از موجودی صندوق میباشد", Ui.Said(0))

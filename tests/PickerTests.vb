@@ -16,7 +16,7 @@ Public Class PickerTests
                        Assert.Equal(1, grid.RowCount)
                        box.Item1.Text = ""
                    Next
-                   OnCell(grid, "OnCellDoubleClick", 0)
+                   Ui.OnCell(grid, "OnCellDoubleClick", 0, 1)
                    Assert.False(search.Visible)
                    Assert.Equal({"1", "4000", "-3000", "1000", "2,000", "-2000"}, {report.lbl_moshtari_id.Text, report.TextBox1.Text, report.TextBox2.Text, report.TextBox4.Text, report.txt_taraz.Text, report.txt_mande_vam.Text})
                End Sub)
@@ -41,12 +41,12 @@ Public Class PickerTests
                        Assert.Equal(1, grid.RowCount)
                        box.Item1.Text = ""
                    Next
-                   OnCell(grid, "OnCellDoubleClick", 1)
+                   Ui.OnCell(grid, "OnCellDoubleClick", 1, 1)
                    Assert.False(search.Visible)
                    Assert.Equal("6", report.LBL_HESAB_NO.Text)
                    Assert.Equal("-2000", Ui.Settings.mande_hesab)
-                   Assert.Equal(2000, CInt(Shown(report)("mablagh", 0).Value))
-                   Assert.Equal(1, Shown(report).RowCount)
+                   Assert.Equal(2000, CInt(Ui.Report(report)("mablagh", 0).Value))
+                   Assert.Equal(1, Ui.Report(report).RowCount)
                End Sub)
     End Sub
 
@@ -66,18 +66,18 @@ Public Class PickerTests
                        Assert.Equal(box.Item3, grid.RowCount)
                        box.Item1.Text = ""
                    Next
-                   OnCell(grid, "OnCellDoubleClick", 0)
+                   Ui.OnCell(grid, "OnCellDoubleClick", 0, 1)
                    Assert.False(search.Visible)
                    Assert.Equal("10000100001", report.LBL_HESAB_NO.Text)
                    Assert.Equal("علی رضایی فرزند حسن - پس انداز", report.lbl_moshtari.Text)
                    Assert.Equal("10000100001-علی رضایی فرزند حسن - پس انداز", Ui.Settings.name_header)
                    report.Button5.PerformClick()
-                   Assert.Equal({-1000, 5000}, Shown(report).Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells("mablagh").Value)))
+                   Assert.Equal({-1000, 5000}, Ui.Report(report).Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells("mablagh").Value)))
                    report.TextBox1.Text = "1402/01/01"
                    report.TextBox2.Text = "1402/01/31"
                    report.Button6.PerformClick()
-                   Assert.Equal(5000, CInt(Shown(report)("mablagh", 0).Value))
-                   Assert.Equal(1, Shown(report).RowCount)
+                   Assert.Equal(5000, CInt(Ui.Report(report)("mablagh", 0).Value))
+                   Assert.Equal(1, Ui.Report(report).RowCount)
                End Sub)
     End Sub
 
@@ -89,13 +89,13 @@ Public Class PickerTests
                    Ui.Forms.main2.چاپدفترچهحسابToolStripMenuItem.PerformClick()
                    Dim report = Ui.Forms.rep_daftarche_hesab
                    report.Button1.PerformClick()
-                   OnCell(Ui.Forms.hesab_search.DataGridView1, "OnCellDoubleClick", 0)
+                   Ui.OnCell(Ui.Forms.hesab_search.DataGridView1, "OnCellDoubleClick", 0, 1)
                    Assert.Equal("10000100001", report.LBL_HESAB_NO.Text)
                    Assert.Equal("4000", Ui.Settings.mande_hesab)
-                   Assert.Equal(-1000, CInt(Shown(report)("mablagh", 0).Value))
-                   Assert.Equal(1, Shown(report).RowCount)
+                   Assert.Equal(-1000, CInt(Ui.Report(report)("mablagh", 0).Value))
+                   Assert.Equal(1, Ui.Report(report).RowCount)
                    report.Button2.PerformClick()
-                   Assert.Equal({5000, -1000}, Shown(report).Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells("mablagh").Value)))
+                   Assert.Equal({5000, -1000}, Ui.Report(report).Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells("mablagh").Value)))
                End Sub)
     End Sub
 End Class

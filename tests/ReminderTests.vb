@@ -13,7 +13,7 @@ Public Class ReminderTests
                    Next
                    Assert.Equal({"جلسه مجمع", "تمدید بیمه"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value))
                    Assert.Equal({Color.GreenYellow, Color.LightSalmon}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.DefaultCellStyle.BackColor))
-                   OnCell(grid, "OnCellClick", 1)
+                   Ui.OnCell(grid, "OnCellClick", 1, 1)
                    form.btn_del.PerformClick()
                    Assert.Equal("جلسه مجمع", Ui.Sql("select mozoo from tbl_reminder").Rows.Cast(Of DataRow).Single()(0))
                    Assert.Equal(1, grid.RowCount)

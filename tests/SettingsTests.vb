@@ -13,11 +13,6 @@ Public Class SettingsTests
         Return Not Ui.Said.Contains(Refused)
     End Function
 
-    Private Shared Sub ClickRow(grid As DataGridView, row As Integer)
-        grid.CurrentCell = grid(1, row)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, row)})
-    End Sub
-
     <Fact>
     Public Sub Base_data_edits_the_fund_row_and_the_next_start_shows_the_new_name()
         Ui.Run(Sub()
@@ -58,15 +53,15 @@ Public Class SettingsTests
                    Assert.True(SignsIn(id, "5"))
                    Assert.Equal("علی رضایی", Ui.Forms.main2.lbl_user.Text)
                    Assert.Equal("صندوقدار", Ui.Forms.main2.lbl_semat.Text)
-                   ClickRow(form.DataGridView1, 1)
+                   Ui.OnCell(form.DataGridView1, "OnCellClick", 1, 1)
                    form.txt_pass.Text = "6"
                    form.btn_edit.PerformClick()
                    Assert.False(SignsIn(id, "5"))
                    Assert.True(SignsIn(id, "6"))
-                   ClickRow(form.DataGridView1, 1)
+                   Ui.OnCell(form.DataGridView1, "OnCellClick", 1, 1)
                    form.btn_del.PerformClick()
                    Assert.False(SignsIn(id, "6"))
-                   ClickRow(form.DataGridView1, 0)
+                   Ui.OnCell(form.DataGridView1, "OnCellClick", 0, 1)
                    form.btn_del.PerformClick()
                    Assert.True(SignsIn("1", "1"))
                    Assert.Equal(1, form.DataGridView1.Rows.Count)
@@ -186,11 +181,11 @@ Public Class SettingsTests
                    form.txt_search.Text = "093"
                    Assert.Equal("مریم", form.DataGridView1(1, 0).Value)
                    Assert.Equal(1, form.DataGridView1.Rows.Count)
-                   ClickRow(form.DataGridView1, 0)
+                   Ui.OnCell(form.DataGridView1, "OnCellClick", 0, 1)
                    form.txt_tozihat.Text = "خواهر"
                    form.btn_edit.PerformClick()
                    Assert.Equal("خواهر", form.DataGridView1(3, 0).Value)
-                   ClickRow(form.DataGridView1, 0)
+                   Ui.OnCell(form.DataGridView1, "OnCellClick", 0, 1)
                    form.btn_del.PerformClick()
                    Assert.Equal({"حسن"}, Ui.Sql("select name from tbl_contact").Rows.Cast(Of DataRow).Select(Function(row) row(0)))
                End Sub)

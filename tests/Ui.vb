@@ -112,10 +112,28 @@ Public NotInheritable Class Ui
         Return table
     End Function
 
+    ' Raises a control's event through its protected On... method, as the user's action does.
+    Public Shared Sub Raise(target As Object, method As String, args As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+    End Sub
+
     ' Clicks a control that has no PerformClick (a label, a picture box) as the user does.
     Public Shared Sub Click(control As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        Raise(control, "OnClick", EventArgs.Empty)
     End Sub
+
+    ' Raises a grid's cell event as the user's click on a row does: the cell (by default the row's first
+    ' visible one) becomes the current one first.
+    Public Shared Sub OnCell(grid As DataGridView, handler As String, row As Integer, Optional column As Integer = -1)
+        If column < 0 Then column = grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index
+        grid.CurrentCell = grid(column, row)
+        Raise(grid, handler, New DataGridViewCellEventArgs(column, row))
+    End Sub
+
+    ' The grid in which the ReportViewer stand-in shows the rows of a report's data source.
+    Public Shared Function Report(form As Form, Optional source As String = "DataSet1") As DataGridView
+        Return CType(form.Controls.Find("ReportViewer1", True)(0).Controls(source), DataGridView)
+    End Function
 
     ' Starts the program as its start does (splash, which shows login) and signs in.
     Public Shared Function LogIn(Optional user As String = "1", Optional pass As String = "1", Optional button As String = "Button1") As Global.gharzolhasane.login
