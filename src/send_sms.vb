@@ -1,34 +1,15 @@
 Public Class send_sms
-    Dim con As New OleDbConnection
     Dim p_pass As String
-    Private Sub connect()
-        con.ConnectionString = connectiondb.con_str
-    End Sub
-
-    Private Function load_table(sql As String, name As String) As DataSet
-        Dim ds As New DataSet
-        Dim cmd As New OleDbCommand
-        Dim da As New OleDbDataAdapter
-        connect()
-        cmd.CommandText = sql
-        cmd.Connection = con
-        da.SelectCommand = cmd
-        con.Open()
-        da.Fill(ds, name)
-        con.Close()
-        Return ds
-    End Function
 
     Private Sub send_sms_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = main.Icon
         Try
-            With load_table("SELECT p_user, p_pass, p_number FROM tbl_sms_panel", "tbl_sms_panel").Tables(0).Rows(0)
+            With jadval("SELECT p_user, p_pass, p_number FROM tbl_sms_panel").Rows(0)
                 lbl_user.Text = .Item(0).ToString
                 p_pass = .Item(1).ToString
                 lbl_number.Text = .Item(2).ToString
             End With
-            DataGridView1.DataSource = load_table("SELECT tbl_moshtari.id, tbl_moshtari.name, tbl_moshtari.family, tbl_moshtari.pedar, tbl_moshtari_mobile.mobile FROM tbl_moshtari_mobile INNER JOIN tbl_moshtari ON tbl_moshtari_mobile.moshtari_id = tbl_moshtari.id", "tbl_moshtari_mobile")
-            DataGridView1.DataMember = "tbl_moshtari_mobile"
+            DataGridView1.DataSource = jadval("SELECT tbl_moshtari.id, tbl_moshtari.name, tbl_moshtari.family, tbl_moshtari.pedar, tbl_moshtari_mobile.mobile FROM tbl_moshtari_mobile INNER JOIN tbl_moshtari ON tbl_moshtari_mobile.moshtari_id = tbl_moshtari.id")
             ' Column 0 is the designer's combo column bbbbb, so id is 1, name 2, family 3, pedar 4 and mobile 5.
             With DataGridView1
                 .Columns(1).Visible = False
@@ -39,7 +20,6 @@ Public Class send_sms
             End With
             Button3.PerformClick()
         Catch ex As Exception
-            con.Close()
         End Try
     End Sub
 
