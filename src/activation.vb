@@ -35,14 +35,20 @@ Public Class activation
         mah_now = (Mid(main.lbl_date.Text, 6, 2) * 30) ' تبدیل ماه به شماره روز 
         rooz_now = (Mid(main.lbl_date.Text, 9, 2)) ' شماره روز 
         '--------------------------------------------------------
-        sale_install = (Mid(lbl_active_time.Text, 1, 4) * 365) ' تبدیل سال به شماره روز 
-        mah_install = (Mid(lbl_active_time.Text, 6, 2) * 30) ' تبدیل ماه به شماره روز 
-        rooz_install = (Mid(lbl_active_time.Text, 9, 2)) ' شماره روز 
-        '-----------------------------------------------------------------
-        sale = sale_now - sale_install
-        mah = mah_now - mah_install
-        rooz = rooz_now - rooz_install
-        nasb_now = sale + mah + rooz
+        ' A program locked after six wrong codes (user 5), or a first day left empty or unreadable once
+        ' the start window has recorded it, counts as a trial that is over.
+        If My.Settings.user = 5 Or Not lbl_active_time.Text Like "####/##/##" Then
+            nasb_now = 60
+        Else
+            sale_install = (Mid(lbl_active_time.Text, 1, 4) * 365) ' تبدیل سال به شماره روز 
+            mah_install = (Mid(lbl_active_time.Text, 6, 2) * 30) ' تبدیل ماه به شماره روز 
+            rooz_install = (Mid(lbl_active_time.Text, 9, 2)) ' شماره روز 
+            '-----------------------------------------------------------------
+            sale = sale_now - sale_install
+            mah = mah_now - mah_install
+            rooz = rooz_now - rooz_install
+            nasb_now = sale + mah + rooz
+        End If
         Label8.Text = (60 - nasb_now) & "روز دیگر میتوانید بصورت رایگان از این نرم افزار استفاده نمایید"
         If 60 - nasb_now >= 45 Then
             main.فعالسازیToolStripMenuItem.Enabled = False
@@ -56,6 +62,16 @@ Public Class activation
         Else
             Label8.Text = "فرصت استفاده رایگان از برنامه تمام شده است،نسبت به فعال سازی اقدام کنید"
             main.MenuStrip1.Enabled = False
+            ' The classic window's picture buttons, and every button, tab and dashboard part of main2;
+            ' of main2's menu only the activation item stays, and the window still closes.
+            main.Panel1.Enabled = False
+            For Each control As Control In main2.Controls
+                control.Enabled = control Is main2.MenuStrip1
+            Next
+            main2.گزارشاتToolStripMenuItem.Enabled = False
+            For Each item As ToolStripItem In main2.شروعToolStripMenuItem.DropDownItems
+                item.Enabled = item Is main2.فعالسازیToolStripMenuItem
+            Next
             Me.BackColor = Color.Orange
         End If
         If nasb_now < 50 Then

@@ -619,12 +619,18 @@ Partial Public Class main
 
     ''' <summary>
     ''' One tick after start the activation window counts the trial days: it minimises itself while
-    ''' 45 or more remain and closes the menu once 60 have passed.
+    ''' 45 or more remain and closes the menu once 60 have passed. An activated program turns the
+    ''' activation item off, which load_base_data shows as the full edition.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Timer1.Stop()
         Try
-            If My.Settings.user <> 1 Then activation.Show()
+            If My.Settings.user <> 1 Then
+                activation.Show()
+            Else
+                فعالسازیToolStripMenuItem.Enabled = False
+                load_base_data()
+            End If
         Catch ex As Exception
         End Try
     End Sub

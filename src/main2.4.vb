@@ -21,14 +21,27 @@ Partial Public Class main2
         rep_aghsat_moavagh.Show()
     End Sub
     ''' <summary>
-    ''' As main's Timer1: one tick after start the activation window counts the trial days.
+    ''' As main's Timer1: one tick after start the activation window counts the trial days; an
+    ''' activated program turns the activation item off, which load_base_data shows as the full edition.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Timer1.Stop()
         Try
-            If My.Settings.user <> 1 Then activation.Show()
+            If My.Settings.user <> 1 Then
+                activation.Show()
+            Else
+                فعالسازیToolStripMenuItem.Enabled = False
+                load_base_data()
+            End If
         Catch ex As Exception
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The Alt keys open nothing once the activation window has closed the tabs at the end of the trial.
+    ''' </summary>
+    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+        If TabControl1.Enabled Then MyBase.OnKeyDown(e)
     End Sub
     Private Sub تالارگفتگوToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles تالارگفتگوToolStripMenuItem.Click
         Process.Start("http://www.vendor-blog.example/forum")

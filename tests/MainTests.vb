@@ -95,6 +95,55 @@ Public Class MainTests
                End Sub)
     End Sub
 
+    ' An ended trial, a program locked by six wrong codes on a fresh first day, and an empty first day
+    ' once the start window has been confirmed: main2's buttons, Alt keys and menus open nothing, the
+    ' classic window's picture buttons are off, and only the activation window and leaving remain.
+    <Fact>
+    Public Sub Ended_or_locked_trial_leaves_only_activation_and_leaving()
+        Dim before = Registry.GetValue(Key, "server_root", Nothing)
+        Try
+            For Each trial In {({Persian(70), "2", "0"}), ({Persian(0), "5", "0"}), ({"", "2", "1"})}
+                Registry.SetValue(Key, "server_root", trial(2))
+                Ui.Run(Sub()
+                           Ui.Settings.user_date = trial(0)
+                           Ui.Settings.user = trial(1)
+                           Dim program = Ui.Forms.splash
+                           Ui.LogIn()
+                           Dim main2 = Ui.Forms.main2, activation = Ui.Forms.activation
+                           Assert.True(Ui.WaitFor(Function() activation.Visible And Not main2.TabControl1.Enabled))
+                           Assert.StartsWith("فرصت استفاده رایگان از برنامه تمام شده", activation.Label8.Text)
+                           Ui.Raise(main2, "OnKeyDown", New KeyEventArgs(Keys.Alt Or Keys.D0))
+                           main2.Button35.PerformClick()
+                           main2.دربارهToolStripMenuItem.PerformClick()
+                           Assert.Empty(Application.OpenForms.OfType(Of Global.gharzolhasane.moshtari)())
+                           Assert.Empty(Application.OpenForms.OfType(Of Global.gharzolhasane.about)())
+                           Assert.False(main2.CntMenuSetting.Visible)
+                           ' A disabled tool strip or picture box takes no click (Mono's PerformClick on an item skips that check).
+                           Assert.False(main2.ToolStripButton1.Enabled Or Ui.Forms.main.PictureBox1.Enabled Or Ui.Forms.main.MenuStrip1.Enabled)
+                           activation.Button1.PerformClick()
+                           main2.فعالسازیToolStripMenuItem.PerformClick()
+                           Assert.True(Ui.Forms.activation.Visible)
+                           main2.Close()
+                           Assert.True(program.IsDisposed)
+                       End Sub)
+            Next
+        Finally
+            If before Is Nothing Then ClearRegistry() Else Registry.SetValue(Key, "server_root", before)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Activated_program_shows_the_full_edition()
+        Ui.Run(Sub()
+                   Ui.Settings.user = "1"
+                   Ui.LogIn()
+                   Dim main2 = Ui.Forms.main2
+                   Assert.True(Ui.WaitFor(Function() main2.lbl_noskhe.Text = "نسخه اصلی" And Ui.Forms.main.lbl_noskhe.Text = "نسخه اصلی"))
+                   Assert.True(main2.ایجادنسخهپشتیبانToolStripMenuItem.Enabled And main2.بازسازیاطلاعاتToolStripMenuItem.Enabled)
+                   Assert.False(Ui.Forms.activation.Visible)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub Main_opens_the_menu_item_whose_caption_shows_the_Alt_key()
         Ui.Run(Sub()
