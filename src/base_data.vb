@@ -48,6 +48,9 @@ Public Class base_data
             cmd.ExecuteNonQuery()
             con.Close()
             MessageBox.Show(msg_str.edit_msg, msg_str.title_msg_info)
+            ' The main windows show the new name, and the reports take it from main2's label.
+            main.lbl_name_gharzolhasane.Text = txt_name.Text
+            main2.lbl_name_gharzolhasane.Text = txt_name.Text
             Close()
         Catch ex As Exception
             MessageBox.Show(msg_str.error_msg + Environment.NewLine + ex.Message, msg_str.title_msg_buzz)

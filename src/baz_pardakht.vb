@@ -117,6 +117,7 @@ Public Class baz_pardakht
             load_mande_hesab()
             main.load_mande_sandoogh()
             main2.load_mande_sandoogh()
+            main2.load_mande_vam()
         Catch ex As Exception
             MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_info)
         End Try

@@ -41,10 +41,26 @@ Module daftar
         Return If(noe_variz = bardasht, -1, 1) * Math.Abs(mablagh)
     End Function
 
-    ' Writes one ledger row, signed by its type; an empty note is stored as "-".
+    ' Writes one ledger row, signed by its type; an empty note is stored as "-". With "text the member
+    ' after each transaction" ticked in sms_setting, the account's owner is texted.
     Public Sub sabt(sh_hesab As String, tarikh As String, mablagh As Double, noe_variz As String, tozihat As String, bank_id As String, moshtari As String)
         ejra("INSERT into tbl_variz_bardasht (sh_hesab,date_tarakonesh,mablagh,noe_variz,tozihat,tbl_bank_name_id,moshtari) values (@sh_hesab,@date_tarakonesh,@mablagh,@noe_variz,@tozihat,@tbl_bank_name_id,@moshtari)",
              sh_hesab, tarikh, ba_alamat(mablagh, noe_variz), noe_variz, If(Trim(tozihat) = "", "-", tozihat), bank_id, moshtari)
+        If My.Settings.send_tarakonesh_sms = "1" Then payamak(sh_hesab, tarikh, mablagh, noe_variz)
+    End Sub
+
+    ' Texts the transaction to the mobiles (tbl_moshtari_mobile) of the member who owns the account,
+    ' through the stored panel as send_sms does; a failed send does not stop the transaction.
+    Private Sub payamak(sh_hesab As String, tarikh As String, mablagh As Double, noe_variz As String)
+        Try
+            Dim mobiles = jadval("SELECT tbl_moshtari_mobile.mobile FROM tbl_eftetah INNER JOIN tbl_moshtari_mobile ON tbl_eftetah.moshtari_id = tbl_moshtari_mobile.moshtari_id WHERE tbl_eftetah.sh_hesab=@sh_hesab", sh_hesab).AsEnumerable().Select(Function(row) row(0).ToString).ToArray()
+            If mobiles.Length = 0 Then Exit Sub
+            Dim matn As String = noe_variz & " " & FormatNumber(Math.Abs(mablagh), 0) & " " & My.Settings.vahed_pool & " - حساب " & sh_hesab & " - تاریخ " & tarikh & " - مانده " & FormatNumber(mande(sh_hesab), 0)
+            With jadval("SELECT p_user, p_pass, p_number FROM tbl_sms_panel").Rows(0)
+                Call New Webreference.Send().SendSMS(.Item(2).ToString, mobiles, matn, "1", .Item(0).ToString, .Item(1).ToString)
+            End With
+        Catch ex As Exception
+        End Try
     End Sub
 
     Public Function mande(sh_hesab As String) As Double

@@ -46,13 +46,20 @@ Public Class daftarche_aghsat
             Exit Sub
         End If
         Try
+            ' At most what is still owed on the loan, as baz_pardakht refuses more than its balance.
+            Dim mande As Double = -baz_pardakht.vam(lbl_vam_no.Text)("mablagh") - baz_pardakht.jam_ghest(lbl_vam_no.Text)
+            If mande <= 0 Then
+                MessageBox.Show("مبلغ بیشتر از مانده وام میباشد" & Environment.NewLine & " مانده وام  0  ریال میباشد ", msg_str.title_msg_buzz)
+                Exit Sub
+            End If
             ejra("update tbl_daftar_aghsat set vaziyat_pardakht='پرداخت شده', date_pardakht=@date_pardakht where id=@id", main.lbl_date.Text, DataGridView1.Item(0, i).Value)
-            baz_pardakht.sabt(lbl_vam_no.Text, DataGridView1.Item(3, i).Value, "قسط سررسید " & DataGridView1.Item(2, i).Value, lbl_name_family.Text)
+            baz_pardakht.sabt(lbl_vam_no.Text, Math.Min(DataGridView1.Item(3, i).Value, mande), "قسط سررسید " & DataGridView1.Item(2, i).Value, lbl_name_family.Text)
             MessageBox.Show(msg_str.save_msg, msg_str.title_msg_info)
             load_data()
             lbl_vaziyat.Text = baz_pardakht.vam(lbl_vam_no.Text)("tozihat")
             main.load_mande_sandoogh()
             main2.load_mande_sandoogh()
+            main2.load_mande_vam()
         Catch ex As Exception
             MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_info)
         End Try

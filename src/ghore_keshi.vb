@@ -151,6 +151,8 @@ Public Class ghore_keshi
                 con.Open()
                 cd.ExecuteNonQuery()
                 con.Close()
+            Else
+                Exit Sub
             End If
 
         Catch ex As Exception

@@ -420,7 +420,7 @@ Partial Class main
         '
         Me.DataGridView4.AllowUserToAddRows = False
         Me.DataGridView4.AllowUserToDeleteRows = False
-        Me.DataGridView4.AutoGenerateColumns = False
+        Me.DataGridView4.AutoGenerateColumns = True
         Me.DataGridView4.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView4.DataSource = Me.ViewpardakhtvamBindingSource
         Me.DataGridView4.Location = New System.Drawing.Point(807, 175)

@@ -90,7 +90,7 @@ Partial Public Class main2
             con.Close()
         End Try
     End Sub
-    Private Sub load_mande_vam()
+    Public Sub load_mande_vam()
         Try
             Dim ds As New DataSet
             Dim cmd As New OleDbCommand

@@ -498,9 +498,9 @@ Partial Public Class main2
 
             Dim fol_brows As New FolderBrowserDialog
             fol_brows.ShowDialog()
-            ' Matches only paths that contain a backslash. On cancel SelectedPath is empty, so
-            ' cancelling clears the saved automatic backup path.
-            If fol_brows.SelectedPath Like "*\*" Then
+            ' Matches a path with either separator. On cancel SelectedPath is empty, so cancelling
+            ' clears the saved automatic backup path.
+            If fol_brows.SelectedPath Like "*[\/]*" Then
                 My.Settings.masir = fol_brows.SelectedPath
                 MessageBox.Show("مسیر فایل پشتیبان اتوماتیک ذخیره شد")
             Else

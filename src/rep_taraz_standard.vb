@@ -63,7 +63,8 @@ Public Class rep_taraz_standard
             ad.Fill(ds, "tbl_variz_bardasht")
 
             con.Close()
-            lbl_naghd.Text = (ds.Tables(0).Rows(0).Item(0))
+            ' The sum of no rows is NULL: an empty sum counts as 0.
+            lbl_naghd.Text = If(IsDBNull(ds.Tables(0).Rows(0).Item(0)), 0, ds.Tables(0).Rows(0).Item(0))
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -90,9 +91,9 @@ Public Class rep_taraz_standard
             ad.Fill(ds, "tbl_variz_bardasht")
 
             con.Close()
-            ' The sum is negated before display. The debit total at 709 is built from these
-            ' negated label values.
-            lbl_vam.Text = -1 * (ds.Tables(0).Rows(0).Item(0))
+            ' The sum is negated before display (an empty sum counts as 0). The debit total at 709 is
+            ' built from these negated label values.
+            lbl_vam.Text = -1 * If(IsDBNull(ds.Tables(0).Rows(0).Item(0)), 0, ds.Tables(0).Rows(0).Item(0))
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)

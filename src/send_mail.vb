@@ -210,14 +210,11 @@ Public Class send_mail
                     Dim pot As Integer = 587
                     Dim smtpp As String = lbl_smtp.Text
                     Dim fi As New List(Of String)
-                    ' The result is discarded. The log row gets fixed text whatever SendEmail
-                    ' returned.
-                    SendEmail(recip, fr_mail, sujj, be, uss, pss, smtpp, pot, fi)
                     ProgressBar1.PerformStep()
                     ProgressBar2.PerformStep()
                     Dim k As Integer = DataGridView2.RowCount - 1
                     DataGridView2.Rows.Add()
-                    DataGridView2.Rows(k).Cells(0).Value = "ارسال شد"
+                    DataGridView2.Rows(k).Cells(0).Value = SendEmail(recip, fr_mail, sujj, be, uss, pss, smtpp, pot, fi)
                     DataGridView2.Rows(k).Cells(1).Value = DataGridView1.Rows(i).Cells(2).Value
                     DataGridView2.Rows(k).Cells(2).Value = DataGridView1.Rows(i).Cells(3).Value
                 End If

@@ -183,7 +183,7 @@ Partial Class user_accounts
         Me.Name = "user_accounts"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "حذف"
+        Me.Text = "مدیریت کاربران"
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -74,6 +74,7 @@ Public Class vam_pardakht
             load_data()
             main.load_mande_sandoogh()
             main2.load_mande_sandoogh()
+            main2.load_mande_vam()
         Catch ex As Exception
             MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_info)
         End Try

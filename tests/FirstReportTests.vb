@@ -104,7 +104,7 @@ Public Class FirstReportTests
     End Sub
 
     <Fact>
-    Public Sub Fund_balance_sheet_adds_up_the_ledger()
+    Public Sub Fund_balance_sheet_adds_up_the_ledger_and_counts_an_empty_sum_as_0()
         Ui.Run(Sub()
                    Ui.LogIn()
                    Fund()
@@ -114,6 +114,9 @@ Public Class FirstReportTests
                    Assert.Equal({"11,150", "5,000", "150", "13,300", "3,000", "1,000", "400", "16,700", "6,150", "10,550"},
                                 {report.lbl_naghd.Text, report.lbl_vam.Text, report.lbl_hazine.Text, report.lbl_variz.Text, report.lbl_aghsat.Text,
                                  report.lbl_bardasht.Text, report.lbl_daramad.Text, report.lbl_sd.Text, report.lbll_sb.Text, report.lbl_mande.Text})
+                   report.TextBox2.Text = "1401/12/29"
+                   report.Button6.PerformClick()
+                   Assert.Equal({"0", "0", "0"}, {report.lbl_naghd.Text, report.lbl_vam.Text, report.lbl_mande.Text})
                    Assert.Empty(Ui.Said)
                End Sub)
     End Sub

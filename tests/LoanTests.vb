@@ -146,6 +146,32 @@ Public Class LoanTests
     End Sub
 
     <Fact>
+    Public Sub Instalment_book_pays_at_most_what_is_still_owed()
+        Ui.Run(Sub()
+                   PayLoan("1400/01/15", "300,000", "3")
+                   Repay("250,000")
+                   Ui.Forms.main2.بازپرداختبادفترچهاقساطToolStripMenuItem.PerformClick()
+                   Dim book = Ui.Forms.daftarche_aghsat
+                   PickLoan(book.btn_search)
+                   book.DataGridView1.CurrentCell = book.DataGridView1.Item(2, 2)
+                   book.btn_pardakht.PerformClick()
+                   Assert.Equal({"250000", "50000"}, Rows("select mablagh from tbl_variz_bardasht where noe_variz='بازپرداخت قسط' order by id"))
+                   Assert.Equal("تسویه شده", book.lbl_vaziyat.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Dashboard_loan_figures_follow_a_payout_and_a_repayment()
+        Ui.Run(Sub()
+                   PayLoan("1400/01/15", "1,000,000", "2")
+                   Dim main2 = Ui.Forms.main2
+                   Assert.Equal({FormatNumber(-1000000, 0), "0"}, {main2.lbl_mande_vam.Text, main2.lbl_sarmaye.Text})
+                   Repay("400,000")
+                   Assert.Equal({FormatNumber(-600000, 0), "0"}, {main2.lbl_mande_vam.Text, main2.lbl_sarmaye.Text})
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Received_and_issued_cheques_are_open_and_show_on_the_dashboard_and_in_the_cheque_list()
         Ui.Run(Sub()
                    Ui.LogIn()

@@ -30,6 +30,23 @@ Public Class LotteryTests
     End Sub
 
     <Fact>
+    Public Sub Cancelling_a_new_round_keeps_the_current_one()
+        Ui.Run(Sub()
+                   Ui.LogIn()
+                   NewMember("علی", "رضایی", "حسن", "11", "0011111111", "1")
+                   Ui.Forms.main2.ToolStripButton11.PerformClick()
+                   Dim form = Ui.Forms.ghore_keshi
+                   form.Button2.PerformClick()
+                   form.Button3.PerformClick()
+                   Ui.Pressed.Enqueue("Cancel")
+                   form.Button2.PerformClick()
+                   Assert.Equal(0, Waiting())
+                   Assert.Equal(1, Ui.Sql("select id from tbl_ghore_keshi").Rows.Count)
+                   Assert.Equal(1, Ui.Said.Where(Function(m) m = "قرعه کشی جدید ایجاد شد").Count)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub The_list_gains_a_member_through_moshtari_search_and_loses_one()
         Ui.Run(Sub()
                    Ui.LogIn()

@@ -21,37 +21,14 @@ Public Class MailTests
         Return server
     End Function
 
-    <Fact>
-    Public Sub Each_marked_member_gets_the_statement_and_a_failed_send_shows_the_error()
+    ' Runs the steps (given the spool folder) against a fresh server that knows the password "secret",
+    ' with its self-made certificate accepted.
+    Private Shared Sub WithMailServer(steps As Action(Of String))
         Dim spool = "/tmp/gharzolhasane-mail-" & Guid.NewGuid().ToString("N")
         Dim server = StartMailServer(spool, "secret")
         ServicePointManager.ServerCertificateValidationCallback = Function(sender, certificate, chain, errors) True
         Try
-            Ui.Run(Sub()
-                       Ui.LogIn()
-                       Fund()
-                       Ui.Sql("insert into tbl_mail (tbl_moshtari_id, mail) values (1, 'ali@members.ir'), (2, 'maryam@members.ir')")
-                       Ui.Settings.mail = "sandogh@fund.ir"
-                       Ui.Settings.mail_smtp = "localhost"
-                       For Each password In {"wrong", "secret"}
-                           Ui.Settings.mail_pass = password
-                           Ui.Forms.main2.ToolStripMenuItem3.PerformClick()
-                           Dim form = Ui.Forms.send_mail
-                           form.DataGridView1(0, 1).Value = "ارسال نشود"
-                           form.Button1.PerformClick()
-                           Assert.Equal(1, form.DataGridView2.RowCount - 1)
-                           Assert.Equal("رضایی", form.DataGridView2(2, 0).Value)
-                           Assert.StartsWith(If(password = "wrong", "خطای زیر یافت شد" & Environment.NewLine & "535", "ارسال موفقیت آمیز بود"), CStr(form.DataGridView2(0, 0).Value))
-                           form.Close()
-                       Next
-                   End Sub)
-            Dim kept = IO.Directory.GetFiles(spool & "/input", "*-D")
-            Assert.Single(kept)
-            Assert.Contains(vbLf & "ali@members.ir" & vbLf, IO.File.ReadAllText(kept(0).Replace("-D", "-H")))
-            Dim body = Text.Encoding.UTF8.GetString(Convert.FromBase64String(String.Concat(IO.File.ReadAllLines(kept(0)).Skip(1))))
-            Assert.Contains("(علی رضایی)", body)
-            Assert.Contains("مانده حساب ها: " & Environment.NewLine & "4000", body)
-            Assert.Contains("تراز مالی: " & Environment.NewLine & "2,000", body)
+            steps(spool)
         Finally
             ServicePointManager.ServerCertificateValidationCallback = Nothing
             server.Kill()
@@ -59,5 +36,57 @@ Public Class MailTests
             IO.Directory.Delete(spool, True)
             IO.File.Delete(spool & ".conf")
         End Try
+    End Sub
+
+    ' Signs in with the fund's two members, Ali's address known, and the fund's mail on the server.
+    Private Shared Sub Members()
+        Ui.LogIn()
+        Fund()
+        Ui.Sql("insert into tbl_mail (tbl_moshtari_id, mail) values (1, 'ali@members.ir'), (2, 'maryam@members.ir')")
+        Ui.Settings.mail = "sandogh@fund.ir"
+        Ui.Settings.mail_smtp = "localhost"
+    End Sub
+
+    <Fact>
+    Public Sub Each_marked_member_gets_the_statement_and_a_failed_send_shows_the_error()
+        WithMailServer(Sub(spool)
+                           Ui.Run(Sub()
+                                      Members()
+                                      For Each password In {"wrong", "secret"}
+                                          Ui.Settings.mail_pass = password
+                                          Ui.Forms.main2.ToolStripMenuItem3.PerformClick()
+                                          Dim form = Ui.Forms.send_mail
+                                          form.DataGridView1(0, 1).Value = "ارسال نشود"
+                                          form.Button1.PerformClick()
+                                          Assert.Equal(1, form.DataGridView2.RowCount - 1)
+                                          Assert.Equal("رضایی", form.DataGridView2(2, 0).Value)
+                                          Assert.StartsWith(If(password = "wrong", "خطای زیر یافت شد" & Environment.NewLine & "535", "ارسال موفقیت آمیز بود"), CStr(form.DataGridView2(0, 0).Value))
+                                          form.Close()
+                                      Next
+                                  End Sub)
+                           Dim kept = IO.Directory.GetFiles(spool & "/input", "*-D")
+                           Assert.Single(kept)
+                           Assert.Contains(vbLf & "ali@members.ir" & vbLf, IO.File.ReadAllText(kept(0).Replace("-D", "-H")))
+                           Dim body = Text.Encoding.UTF8.GetString(Convert.FromBase64String(String.Concat(IO.File.ReadAllLines(kept(0)).Skip(1))))
+                           Assert.Contains("(علی رضایی)", body)
+                           Assert.Contains("مانده حساب ها: " & Environment.NewLine & "4000", body)
+                           Assert.Contains("تراز مالی: " & Environment.NewLine & "2,000", body)
+                       End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Prepared_text_logs_what_the_send_returned()
+        WithMailServer(Sub(spool)
+                           Ui.Run(Sub()
+                                      Members()
+                                      Ui.Settings.mail_pass = "wrong"
+                                      Ui.Forms.main2.ToolStripMenuItem3.PerformClick()
+                                      Dim form = Ui.Forms.send_mail
+                                      form.DataGridView1(0, 1).Value = "ارسال نشود"
+                                      form.RichTextBox1.Text = "جلسه مجمع جمعه"
+                                      form.Button4.PerformClick()
+                                      Assert.StartsWith("خطای زیر یافت شد" & Environment.NewLine & "535", CStr(form.DataGridView2(0, 0).Value))
+                                  End Sub)
+                       End Sub)
     End Sub
 End Class

@@ -290,6 +290,19 @@ Public Class MainTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Backup_folder_chosen_in_the_dialog_is_kept_and_a_cancel_clears_it()
+        Ui.Run(Sub()
+                   Ui.LogIn()
+                   For Each answer In {"OK", "Cancel"}
+                       Ui.Pressed.Enqueue(answer)
+                       Ui.Forms.main2.ToolStripButton20.PerformClick()
+                       Assert.Equal(If(answer = "OK", Environment.GetFolderPath(Environment.SpecialFolder.Desktop), ""), Ui.Settings.masir)
+                   Next
+                   Assert.Equal({"مسیر فایل پشتیبان اتوماتیک ذخیره شد", "مسیر فایل پشتیبان اتوماتیک حذف شد"}, Ui.Said)
+               End Sub)
+    End Sub
+
     ' Clicks backup_restore's window at the given height, as the user does, once it shows.
     Private Shared Sub Press(y As Integer)
         Dim xdotool = Process.Start(New ProcessStartInfo("xdotool", "search --sync --onlyvisible --name ^backup_restore$ windowmove %1 0 0 sleep 1 mousemove --window %1 150 " & y & " click 1") With {.UseShellExecute = False})

@@ -26,7 +26,7 @@ Public Class MoneyTests
 
     ' main2 opens variz_bardasht with ShowDialog: the steps run from the test's own timer while the
     ' dialog is up, then the dialog is closed.
-    Private Shared Sub InVariz(steps As Action(Of variz_bardasht))
+    Friend Shared Sub InVariz(steps As Action(Of variz_bardasht))
         Dim failure As Exception = Nothing
         Dim drive As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler drive.Tick, Sub()

@@ -1,11 +1,12 @@
 
 ' Runs a test's steps on the one thread that owns every form, from a fresh database and the default
-' settings; answers each modal dialog the steps open (OK, or the text queued for an input box) and keeps
-' what it said.
+' settings; answers each modal dialog the steps open (OK, the button named in Pressed, or the text queued
+' for an input box) and keeps what it said.
 Public NotInheritable Class Ui
     Private Shared ReadOnly owner As Control = StartOwner()
     Public Shared ReadOnly Said As New List(Of String)
     Public Shared ReadOnly Typed As New Queue(Of String)
+    Public Shared ReadOnly Pressed As New Queue(Of String)
 
     Friend Shared ReadOnly Property Forms As Global.gharzolhasane.My.MyProject.MyForms
         Get
@@ -44,6 +45,7 @@ Public NotInheritable Class Ui
                          CloseAll()
                          Said.Clear()
                          Typed.Clear()
+                         Pressed.Clear()
                          Settings.Reset()
                          Settings.constr = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".mdb")
                          Dim answer As New Windows.Forms.Timer With {.Interval = 50}
@@ -83,9 +85,18 @@ Public NotInheritable Class Ui
             For Each box In dialog.Controls.OfType(Of TextBox)()
                 box.Text = If(Typed.Count > 0, Typed.Dequeue(), "")
             Next
-            dialog.Controls.OfType(Of Button)().First().PerformClick()
+            ' A folder dialog's first folder is chosen.
+            For Each tree In Inside(dialog).OfType(Of TreeView)()
+                tree.SelectedNode = tree.Nodes(0)
+            Next
+            Dim answer = If(Pressed.Count > 0, Pressed.Dequeue(), Nothing)
+            Inside(dialog).OfType(Of Button)().First(Function(b) answer Is Nothing OrElse b.Text = answer).PerformClick()
         Next
     End Sub
+
+    Private Shared Function Inside(control As Control) As IEnumerable(Of Control)
+        Return control.Controls.Cast(Of Control).SelectMany(Function(child) {child}.Concat(Inside(child)))
+    End Function
 
     ' Lets the forms' own events and timers run until the condition holds or the time is up.
     Public Shared Function WaitFor(condition As Func(Of Boolean), Optional milliseconds As Integer = 3000) As Boolean
