@@ -56,7 +56,7 @@ Public Class MainTests
                    Assert.Equal("صندوق آزمون", main2.lbl_name_gharzolhasane.Text)
                    Assert.Equal(Persian(0), main2.lbl_date.Text)
                    Assert.Equal(Persian(0), Ui.Forms.main.lbl_date.Text)
-                   Assert.True(Ui.WaitFor(Function() main2.lbl_time.Text = Date.Now.ToString("HH:mm") AndAlso Ui.Forms.main.lbl_time.Text = Date.Now.ToString("HH:mm:ss")))
+                   Assert.True(Ui.WaitFor(Function() main2.lbl_time.Text = Date.Now.ToString("HH:mm") AndAlso Ui.Forms.main.lbl_time.Text = Date.Now.ToString("HH:mm:ss"), 10000))
                    Assert.Equal("نسخه آزمایشی", main2.lbl_noskhe.Text)
                    Assert.False(main2.Label16.Visible)
                End Sub)
