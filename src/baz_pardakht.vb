@@ -53,17 +53,20 @@ Public Class baz_pardakht
         End Try
     End Sub
 
-    ''' <summary>
-    ''' What is still owed on the loan: its amount less every repayment.
-    ''' </summary>
     Public Sub load_mande_hesab()
         Try
-            Dim vam_row As DataRow = vam(lbl_id.Text)
-            lbl_vaziyat.Text = vam_row("tozihat")
-            lbl_mande.Text = FormatNumber(-vam_row("mablagh") - jam_ghest(lbl_id.Text), 0)
+            lbl_vaziyat.Text = vam(lbl_id.Text)("tozihat")
+            lbl_mande.Text = FormatNumber(mande_vam(lbl_id.Text), 0)
         Catch ex As Exception
         End Try
     End Sub
+
+    ''' <summary>
+    ''' What is still owed on the loan: its amount less every repayment.
+    ''' </summary>
+    Public Shared Function mande_vam(vam_id As String) As Double
+        Return -vam(vam_id)("mablagh") - jam_ghest(vam_id)
+    End Function
 
     Public Shared Function vam(vam_id As String) As DataRow
         Return jadval("SELECT * From tbl_variz_bardasht where id=@id and noe_variz='پرداخت وام'", vam_id).Rows(0)
@@ -105,7 +108,7 @@ Public Class baz_pardakht
             Exit Sub
         End If
         Try
-            If mablagh > -vam(lbl_id.Text)("mablagh") - jam_ghest(lbl_id.Text) Then
+            If mablagh > mande_vam(lbl_id.Text) Then
                 MessageBox.Show("مبلغ بیشتر از مانده وام میباشد" & Environment.NewLine & " مانده وام  " & lbl_mande.Text & "  ریال میباشد ", msg_str.title_msg_buzz)
                 Exit Sub
             End If

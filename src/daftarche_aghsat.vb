@@ -47,7 +47,7 @@ Public Class daftarche_aghsat
         End If
         Try
             ' At most what is still owed on the loan, as baz_pardakht refuses more than its balance.
-            Dim mande As Double = -baz_pardakht.vam(lbl_vam_no.Text)("mablagh") - baz_pardakht.jam_ghest(lbl_vam_no.Text)
+            Dim mande As Double = baz_pardakht.mande_vam(lbl_vam_no.Text)
             If mande <= 0 Then
                 MessageBox.Show("مبلغ بیشتر از مانده وام میباشد" & Environment.NewLine & " مانده وام  0  ریال میباشد ", msg_str.title_msg_buzz)
                 Exit Sub
