@@ -120,7 +120,7 @@ Namespace Webreference
         
         Public Event GetStatusCompleted As GetStatusCompletedEventHandler
         
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("SendMultiSMS", RequestNamespace:="Send_API", ResponseNamespace:="Send_API")>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("registeruser", RequestNamespace:="Send_API", ResponseNamespace:="Send_API")>  _
         Public Function registeruser(ByVal uname As String, ByVal pass As String, ByVal pass2 As String, ByVal name As String, ByVal melliCode As String, ByVal shShenasname As String, ByVal postalCode As String, ByVal phoneNumber As String, ByVal mobileNumber As String, ByVal mail As String, ByVal addres As String, ByVal modir As String, ByVal package As String) As <System.Xml.Serialization.SoapElementAttribute("return")> String()
             ' The argument array must keep the order of the method's parameters, because an
             ' RPC-style call sends them by position under these names. Element 0 of the reply is
