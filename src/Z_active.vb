@@ -57,6 +57,7 @@ Public Class Z_active
 
     Private Sub btn_select_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_select.Click
         ' This needs a current row; the grid allows no added rows, so an empty list has none.
+        If DataGridView1.CurrentRow Is Nothing Then Return
         Dim rowIndex As Integer = DataGridView1.CurrentRow.Index
         ' Only slots "1" to "4" are filled; any other value copies nothing.
         If kharid.lbl_selected_row.Text = "1" Then
@@ -80,7 +81,7 @@ Public Class Z_active
             kharid.lbl_sh_hesab4.Text = DataGridView1.Item(3, rowIndex).Value
         End If
 
-        ' The window closes after every click, whether or not a slot was filled.
+        ' The window closes after every click with a current row, whether or not a slot was filled.
         Me.Close()
     End Sub
 End Class
