@@ -77,8 +77,9 @@ Public Class bank_transfer
 
             Dim tedad As Double
 
-            ' lbl_mande is set only inside the loop, so an account with no rows keeps whatever
-            ' balance was shown before.
+            ' lbl_mande is set to zero before the loop, so an account with no rows shows a zero
+            ' balance.
+            Me.lbl_mande.Text = tat
             For tedad = 0 To DataGridView1.RowCount - 1
                 ' Amounts are stored as text, and each one is converted back to Double here.
                 tat += Me.DataGridView1.Rows(tedad).Cells(3).Value.ToString
@@ -124,12 +125,14 @@ Public Class bank_transfer
         Dim mablagh1 As Double
         Dim mande As Double
 
-        mablagh1 = txt_mablagh.Text
-        mande = lbl_mande.Text
+        If Not Double.TryParse(txt_mablagh.Text, mablagh1) OrElse Not Double.TryParse(lbl_mande.Text, mande) Then
+            MessageBox.Show("لطفا اطلاعات  را بصورت کامل وارد نمایید", msg_str.title_msg_buzz)
+            Exit Sub
+        End If
 
         ' The balance check runs before the completeness check, so a missing account can still be
         ' reported as an amount that is too large.
-        If mablagh1 > mande Then
+        If mablagh1 < 0 OrElse mablagh1 > mande Then
 
             MessageBox.Show("مبلغ درخواستی از موجودی حساب بانک بیشتر می باشد", msg_str.title_msg_buzz)
         ElseIf lbl_hesab_1.Text = "---" Or lbl_hesab_2.Text = "---" Then
@@ -142,6 +145,7 @@ Public Class bank_transfer
             Dim ds As DataSet
             Dim adp As OleDbDataAdapter
             Dim cmd As OleDbCommand
+            Dim tr As OleDbTransaction = Nothing
 
             Try
 
@@ -172,16 +176,20 @@ Public Class bank_transfer
                 cmd.Parameters.Add("@tozihat", Data.OleDb.OleDbType.WChar).Value = tozihat.ToString
                 cmd.Parameters.Add("@tbl_bank_name_id", Data.OleDb.OleDbType.WChar).Value = tbl_bank_name_id.ToString
                 cmd.Parameters.Add("@moshtari", Data.OleDb.OleDbType.WChar).Value = moshtari.ToString
-                ' con is shared. The connection string is reset before every Open, and the
-                ' connection is closed after each command.
+                ' con is shared. The connection string is reset before Open, and the connection
+                ' stays open until both inserts are committed or rolled back together.
                 connect()
                 cmd.Connection = con
                 con.Open()
+                tr = con.BeginTransaction()
+                cmd.Transaction = tr
                 cmd.ExecuteNonQuery()
-                con.Close()
 
             Catch ex As Exception
+                If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
+                con.Close()
                 MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
 
             ' به حساب انتقال می یابد 
@@ -215,14 +223,16 @@ Public Class bank_transfer
                 cmd2.Parameters.Add("@tozihat", Data.OleDb.OleDbType.WChar).Value = tozihat2.ToString
                 cmd2.Parameters.Add("@tbl_bank_name_id", Data.OleDb.OleDbType.WChar).Value = tbl_bank_name_id2.ToString
                 cmd2.Parameters.Add("@moshtari", Data.OleDb.OleDbType.WChar).Value = moshtari2.ToString
-                connect()
                 cmd2.Connection = con
-                con.Open()
+                cmd2.Transaction = tr
                 cmd2.ExecuteNonQuery()
+                tr.Commit()
                 con.Close()
                 MessageBox.Show("انتقال وجه با موفقیت صورت گرفت", msg_str.title_msg_info)
                 Me.Close()
             Catch ex As Exception
+                If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
+                con.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End If

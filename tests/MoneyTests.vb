@@ -279,11 +279,13 @@ Public Class MoneyTests
                    Assert.False(search.Visible)
                    Assert.Equal({"حساب اصلي", "1", "800000", "ملت", "2", "به حساب:"}, {form.lbl_hesab_1.Text, form.lbl_hesab_id_1.Text, form.lbl_mande.Text, form.lbl_hesab_2.Text, form.lbl_hesab_id2.Text, form.Label3.Text})
                    form.CheckBox1.Checked = True
-                   form.txt_mablagh.Text = "900000"
-                   form.Button3.PerformClick()
+                   For Each refused In {"900000", "-300000", ""}
+                       form.txt_mablagh.Text = refused
+                       form.Button3.PerformClick()
+                   Next
                    form.txt_mablagh.Text = "300000"
                    form.Button3.PerformClick()
-                   Assert.Equal("مبلغ درخواستی از موجودی حساب بانک بیشتر می باشد", Ui.Said(0))
+                   Assert.Equal({"مبلغ درخواستی از موجودی حساب بانک بیشتر می باشد", "مبلغ درخواستی از موجودی حساب بانک بیشتر می باشد", "لطفا اطلاعات  را بصورت کامل وارد نمایید"}, Ui.Said.Take(3))
                    Assert.Equal({"9090909090|-300000|" & Bardasht & "|انتقال بین حساب های صندوق-|1|حساب اصلي", "9090909091|300000|" & Variz & "|انتقال بین حساب های صندوق-|2|ملت"}, NewRows())
                End Sub)
     End Sub

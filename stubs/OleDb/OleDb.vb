@@ -55,6 +55,27 @@ Namespace Global.System.Data.OleDb
         Public Function CreateCommand() As OleDbCommand
             Return New OleDbCommand("", Me)
         End Function
+
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction With {.Connection = Me, .Sqlite = Sqlite.BeginTransaction()}
+        End Function
+    End Class
+
+    ' SQLite keeps one transaction per connection, which every command on it joins. Connection is
+    ' Nothing once the transaction is committed or rolled back.
+    Public Class OleDbTransaction
+        Friend Sqlite As Mono.Data.Sqlite.SqliteTransaction
+        Public Property Connection As OleDbConnection
+
+        Public Sub Commit()
+            Sqlite.Commit()
+            Connection = Nothing
+        End Sub
+
+        Public Sub Rollback()
+            Sqlite.Rollback()
+            Connection = Nothing
+        End Sub
     End Class
 
     Public Class OleDbParameter
@@ -86,6 +107,7 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbCommand
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
+        Public Property Transaction As OleDbTransaction
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Sub New()
