@@ -71,13 +71,14 @@ Public Class crack
         Dim i As Integer
         ' Needs a current row. When the grid is empty, for example after a filter that matches
         ' nothing, CurrentRow is Nothing.
+        If DataGridView1.CurrentRow Is Nothing Then Return
         i = DataGridView1.CurrentRow.Index
 
         ' When kharid is not shown, the choice is dropped and this form still closes.
         If kharid.Visible = True Then
             kharid.lbl_moshtari_id.Text = DataGridView1.Item(5, i).Value
-            kharid.lbl_moshtari_name.Text = DataGridView1.Item(1, i).Value
-            kharid.lbl_moshtari_family.Text = DataGridView1.Item(2, i).Value
+            kharid.lbl_moshtari_name.Text = Convert.ToString(DataGridView1.Item(1, i).Value)
+            kharid.lbl_moshtari_family.Text = Convert.ToString(DataGridView1.Item(2, i).Value)
             kharid.txt_babat.Focus()
         End If
 
@@ -101,9 +102,9 @@ Public Class crack
 
         Dim strqu As String
         ' Each box is a substring match, and the three conditions are ANDed. Typing "ali" in the
-        ' name box gives name LIKE '%ali%'. An empty box gives '%%', which matches any non-NULL
-        ' value, so a row with NULL in name, family or tozihat is never listed.
-        strqu = "SELECT jensiyat,name,family,father_name,tozihat,id FROM tbl_moshtariyan WHERE (((tbl_moshtariyan.name) Like '%'+ @name +'%') And ((tbl_moshtariyan.family) Like '%'+ @family +'%') And ((tbl_moshtariyan.tozihat) Like '%'+ @tozihat +'%'))"
+        ' name box gives name LIKE '%ali%'. An empty box gives '%%', which matches any value, and
+        ' a NULL in name, family or tozihat is compared as empty text.
+        strqu = "SELECT jensiyat,name,family,father_name,tozihat,id FROM tbl_moshtariyan WHERE ((ISNULL(tbl_moshtariyan.name, N'') Like '%'+ @name +'%') And (ISNULL(tbl_moshtariyan.family, N'') Like '%'+ @family +'%') And (ISNULL(tbl_moshtariyan.tozihat, N'') Like '%'+ @tozihat +'%'))"
 
         Using con As New SqlConnection(con_str)
 
@@ -147,7 +148,7 @@ Public Class crack
         ton = txt_tozihat.Text
 
         Dim strqu As String
-        strqu = "SELECT jensiyat,name,family,father_name,tozihat,id FROM tbl_moshtariyan WHERE (((tbl_moshtariyan.name) Like '%'+ @name +'%') And ((tbl_moshtariyan.family) Like '%'+ @family +'%') And ((tbl_moshtariyan.tozihat) Like '%'+ @tozihat +'%'))"
+        strqu = "SELECT jensiyat,name,family,father_name,tozihat,id FROM tbl_moshtariyan WHERE ((ISNULL(tbl_moshtariyan.name, N'') Like '%'+ @name +'%') And (ISNULL(tbl_moshtariyan.family, N'') Like '%'+ @family +'%') And (ISNULL(tbl_moshtariyan.tozihat, N'') Like '%'+ @tozihat +'%'))"
 
 
         Using con As New SqlConnection(con_str)
@@ -186,7 +187,7 @@ Public Class crack
         ton = txt_tozihat.Text
 
         Dim strqu As String
-        strqu = "SELECT jensiyat,name,family,father_name,tozihat,id FROM tbl_moshtariyan WHERE (((tbl_moshtariyan.name) Like '%'+ @name +'%') And ((tbl_moshtariyan.family) Like '%'+ @family +'%') And ((tbl_moshtariyan.tozihat) Like '%'+ @tozihat +'%'))"
+        strqu = "SELECT jensiyat,name,family,father_name,tozihat,id FROM tbl_moshtariyan WHERE ((ISNULL(tbl_moshtariyan.name, N'') Like '%'+ @name +'%') And (ISNULL(tbl_moshtariyan.family, N'') Like '%'+ @family +'%') And (ISNULL(tbl_moshtariyan.tozihat, N'') Like '%'+ @tozihat +'%'))"
 
 
         Using con As New SqlConnection(con_str)
