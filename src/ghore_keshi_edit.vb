@@ -38,6 +38,7 @@ Public Class ghore_keshi_edit
                 .Columns(6).Visible = False
             End With
         Catch ex As Exception
+            MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_buzz)
             con.Close()
         End Try
 
