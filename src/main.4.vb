@@ -150,8 +150,11 @@ Partial Public Class main
             sda.SelectCommand = cmd
             sda.SelectCommand.Connection = con
             con.Open()
-            sda.Fill(ds, "tbl_user")
-            con.Close()
+            Try
+                sda.Fill(ds, "tbl_user")
+            Finally
+                con.Close()
+            End Try
         Catch ex As Exception
 
         End Try
