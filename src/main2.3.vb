@@ -24,8 +24,8 @@ Partial Public Class main2
             ' OLE DB binds parameters by position, not by name, so they must be added in the order
             ' the placeholders appear: @date1, then @date2.
             cmd.Parameters.Clear()
-            cmd.Parameters.Add("@date1", OleDbType.VarChar).Value = lbl_date.Text
-            cmd.Parameters.Add("@date2", OleDbType.VarChar).Value = "1302/12/12"
+            cmd.Parameters.Add("@date1", OleDbType.VarChar).Value = "1302/12/12"
+            cmd.Parameters.Add("@date2", OleDbType.VarChar).Value = lbl_date.Text
             cmd.Connection = con
             sda.SelectCommand = cmd
             sda.SelectCommand.Connection = con
@@ -242,9 +242,10 @@ Partial Public Class main2
     ''' ones succeeding.
     ''' </summary>
     Private Sub updates()
+        Dim cn As New OleDbConnection
         Try
             Dim cns As String = connectiondb.con_str
-            Dim cn As New OleDbConnection
+            cn = New OleDbConnection
             Dim cmd2 As New OleDbCommand
             cn.ConnectionString = cns
             cn.Open()
@@ -277,12 +278,13 @@ Partial Public Class main2
             cn.Close()
             MessageBox.Show("نرم افزار به نسخه 16 آپدیت شد", "توجه نمایید")
         Catch ex As Exception
+            cn.Close()
 
         End Try
 
         Try
             Dim cns As String = connectiondb.con_str
-            Dim cn As New OleDbConnection
+            cn = New OleDbConnection
             Dim cmd2 As New OleDbCommand
 
             cn.ConnectionString = cns
@@ -293,12 +295,13 @@ Partial Public Class main2
             cn.Close()
             MessageBox.Show("نرم افزار به نسخه 17 آپدیت شد", "توجه نمایید")
         Catch ex As Exception
+            cn.Close()
 
         End Try
 
         Try
             Dim cns As String = connectiondb.con_str
-            Dim cn As New OleDbConnection
+            cn = New OleDbConnection
             Dim cmd2 As New OleDbCommand
 
             cn.ConnectionString = cns
@@ -311,11 +314,12 @@ Partial Public Class main2
             MessageBox.Show("نرم افزار به نسخه 18 آپدیت شد", "توجه نمایید")
 
         Catch ex As Exception
+            cn.Close()
 
         End Try
         Try
             Dim cns As String = connectiondb.con_str
-            Dim cn As New OleDbConnection
+            cn = New OleDbConnection
             Dim cmd2 As New OleDbCommand
             cn.ConnectionString = cns
             cn.Open()
@@ -373,12 +377,13 @@ Partial Public Class main2
             cn.Close()
             MessageBox.Show("نرم افزار به نسخه 19 آپدیت شد", "توجه نمایید")
         Catch ex As Exception
+            cn.Close()
 
         End Try
 
         Try
             Dim cns As String = connectiondb.con_str
-            Dim cn As New OleDbConnection
+            cn = New OleDbConnection
             Dim cmd2 As New OleDbCommand
             cn.ConnectionString = cns
             cn.Open()
@@ -388,12 +393,13 @@ Partial Public Class main2
             cn.Close()
             MessageBox.Show("نرم افزار به نسخه 25 آپدیت شد", "توجه نمایید")
         Catch ex As Exception
+            cn.Close()
 
         End Try
 
         Try
             Dim cns As String = connectiondb.con_str
-            Dim cn As New OleDbConnection
+            cn = New OleDbConnection
             Dim cmd2 As New OleDbCommand
             cn.ConnectionString = cns
             cn.Open()
@@ -427,11 +433,12 @@ Partial Public Class main2
 
             MessageBox.Show("نرم افزار به نسخه 26 آپدیت شد", "توجه نمایید")
         Catch ex As Exception
+            cn.Close()
 
         End Try
         Try
             Dim cns As String = connectiondb.con_str
-            Dim cn As New OleDbConnection
+            cn = New OleDbConnection
             Dim cmd2 As New OleDbCommand
             cn.ConnectionString = cns
             cn.Open()
@@ -450,11 +457,12 @@ Partial Public Class main2
 
             MessageBox.Show("نرم افزار به نسخه 29 آپدیت شد", "توجه نمایید")
         Catch ex As Exception
+            cn.Close()
 
         End Try
         Try
             Dim cns As String = connectiondb.con_str
-            Dim cn As New OleDbConnection
+            cn = New OleDbConnection
             Dim cmd2 As New OleDbCommand
             cn.ConnectionString = cns
             cn.Open()
@@ -465,11 +473,12 @@ Partial Public Class main2
 
             MessageBox.Show("نرم افزار به نسخه 30 آپدیت شد", "توجه نمایید")
         Catch ex As Exception
+            cn.Close()
 
         End Try
         Try
             Dim cns As String = connectiondb.con_str
-            Dim cn As New OleDbConnection
+            cn = New OleDbConnection
             Dim cmd2 As New OleDbCommand
             cn.ConnectionString = cns
             cn.Open()
@@ -487,6 +496,7 @@ Partial Public Class main2
 
             MessageBox.Show("نرم افزار به نسخه 32 آپدیت شد", "توجه نمایید")
         Catch ex As Exception
+            cn.Close()
 
         End Try
     End Sub
