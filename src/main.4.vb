@@ -356,7 +356,7 @@ Partial Public Class main
         Try
             banks.Show()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -377,7 +377,7 @@ Partial Public Class main
         Try
             send_mail.Show()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -423,7 +423,7 @@ Partial Public Class main
             rep_taraz_standard.Show()
             rep_taraz_standard.Focus()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -446,7 +446,7 @@ Partial Public Class main
         Try
             mail_setup.Show()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -454,7 +454,7 @@ Partial Public Class main
         Try
             email_aza.Show()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -462,7 +462,7 @@ Partial Public Class main
         Try
             send_mail.Show()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -559,6 +559,8 @@ Partial Public Class main
         rep_aza_tarakonesh.Button3.Enabled = True
         rep_aza_tarakonesh.Button4.Enabled = True
         rep_aza_tarakonesh.Button5.Enabled = True
+        rep_aza_tarakonesh.Button6.Enabled = True
+        rep_aza_tarakonesh.Text = "ریز حساب چک های پاس شده"
 
         rep_aza_tarakonesh.Show()
         ' As in the other fixed-account launchers, the click is performed only after the form is

@@ -84,9 +84,8 @@ Partial Public Class main2
             With dir2
                 .Title = "انتخاب تصویر پس زمینه"
                 .Multiselect = False
-                ' The dialog result is not checked. On cancel FileName stays empty, that empty
-                ' path is still saved, and the load below throws into the Catch.
-                .ShowDialog()
+                ' On cancel nothing is saved and the current background is kept.
+                If .ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             End With
             ' The path is saved before the image is loaded, so a file that fails to load stays in
             ' the settings anyway.
@@ -410,6 +409,7 @@ Partial Public Class main2
         Try
             send_mail.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -446,6 +446,7 @@ Partial Public Class main2
         Try
             banks.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -461,7 +462,7 @@ Partial Public Class main2
         Try
             email_aza.Show()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -473,7 +474,7 @@ Partial Public Class main2
         Try
             mail_setup.Show()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -630,12 +631,12 @@ Partial Public Class main2
             My.Settings.mande_hesab = Replace(Replace(lbl_mande.Text, ",", ""), "،", "")
             ' Date, fund name and balance are all saved before the report is shown.
             My.Settings.Save()
-            ' A failure anywhere in this block is swallowed, and the report then does not open.
+            ' A failure anywhere in this block is shown in a message box, and the report then does not open.
             rep_taraz_standard.Show()
             rep_taraz_standard.Focus()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -685,7 +686,7 @@ Partial Public Class main2
 
     Private Sub ریزحسابچکToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ریزحسابچکToolStripMenuItem.Click, ریزحسابچکهایموثردرحسابصندوقToolStripMenuItem.Click
         ' Same setup as the special deposits and withdrawals account, for a different fixed
-        ' account number. Button6 and the window title are left as the last opening set them.
+        ' account number. Button6 and the window title are set here as well.
         rep_aza_tarakonesh.LBL_HESAB_NO.Text = "19900099000"
         ' name_header is changed here but Save is not called. It lives only in memory until
         ' something else saves the settings.
@@ -695,6 +696,8 @@ Partial Public Class main2
         rep_aza_tarakonesh.Button3.Enabled = True
         rep_aza_tarakonesh.Button4.Enabled = True
         rep_aza_tarakonesh.Button5.Enabled = True
+        rep_aza_tarakonesh.Button6.Enabled = True
+        rep_aza_tarakonesh.Text = "ریز حساب چک های پاس شده"
         rep_aza_tarakonesh.Show()
         ' Runs after Show so that Button2 can raise its click.
         rep_aza_tarakonesh.Button2.PerformClick()
@@ -740,8 +743,7 @@ Partial Public Class main2
             Process.Start(appf2 + "\backup_restore.exe")
         Catch ex As Exception
             MessageBox.Show("نرم افزار قادر به بازکردن فایل نمی باشد", "خطای سیستمی", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ' If the helper cannot be started, the error is shown and this window is closed.
-            Me.Close()
+            ' If the helper cannot be started, the error is shown and this window stays open.
         End Try
     End Sub
     Private Sub بازیابیفایلپشتیبانToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles بازیابیفایلپشتیبانToolStripMenuItem.Click, بازسازیاطلاعاتToolStripMenuItem.Click
@@ -751,7 +753,6 @@ Partial Public Class main2
             Process.Start(appf2 + "\backup_restore.exe")
         Catch ex As Exception
             MessageBox.Show("نرم افزار قادر به بازکردن فایل نمی باشد", "خطای سیستمی", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.Close()
         End Try
     End Sub
 

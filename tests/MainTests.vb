@@ -254,6 +254,10 @@ Public Class MainTests
                        Ui.LogIn()
                        Dim main = Ui.Forms.main, main2 = Ui.Forms.main2
                        Assert.Equal(If(wallpaper = picture, New Size(37, 23), Global.gharzolhasane.My.Resources.Blue_Abstract_Wallpaper1.Size), main2.Panel1.BackgroundImage.Size)
+                       ' A cancelled choice of a new wallpaper keeps the saved one.
+                       Ui.Pressed.Enqueue("Cancel")
+                       main2.Button1.PerformClick()
+                       Assert.Equal(wallpaper, Ui.Settings.background)
                        Assert.False(main2.lbl_mande.Visible Or main2.lbl_mande_vam.Visible Or main2.lbl_sarmaye.Visible)
                        main2.حالتقدیمیToolStripMenuItem.PerformClick()
                        Assert.False(main.Panel3.Visible)
