@@ -35,6 +35,7 @@ Public Class hesab_search
             End With
         Catch ex As Exception
             con.Close()
+            MessageBox.Show(ex.Message, msg_str.title_msg_info)
         End Try
     End Sub
 

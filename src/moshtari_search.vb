@@ -70,7 +70,7 @@ Public Class moshtari_search
                 End With
             End Using
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, msg_str.title_msg_info)
         End Try
     End Sub
 
@@ -125,6 +125,7 @@ Public Class moshtari_search
     End Sub
 
     Private Sub DataGridView1_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         Try
             Dim row As Integer
             ' Reads the current row rather than e.RowIndex. Every open screen in the list below
@@ -141,10 +142,10 @@ Public Class moshtari_search
                     ' The photo file is named by the national code from column 5 and is looked up
                     ' in the pic folder next to the program. It is scaled to 250 by 280. If the
                     ' file is missing or unreadable, the PictureBox's Image is used instead.
-                    eftetah.PictureBox1.BackgroundImage = Image.FromFile(My.Application.Info.DirectoryPath & "\pic\" & DataGridView1.Item(5, row).Value & ".jpg")
-                    Dim i As Image = eftetah.PictureBox1.BackgroundImage
-                    Dim b As New Bitmap(i, 250, 280)
-                    eftetah.PictureBox1.BackgroundImage = b
+                    Using i As Image = Image.FromFile(My.Application.Info.DirectoryPath & "\pic\" & DataGridView1.Item(5, row).Value & ".jpg")
+                        Dim b As New Bitmap(i, 250, 280)
+                        eftetah.PictureBox1.BackgroundImage = b
+                    End Using
                 Catch ex As Exception
                     eftetah.PictureBox1.BackgroundImage = eftetah.PictureBox1.Image
                 End Try
@@ -161,10 +162,10 @@ Public Class moshtari_search
                 vam_pardakht.txt_tozihat.Text = ""
                 vam_pardakht.btn_save.Enabled = True
                 Try
-                    vam_pardakht.PictureBox1.BackgroundImage = Image.FromFile(My.Application.Info.DirectoryPath & "\pic\" & DataGridView1.Item(5, row).Value & ".jpg")
-                    Dim i As Image = vam_pardakht.PictureBox1.BackgroundImage
-                    Dim b As New Bitmap(i, 250, 280)
-                    vam_pardakht.PictureBox1.BackgroundImage = b
+                    Using i As Image = Image.FromFile(My.Application.Info.DirectoryPath & "\pic\" & DataGridView1.Item(5, row).Value & ".jpg")
+                        Dim b As New Bitmap(i, 250, 280)
+                        vam_pardakht.PictureBox1.BackgroundImage = b
+                    End Using
                 Catch ex As Exception
                     vam_pardakht.PictureBox1.BackgroundImage = vam_pardakht.PictureBox1.Image
                 End Try
@@ -208,7 +209,8 @@ Public Class moshtari_search
                     MessageBox.Show("فرد مورد نظر به لیست قرعه کشی افزوده شد", msg_str.title_msg_info)
                 End If
             Catch ex As Exception
-
+                con.Close()
+                MessageBox.Show(ex.Message, msg_str.title_msg_info)
             End Try
             If vam_nobat.Visible = True Then
                 vam_nobat.lbl_moshtari_id.Text = DataGridView1.Item(0, row).Value
