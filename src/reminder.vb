@@ -54,8 +54,9 @@ Public Class reminder
                 End If
             Next
         Catch ex As Exception
-            ' On any failure no message is shown and the grid keeps whatever it showed before.
+            ' On any failure a message is shown and the grid keeps whatever it showed before.
             con.Close()
+            MessageBox.Show(msg_str.error_msg + Environment.NewLine + ex.Message, msg_str.title_msg_buzz)
         End Try
     End Sub
     Private Sub reminder_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -129,9 +130,13 @@ Public Class reminder
                 connect()
                 cmd.Connection = con
                 con.Open()
-                cmd.ExecuteNonQuery()
+                Dim deleted As Integer = cmd.ExecuteNonQuery()
                 con.Close()
-                MessageBox.Show(msg_str.del_ok, msg_str.title_msg_info)
+                If deleted > 0 Then
+                    MessageBox.Show(msg_str.del_ok, msg_str.title_msg_info)
+                Else
+                    MessageBox.Show(msg_str.error_msg, msg_str.title_msg_buzz)
+                End If
             End If
         Catch ex As Exception
             MessageBox.Show(msg_str.error_msg + Environment.NewLine + ex.Message, msg_str.title_msg_buzz)

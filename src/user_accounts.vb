@@ -102,9 +102,13 @@ Public Class user_accounts
                 connect()
                 cmd.Connection = con
                 con.Open()
-                cmd.ExecuteNonQuery()
+                Dim deleted As Integer = cmd.ExecuteNonQuery()
                 con.Close()
-                MessageBox.Show(msg_str.del_ok, msg_str.title_msg_info)
+                If deleted > 0 Then
+                    MessageBox.Show(msg_str.del_ok, msg_str.title_msg_info)
+                Else
+                    MessageBox.Show(msg_str.error_msg, msg_str.title_msg_buzz)
+                End If
                 load_data()
             End If
         Catch ex As Exception
