@@ -12,7 +12,7 @@ Public Class rep_all_vam
         ' The first four characters of the main form's date label are taken as the year, giving a
         ' full-year default range.
         TextBox1.Text = Mid(main.lbl_date.Text, 1, 4) & "/01/01"
-        TextBox2.Text = Mid(main.lbl_date.Text, 1, 4) & "/12/29"
+        TextBox2.Text = Mid(main.lbl_date.Text, 1, 4) & "/12/30"
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
@@ -33,8 +33,11 @@ Public Class rep_all_vam
         da.SelectCommand = cmd
         da.SelectCommand.Connection = con
         con.Open()
-        da.Fill(ds, "tbl_variz_bardasht")
-        con.Close()
+        Try
+            da.Fill(ds, "tbl_variz_bardasht")
+        Finally
+            con.Close()
+        End Try
         rep_all_vamBindingSource.DataSource = ds
         ' Must match the table name passed to Fill, or the report binds to nothing.
         rep_all_vamBindingSource.DataMember = "tbl_variz_bardasht"

@@ -6,7 +6,7 @@ Public Class rep_pool_motofareghe
     Private Sub rep_pool_motofareghe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = main.Icon
         TextBox1.Text = Mid(main.lbl_date.Text, 1, 4) & "/01/01"
-        TextBox2.Text = Mid(main.lbl_date.Text, 1, 4) & "/12/29"
+        TextBox2.Text = Mid(main.lbl_date.Text, 1, 4) & "/12/30"
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
