@@ -30,10 +30,13 @@ Public Class rep_aza_tarakonesh
         da.SelectCommand = cmd
         da.SelectCommand.Connection = con
         con.Open()
-        ' The table name given to Fill must match the DataMember set below, or the report gets no
-        ' rows.
-        da.Fill(ms, "tbl_variz_bardasht")
-        con.Close()
+        Try
+            ' The table name given to Fill must match the DataMember set below, or the report gets no
+            ' rows.
+            da.Fill(ms, "tbl_variz_bardasht")
+        Finally
+            con.Close()
+        End Try
         ' This rebinds the report to the freshly filled DataSet instead of the designer's
         ' DataSet1. Each click therefore replaces the previous result.
         Me.tbl_variz_bardashtBindingSource.DataSource = ms
@@ -71,8 +74,11 @@ Public Class rep_aza_tarakonesh
         da.SelectCommand = cmd
         da.SelectCommand.Connection = con
         con.Open()
-        da.Fill(ms, "tbl_variz_bardasht")
-        con.Close()
+        Try
+            da.Fill(ms, "tbl_variz_bardasht")
+        Finally
+            con.Close()
+        End Try
         Me.tbl_variz_bardashtBindingSource.DataSource = ms
         Me.tbl_variz_bardashtBindingSource.DataMember = "tbl_variz_bardasht"
         Me.MySettingsBindingSource.DataSource = My.Settings
@@ -100,8 +106,11 @@ Public Class rep_aza_tarakonesh
         da.SelectCommand = cmd
         da.SelectCommand.Connection = con
         con.Open()
-        da.Fill(ms, "tbl_variz_bardasht")
-        con.Close()
+        Try
+            da.Fill(ms, "tbl_variz_bardasht")
+        Finally
+            con.Close()
+        End Try
         Me.tbl_variz_bardashtBindingSource.DataSource = ms
         Me.tbl_variz_bardashtBindingSource.DataMember = "tbl_variz_bardasht"
         Me.MySettingsBindingSource.DataSource = My.Settings
@@ -129,8 +138,11 @@ Public Class rep_aza_tarakonesh
         da.SelectCommand = cmd
         da.SelectCommand.Connection = con
         con.Open()
-        da.Fill(ms, "tbl_variz_bardasht")
-        con.Close()
+        Try
+            da.Fill(ms, "tbl_variz_bardasht")
+        Finally
+            con.Close()
+        End Try
         Me.tbl_variz_bardashtBindingSource.DataSource = ms
         Me.tbl_variz_bardashtBindingSource.DataMember = "tbl_variz_bardasht"
         Me.MySettingsBindingSource.DataSource = My.Settings
@@ -167,8 +179,11 @@ Public Class rep_aza_tarakonesh
         da.SelectCommand = cmd
         da.SelectCommand.Connection = con
         con.Open()
-        da.Fill(ms, "tbl_variz_bardasht")
-        con.Close()
+        Try
+            da.Fill(ms, "tbl_variz_bardasht")
+        Finally
+            con.Close()
+        End Try
         Me.tbl_variz_bardashtBindingSource.DataSource = ms
         Me.tbl_variz_bardashtBindingSource.DataMember = "tbl_variz_bardasht"
         Me.MySettingsBindingSource.DataSource = My.Settings
