@@ -83,8 +83,11 @@ Public Class rep_cheq
         da.SelectCommand = cmd
         da.SelectCommand.Connection = con
         con.Open()
-        da.Fill(ds1, "tbl_cheq")
-        con.Close()
+        Try
+            da.Fill(ds1, "tbl_cheq")
+        Finally
+            con.Close()
+        End Try
 
         ' Each search binds a fresh DataSet, replacing the previous result; DataMember must match
         ' the table name given to Fill.
