@@ -30,11 +30,13 @@ Public Class rep_ghore
         cmd.Connection = con
         da.SelectCommand = cmd
         da.SelectCommand.Connection = (con)
-        con.Open()
+        Try
+            con.Open()
 
-        da.Fill(dt, "tbl_ghore_keshi")
-
-        con.Close()
+            da.Fill(dt, "tbl_ghore_keshi")
+        Finally
+            con.Close()
+        End Try
         tbl_ghore_keshiBindingSource.DataSource = dt
         tbl_ghore_keshiBindingSource.DataMember = "tbl_ghore_keshi"
         MySettingsBindingSource.DataSource = My.Settings
