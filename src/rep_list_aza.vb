@@ -23,9 +23,12 @@ Public Class rep_list_aza
         oleadap.SelectCommand.Connection = con
 
         con.Open()
-        ' This table name must match the DataMember set below, or the report gets no rows.
-        oleadap.Fill(dset_M, "tbl_moshtari")
-        con.Close()
+        Try
+            ' This table name must match the DataMember set below, or the report gets no rows.
+            oleadap.Fill(dset_M, "tbl_moshtari")
+        Finally
+            con.Close()
+        End Try
         Me.tbl_moshtariBindingSource.DataSource = dset_M
         Me.tbl_moshtariBindingSource.DataMember = "tbl_moshtari"
         ' The designer bound only the settings type; the report needs this instance.
