@@ -29,11 +29,12 @@ Public Class rep_list_cheq
         da.SelectCommand = cmd
         da.SelectCommand.Connection = con
 
-        con.Open()
-        da.Fill(ds, "tbl_cheq")
-
-
-        con.Close()
+        Try
+            con.Open()
+            da.Fill(ds, "tbl_cheq")
+        Finally
+            con.Close()
+        End Try
 
         ' The report reads its "DataSet1" source from this binding source, so the fresh DataSet
         ' must be bound under the same "tbl_cheq" member that Fill used, or the report gets no
@@ -158,11 +159,12 @@ Public Class rep_list_cheq
         da.SelectCommand = cmd
         da.SelectCommand.Connection = con
 
-        con.Open()
-        da.Fill(ds, "tbl_cheq")
-
-
-        con.Close()
+        Try
+            con.Open()
+            da.Fill(ds, "tbl_cheq")
+        Finally
+            con.Close()
+        End Try
 
         Me.tbl_cheqBindingSource.DataSource = ds
         Me.tbl_cheqBindingSource.DataMember = "tbl_cheq"
