@@ -56,9 +56,12 @@ Public Class rep_list_hesab
             da_list_hesab.SelectCommand = cmd_list_hesab
             da_list_hesab.SelectCommand.Connection = con
             con.Open()
-            da_list_hesab.Fill(ds_list_hesab, "tbl_variz_bardasht")
+            Try
+                da_list_hesab.Fill(ds_list_hesab, "tbl_variz_bardasht")
 
-            con.Close()
+            Finally
+                con.Close()
+            End Try
             ' This replaces the designer's typed source. The report reads fields by column name,
             ' so the aliases MinOfnoe_variz, SumOfmablagh and hesab must stay as they are.
             ' DataMember must match the table name passed to Fill.
@@ -93,9 +96,12 @@ Public Class rep_list_hesab
             da_list_hesab.SelectCommand = cmd_list_hesab
             da_list_hesab.SelectCommand.Connection = con
             con.Open()
-            da_list_hesab.Fill(ds_list_hesab, "tbl_variz_bardasht")
+            Try
+                da_list_hesab.Fill(ds_list_hesab, "tbl_variz_bardasht")
 
-            con.Close()
+            Finally
+                con.Close()
+            End Try
             list_hesabBindingSource.DataSource = ds_list_hesab
             list_hesabBindingSource.DataMember = "tbl_variz_bardasht"
             MySettingsBindingSource.DataSource = My.Settings
