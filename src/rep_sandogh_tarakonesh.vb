@@ -16,7 +16,7 @@ Public Class rep_sandogh_tarakonesh
     Private Sub rep_sandogh_tarakonesh_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = main.Icon
         ' The window opens showing the newest 100 transactions by reusing the Button1 handler.
-        Button1.PerformClick()
+        Button1_Click(Button1, EventArgs.Empty)
 
         My.Settings.date_range = "از " & TextBox1.Text & " تا: " & TextBox2.Text
     End Sub

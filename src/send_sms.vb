@@ -18,7 +18,7 @@ Public Class send_sms
                 .Columns(4).HeaderText = "نام پدر"
                 .Columns(5).HeaderText = "شماره همراه"
             End With
-            Button3.PerformClick()
+            Button3_Click(Button3, EventArgs.Empty)
         Catch ex As Exception
         End Try
     End Sub
