@@ -67,6 +67,7 @@ Public Class rep_taraz_aza
             ''vam
         Catch ex As Exception
             TextBox1.Text = 0
+            MessageBox.Show(ex.Message)
         End Try
         Try
 
@@ -105,6 +106,7 @@ Public Class rep_taraz_aza
             If DataGridView2.RowCount = 0 Then TextBox2.Text = 0
         Catch ex As Exception
             TextBox2.Text = 0
+            MessageBox.Show(ex.Message)
         End Try
         ''vam qest
 
@@ -206,9 +208,10 @@ Public Class rep_taraz_aza
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Button2.Visible = False
         Button1.Visible = False
-        Dim bmp As New Bitmap(Me.Width, Me.Height)
-        Me.DrawToBitmap(bmp, New Rectangle(0, 0, Me.Width, Me.Height))
-        e.Graphics.DrawImage(bmp, New Point(0, 0))
+        Using bmp As New Bitmap(Me.Width, Me.Height)
+            Me.DrawToBitmap(bmp, New Rectangle(0, 0, Me.Width, Me.Height))
+            e.Graphics.DrawImage(bmp, New Point(0, 0))
+        End Using
         Me.FormBorderStyle = FormBorderStyle.SizableToolWindow
         Button2.Visible = True
         Button1.Visible = True
