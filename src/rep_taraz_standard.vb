@@ -9,6 +9,7 @@ Public Class rep_taraz_standard
 
     Private Sub connect()
         ' The connection string is assigned again before each query.
+        con.Close()
         con.ConnectionString = connectiondb.con_str
     End Sub
 
@@ -40,6 +41,13 @@ Public Class rep_taraz_standard
         Dim variz_mabda As Double
         Dim bardasht_mabda As Double
         Dim daramad As Double
+        lbl_naghd.Text = 0
+        lbl_vam.Text = 0
+        lbl_hazine.Text = 0
+        lbl_variz.Text = 0
+        lbl_aghsat.Text = 0
+        lbl_bardasht.Text = 0
+        lbl_daramad.Text = 0
 
         'پول نقد صندوق
         Try
@@ -80,7 +88,7 @@ Public Class rep_taraz_standard
             ' This is the only block here that filters the date range inside the query rather than
             ' in a loop.
             com.CommandText = "SELECT Sum(tbl_variz_bardasht.mablagh) AS SumOfmablagh from tbl_variz_bardasht " & _
-                "HAVING (((tbl_variz_bardasht.noe_variz)='پرداخت وام')) and date_tarakonesh between @date1 and @date2"
+                "WHERE (((tbl_variz_bardasht.noe_variz)='پرداخت وام')) and date_tarakonesh between @date1 and @date2"
             com.Parameters.Clear()
             com.Parameters.Add("@date1", OleDb.OleDbType.WChar).Value = tarikh_1
             com.Parameters.Add("@date2", OleDb.OleDbType.WChar).Value = tarikh_2
@@ -273,8 +281,8 @@ Public Class rep_taraz_standard
         Dim mablaghb_sabet As Double = 0
 
         ' The totals are read back from the label text, not from the variables. This way a block
-        ' whose query failed contributes whatever its label already holds, which is "0" on first
-        ' use. The formatting at 714 must stay after these reads, since they convert the label
+        ' whose query failed contributes whatever its label already holds, which is the "0" set at
+        ' the start of the click. The formatting at 714 must stay after these reads, since they convert the label
         ' text back to Double.
         daramad = lbl_daramad.Text
         aghsat = lbl_aghsat.Text
@@ -324,11 +332,12 @@ Public Class rep_taraz_standard
 
         End Try
 
-        ' The form is focused first so that Alt+PrintScreen captures this window to the clipboard.
+        ' The form is focused first and then drawn into a bitmap of its own size.
         Me.Focus()
-        SendKeys.Send("%{PRTSC}")
+        Dim bmp As New Bitmap(Me.Width, Me.Height)
+        Me.DrawToBitmap(bmp, New Rectangle(0, 0, Me.Width, Me.Height))
 
-        Dim img As Image = Clipboard.GetImage()
+        Dim img As Image = bmp
         ' The image is saved to a fixed path that the step above cleared. The saved file is then
         ' opened with its default program.
         img.Save("c:\ScreenShot.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)

@@ -125,8 +125,8 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ' The Nth distinct @name (or each ?) becomes @pN and takes the Nth parameter; '+' outside
-        ' quotes joins text; then TOP, reversed BETWEEN, HAVING without GROUP BY, SELECT INTO,
-        ' COUNTER and number are put as SQLite writes them.
+        ' quotes joins text; then TOP, reversed BETWEEN, SELECT INTO, COUNTER and number are put as
+        ' SQLite writes them.
         Friend Function ToSqlite() As Mono.Data.Sqlite.SqliteCommand
             Dim sql As New Text.StringBuilder, markers As New List(Of String)
             Dim i = 0
@@ -152,7 +152,6 @@ Namespace Global.System.Data.OleDb
             End While
             Dim rewritten = Rewrite(sql.ToString(), "^\s*select\s+top\s+(\d+)\s+(.*?)\s*$", "SELECT $2 LIMIT $1")
             rewritten = Rewrite(rewritten, "\bbetween\s+(@p\d+)\s+and\s+(@p\d+)", "BETWEEN min($1,$2) AND max($1,$2)")
-            If Not rewritten.ToLowerInvariant().Contains("group by") Then rewritten = Rewrite(rewritten, "\bhaving\b", "WHERE")
             rewritten = Rewrite(rewritten, "^\s*select\s+(.*?)\s+into\s+(\S+)\s+from\b", "CREATE TABLE $2 AS SELECT $1 FROM")
             rewritten = Rewrite(rewritten, "\bcounter\b", "INTEGER PRIMARY KEY AUTOINCREMENT")
             rewritten = Rewrite(rewritten, "\bnumber\b", "numeric")
