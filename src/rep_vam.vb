@@ -29,8 +29,11 @@ Public Class rep_vam
         da1.SelectCommand = cmd1
         da1.SelectCommand.Connection = con
         con.Open()
-        da1.Fill(ds, "tbl_variz_bardasht")
-        con.Close()
+        Try
+            da1.Fill(ds, "tbl_variz_bardasht")
+        Finally
+            con.Close()
+        End Try
         tbl_variz_bardashtBindingSource.DataSource = ds
         ' The report's DataSet1 source reads this binding source; the member must match the table
         ' name given to Fill.
