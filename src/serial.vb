@@ -41,7 +41,9 @@ Public Class serial
 
     Private Sub btn_select_Click(sender As Object, e As EventArgs) Handles btn_select.Click
         Dim row As Integer
-        row = Me.DataGridView1.CurrentRow.Index
+        If Me.DataGridView1.CurrentRow IsNot Nothing Then
+            row = Me.DataGridView1.CurrentRow.Index
+        End If
 
         Me.Close()
 
