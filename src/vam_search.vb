@@ -175,6 +175,7 @@ Public Class vam_search
                     ' Scales the photo to a fixed 250 by 280 pixels.
                     Dim picture As Image = New Bitmap(ma, 250, 280)
                     baz_pardakht.PictureBox1.BackgroundImage = picture
+                    ma.Dispose()
                 Catch ex As Exception
                     ' If the file is missing or cannot be read, the box shows its own Image
                     ' instead.
@@ -216,6 +217,7 @@ Public Class vam_search
                     ma = daftarche_aghsat.PictureBox1.BackgroundImage
                     Dim picture As Image = New Bitmap(ma, 250, 280)
                     daftarche_aghsat.PictureBox1.BackgroundImage = picture
+                    ma.Dispose()
                 Catch ex As Exception
                     daftarche_aghsat.PictureBox1.BackgroundImage = daftarche_aghsat.PictureBox1.Image
                 End Try
@@ -241,7 +243,7 @@ Public Class vam_search
             If baz_pardakht.Visible = True Then
 
                 baz_pardakht.lbl_id.Text = DataGridView1.Item(0, i).Value
-                baz_pardakht.lbl_name_family.Text = DataGridView1.Item(2, i).Value & " " & DataGridView1.Item(3, i).Value & " فرزند " & DataGridView1.Item(4, i).Value & " - کد ملی : " & DataGridView1.Item(1, i).Value
+                baz_pardakht.lbl_name_family.Text = DataGridView1.Item(2, i).Value & " " & DataGridView1.Item(3, i).Value & " فرزند " & DataGridView1.Item(4, i).Value & " - کد ملی : " & DataGridView1.Item(6, i).Value
                 baz_pardakht.lbl_vam_mablagh.Text = DataGridView1.Item(8, i).Value
                 baz_pardakht.lbl_tarikh.Text = DataGridView1.Item(7, i).Value
                 baz_pardakht.txt_mablagh.Enabled = True
