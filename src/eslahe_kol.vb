@@ -6,6 +6,7 @@ Public Class eslahe_kol
     ''' </summary>
     Dim con As New OleDb.OleDbConnection
     Private Sub connect()
+        con.Close()
         con.ConnectionString = connectiondb.con_str
     End Sub
     Sub load_data()

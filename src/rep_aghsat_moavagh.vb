@@ -1,6 +1,7 @@
 Public Class rep_aghsat_moavagh
     Dim con As New OleDbConnection
     Private Sub connect()
+        con.Close()
         con.ConnectionString = connectiondb.con_str
     End Sub
     Private Sub rep_aghsat_moavagh_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -7,6 +7,7 @@ Public Class rep_cheq
 
 
     Private Sub connect()
+        con.Close()
         con.ConnectionString = connectiondb.con_str ' set a connection string from a module
     End Sub
 

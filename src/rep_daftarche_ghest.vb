@@ -5,6 +5,7 @@ Public Class rep_daftarche_ghest
 
     Private Sub connect()
 
+        con.Close()
         con.ConnectionString = con_str
 
     End Sub

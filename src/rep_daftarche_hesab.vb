@@ -2,6 +2,7 @@ Public Class rep_daftarche_hesab
 
     Dim con As New OleDb.OleDbConnection
     Private Sub connect()
+        con.Close()
         con.ConnectionString = connectiondb.con_str
     End Sub
     Private Sub rep_daftarche_hesab_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing

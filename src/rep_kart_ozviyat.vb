@@ -1,6 +1,7 @@
 Public Class rep_kart_ozviyat
     Dim con As New OleDbConnection
     Private Sub connect()
+        con.Close()
         con.ConnectionString = connectiondb.con_str
     End Sub
     Private Sub rep_kart_ozviyat_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -6,6 +6,7 @@ Public Class rep_list_cheq
     ''' closed before this runs again.
     ''' </summary>
     Private Sub connect()
+        con.Close()
         con.ConnectionString = connectiondb.con_str
     End Sub
     Private Sub rep_list_cheq_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -1,6 +1,7 @@
 Public Class rep_null_vam
     Dim con As New OleDbConnection
     Private Sub connect()
+        con.Close()
         con.ConnectionString = connectiondb.con_str
     End Sub
     Private Sub rep_null_vam_Load(sender As Object, e As EventArgs) Handles MyBase.Load

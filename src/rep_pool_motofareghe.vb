@@ -1,6 +1,7 @@
 Public Class rep_pool_motofareghe
     Dim con As New OleDbConnection
     Private Sub connect()
+        con.Close()
         con.ConnectionString = connectiondb.con_str
     End Sub
     Private Sub rep_pool_motofareghe_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -11,6 +11,7 @@ Public Class rep_sandogh_tarakonesh
     ''' after filling.
     ''' </summary>
     Private Sub connect()
+        con.Close()
         con.ConnectionString = connectiondb.con_str
     End Sub
     Private Sub rep_sandogh_tarakonesh_Load(sender As Object, e As EventArgs) Handles MyBase.Load

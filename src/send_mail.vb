@@ -1,6 +1,7 @@
 Public Class send_mail
     Dim con As New OleDb.OleDbConnection
     Private Sub connect()
+        con.Close()
         con.ConnectionString = connectiondb.con_str
     End Sub
     Private Sub load_data()
