@@ -28,6 +28,7 @@ Public Class cheq
                 .Columns(8).HeaderText = "وضعیت"
             End With
         Catch ex As Exception
+            MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_buzz)
         End Try
     End Sub
 

@@ -31,6 +31,7 @@ Public Class contact
                 .Columns(3).Width = 300
             End With
         Catch ex As Exception
+            MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_buzz)
             con.Close()
         End Try
     End Sub

@@ -31,6 +31,7 @@ Public Class moshtari
                 .Columns(6).HeaderText = "شماره حساب قدیم"
             End With
         Catch ex As Exception
+            MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_buzz)
             con.Close()
         End Try
     End Sub

@@ -26,6 +26,7 @@ Public Class user_accounts
                 .Columns(4).Visible = False
             End With
         Catch ex As Exception
+            MessageBox.Show(msg_str.error_msg & Environment.NewLine & ex.Message, msg_str.title_msg_buzz)
             con.Close()
         End Try
         lbl_id.Text = "000"
