@@ -1,4 +1,4 @@
-' Loans and cheques (issue 7): each job started from main2's own button or menu item.
+' Loans and cheques: each job started from main2's own button or menu item.
 Public Class LoanTests
     ' A member (id 1), signed in; a loan of `amount` in `count` instalments dated `day`, paid out from main2's button.
     Private Shared Function PayLoan(day As String, amount As String, count As String, Optional fee As String = "0") As vam_pardakht

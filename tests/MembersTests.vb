@@ -1,5 +1,5 @@
 
-' Members and their accounts (issue 5): moshtari, eftetah, email_aza, mobile_sabt and vam_nobat, each
+' Members and their accounts: moshtari, eftetah, email_aza, mobile_sabt and vam_nobat, each
 ' opened from main2's own button, with members picked through moshtari_search.
 Public Class MembersTests
     Private Const Incomplete = "لطفا اطلاعات را بصورت کامل وارد نمایید"

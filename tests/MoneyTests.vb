@@ -1,5 +1,5 @@
 
-' Deposits, withdrawals, transfers and the fund's own accounts (issue 6), each started from main2.
+' Deposits, withdrawals, transfers and the fund's own accounts, each started from main2.
 Public Class MoneyTests
     Const Variz = "واریز به حساب", Bardasht = "برداشت از حساب", Naghes = "لطفا اطلاعات را بصورت کامل وارد نمایید", BishAzMande = "مبلغ درخواستی از موجودی حساب بیشتر می باشد"
 

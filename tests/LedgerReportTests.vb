@@ -34,7 +34,7 @@ Friend Module Steps
     End Sub
 End Module
 
-Public Class FirstReportTests
+Public Class LedgerReportTests
     ' The jobs the machine's printer (CUPS) has finished.
     Private Shared Function PrintedJobs() As Integer
         Dim lpstat = Process.Start(New ProcessStartInfo("lpstat", "-W completed -o") With {.RedirectStandardOutput = True, .UseShellExecute = False})

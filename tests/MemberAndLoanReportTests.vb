@@ -1,6 +1,6 @@
-' The reports of issue 9, each opened from main2's own menu item over a few members, accounts, loans
+' Reports, each opened from main2's own menu item over a few members, accounts, loans
 ' and instalments put into the fresh database.
-Public Class MissingReportTests
+Public Class MemberAndLoanReportTests
     Private Shared Sub LogInWithData()
         Ui.LogIn()
         For Each member In {"'علی','رضایی','حسین','11','001'", "'مریم','احمدی','محمد','22','002'", "'حسن','کریمی','رضا','33','003'"}
