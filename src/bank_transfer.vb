@@ -140,7 +140,7 @@ Public Class bank_transfer
         Else
 
             ' از حساب کسر ،میشه 
-            Dim massool_taasis, date_tarakonesh, noe_variz, tozihat, tbl_bank_name_id, moshtari As String
+            Dim sh_hesab, date_tarakonesh, noe_variz, tozihat, tbl_bank_name_id, moshtari As String
             Dim mablagh As Double
             Dim ds As DataSet
             Dim adp As OleDbDataAdapter
@@ -149,7 +149,7 @@ Public Class bank_transfer
 
             Try
 
-                massool_taasis = "9090909090"
+                sh_hesab = "9090909090"
                 date_tarakonesh = lbl_date.Text
                 noe_variz = "برداشت از حساب"
                 tozihat = "انتقال بین حساب های صندوق" & "-" & Txt_tozihat.Text
@@ -169,7 +169,7 @@ Public Class bank_transfer
                 ' OLE DB binds parameters by position, not by name, so the Add calls must stay in
                 ' the same order as the placeholders.
                 cmd.Parameters.Clear()
-                cmd.Parameters.Add("@sh_hesab", Data.OleDb.OleDbType.WChar).Value = massool_taasis.ToString
+                cmd.Parameters.Add("@sh_hesab", Data.OleDb.OleDbType.WChar).Value = sh_hesab.ToString
                 cmd.Parameters.Add("@date_tarakonesh", Data.OleDb.OleDbType.WChar).Value = date_tarakonesh.ToString
                 cmd.Parameters.Add("@mablagh", Data.OleDb.OleDbType.WChar).Value = mablagh.ToString
                 cmd.Parameters.Add("@noe_variz", Data.OleDb.OleDbType.WChar).Value = noe_variz.ToString
@@ -193,7 +193,7 @@ Public Class bank_transfer
             End Try
 
             ' به حساب انتقال می یابد 
-            Dim massool_taasis2, date_tarakonesh2, noe_variz2, tozihat2, tbl_bank_name_id2, moshtari2 As String
+            Dim sh_hesab2, date_tarakonesh2, noe_variz2, tozihat2, tbl_bank_name_id2, moshtari2 As String
             Dim mablagh2 As Double
             Dim ds2 As DataSet
             Dim adp2 As OleDbDataAdapter
@@ -201,7 +201,7 @@ Public Class bank_transfer
             ' This insert has its own Try. The form closes only after this deposit row is written.
             Try
 
-                massool_taasis2 = "9090909091"
+                sh_hesab2 = "9090909091"
                 date_tarakonesh2 = lbl_date.Text
                 noe_variz2 = "واریز به حساب"
                 tozihat2 = "انتقال بین حساب های صندوق" & "-" & Txt_tozihat.Text
@@ -216,7 +216,7 @@ Public Class bank_transfer
 
                 cmd2.CommandText = "INSERT into tbl_variz_bardasht (sh_hesab,date_tarakonesh,mablagh,noe_variz,tozihat,tbl_bank_name_id,moshtari) values (@sh_hesab,@date_tarakonesh,@mablagh,@noe_variz,@tozihat,@tbl_bank_name_id,@moshtari)"
                 cmd2.Parameters.Clear()
-                cmd2.Parameters.Add("@sh_hesab", Data.OleDb.OleDbType.WChar).Value = massool_taasis2.ToString
+                cmd2.Parameters.Add("@sh_hesab", Data.OleDb.OleDbType.WChar).Value = sh_hesab2.ToString
                 cmd2.Parameters.Add("@date_tarakonesh", Data.OleDb.OleDbType.WChar).Value = date_tarakonesh2.ToString
                 cmd2.Parameters.Add("@mablagh", Data.OleDb.OleDbType.WChar).Value = mablagh2.ToString
                 cmd2.Parameters.Add("@noe_variz", Data.OleDb.OleDbType.WChar).Value = noe_variz2.ToString

@@ -187,8 +187,7 @@ Public Class moshtari_search
                 If ghore_keshi_edit.Visible = True Then
                     Dim name As String = DataGridView1.Item(1, row).Value
                     Dim family As String = DataGridView1.Item(2, row).Value
-                    ' Column 3 is the father's name and is stored as pedar.
-                    Dim danesh_amooz As String = DataGridView1.Item(3, row).Value
+                    Dim pedar As String = DataGridView1.Item(3, row).Value
                     Dim cod_melli As String = DataGridView1.Item(5, row).Value
                     Dim ds As New DataSet
                     Dim cmd As New OleDbCommand
@@ -197,7 +196,7 @@ Public Class moshtari_search
                     cmd.Parameters.Clear()
                     cmd.Parameters.Add("@name", OleDbType.WChar).Value = name.ToString
                     cmd.Parameters.Add("@family", OleDbType.WChar).Value = family.ToString
-                    cmd.Parameters.Add("@pedar", OleDbType.WChar).Value = danesh_amooz.ToString
+                    cmd.Parameters.Add("@pedar", OleDbType.WChar).Value = pedar.ToString
                     cmd.Parameters.Add("@cod_melli", OleDbType.WChar).Value = cod_melli.ToString
                     ' Sets the connection string on the shared con before each use.
                     Call connect()
