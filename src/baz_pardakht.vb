@@ -104,7 +104,7 @@ Public Class baz_pardakht
     Private Sub btn_save_Click(sender As Object, e As EventArgs) Handles btn_save.Click
         Dim mablagh As Double = Val(Replace(Replace(txt_mablagh.Text, ",", ""), "،", ""))
         If lbl_id.Text = "" Or mablagh <= 0 Then
-            MessageBox.Show("لطفا اطلاعات را بصورت کامل وارد نمایید", msg_str.title_msg_buzz)
+            MessageBox.Show(daftar.naghes, msg_str.title_msg_buzz)
             Exit Sub
         End If
         Try

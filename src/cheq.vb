@@ -35,7 +35,7 @@ Public Class cheq
     Private Sub btn_save_Click(sender As Object, e As EventArgs) Handles btn_save.Click
         Dim mablagh As String = Replace(Replace(txt_mablagh.Text, ",", ""), "،", "")
         If txt_sh_cheq.Text = "" Or txt_bank.Text = "" Or Val(mablagh) <= 0 Or Not txt_date_cheq.MaskCompleted Or Not txt_date_daryaft.MaskCompleted Then
-            MessageBox.Show("لطفا اطلاعات را بصورت کامل وارد نمایید", msg_str.title_msg_buzz)
+            MessageBox.Show(daftar.naghes, msg_str.title_msg_buzz)
             Exit Sub
         End If
         Try

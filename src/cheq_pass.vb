@@ -53,7 +53,7 @@ Public Class cheq_pass
             If combo_vaziyat.Text = "پاس شده" Then
                 Dim daryafti As Boolean = row("noe_cheq") = "دریافتی"
                 ejra("INSERT into tbl_variz_bardasht (sh_hesab,date_tarakonesh,mablagh,noe_variz,tozihat,tbl_bank_name_id,moshtari) values (@sh_hesab,@date_tarakonesh,@mablagh,@noe_variz,@tozihat,@tbl_bank_name_id,@moshtari)",
-                        "19900099000", main.lbl_date.Text, If(daryafti, 1, -1) * Val(Replace(row("mablagh"), ",", "")), If(daryafti, "واریز به حساب", "برداشت از حساب"),
+                        "19900099000", main.lbl_date.Text, If(daryafti, 1, -1) * Val(Replace(row("mablagh"), ",", "")), If(daryafti, daftar.variz, daftar.bardasht),
                         "چک " & row("noe_cheq") & " شماره " & row("sh_cheq") & " بانک " & row("bank"), "1", row("tozihat"))
                 main.load_mande_sandoogh()
                 main2.load_mande_sandoogh()

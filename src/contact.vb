@@ -61,7 +61,7 @@ Public Class contact
     ''' </summary>
     Private Sub btn_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save.Click, btn_edit.Click
         If txt_name.Text = "" Or txt_tel.Text = "" Then
-            MessageBox.Show("لطفا اطلاعات را بصورت کامل وارد نمایید", msg_str.title_msg_buzz)
+            MessageBox.Show(daftar.naghes, msg_str.title_msg_buzz)
             Exit Sub
         End If
         Try

@@ -48,7 +48,7 @@ Public Class eftetah
 
     Private Sub btn_save_Click(sender As Object, e As EventArgs) Handles btn_save.Click
         If Combo_noe_hesab.SelectedIndex < 0 Or Not IsNumeric(lbl_moshtari_id.Text) Then
-            MessageBox.Show("لطفا اطلاعات را بصورت کامل وارد نمایید", msg_str.title_msg_buzz)
+            MessageBox.Show(daftar.naghes, msg_str.title_msg_buzz)
             Return
         End If
         Try

@@ -42,7 +42,7 @@ Public Class email_aza
 
     Private Sub btn_save_Click(sender As Object, e As EventArgs) Handles btn_save.Click
         If txt_mail.Text = "" Then
-            MessageBox.Show("لطفا اطلاعات را بصورت کامل وارد نمایید", msg_str.title_msg_buzz)
+            MessageBox.Show(daftar.naghes, msg_str.title_msg_buzz)
             Return
         End If
         Try

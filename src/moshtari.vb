@@ -51,7 +51,7 @@ Public Class moshtari
 
     Private Sub save_data(sql As String, msg As String)
         If txt_name.Text = "" Or txt_family.Text = "" Then
-            MessageBox.Show("لطفا اطلاعات را بصورت کامل وارد نمایید", msg_str.title_msg_buzz)
+            MessageBox.Show(daftar.naghes, msg_str.title_msg_buzz)
             Return
         End If
         Try

@@ -33,7 +33,7 @@ Public Class sms_setting
 
     Private Sub btn_save_Click(sender As Object, e As EventArgs) Handles btn_save.Click
         If txt_user.Text = "" Or txt_pass.Text = "" Or txt_number.Text = "" Then
-            MessageBox.Show("لطفا اطلاعات را بصورت کامل وارد نمایید", msg_str.title_msg_buzz)
+            MessageBox.Show(daftar.naghes, msg_str.title_msg_buzz)
             Exit Sub
         End If
         Try

@@ -59,7 +59,7 @@ Public Class user_accounts
     ''' </summary>
     Private Sub btn_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save.Click, btn_edit.Click
         If txt_name.Text = "" Or txt_pass.Text = "" Then
-            MessageBox.Show("لطفا اطلاعات را بصورت کامل وارد نمایید", msg_str.title_msg_buzz)
+            MessageBox.Show(daftar.naghes, msg_str.title_msg_buzz)
             Exit Sub
         End If
         Try

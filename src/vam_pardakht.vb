@@ -50,7 +50,7 @@ Public Class vam_pardakht
         Dim karmozd As Double = Val(Replace(Replace(txt_karmozd.Text, ",", ""), "،", ""))
         Dim tedad As Integer = Val(txt_tedad.Text)
         If lbl_moshtari_id.Text = "" Or mablagh <= 0 Or tedad < 1 Or karmozd < 0 Or Not txt_date.MaskCompleted Then
-            MessageBox.Show("لطفا اطلاعات را بصورت کامل وارد نمایید", msg_str.title_msg_buzz)
+            MessageBox.Show(daftar.naghes, msg_str.title_msg_buzz)
             Exit Sub
         End If
         Try
@@ -67,7 +67,7 @@ Public Class vam_pardakht
                         lbl_vam_no.Text, sarresid(tarikh, i), If(i = tedad, mablagh - ghest * (tedad - 1), ghest), "قسط " & i & " از " & tedad)
             Next
             ' The fee is the fund's income (special account 19900098000); rep_karmozd finds it by its note.
-            If karmozd > 0 Then ejra(insert, "19900098000", tarikh, karmozd, "واریز به حساب", "کارمزد وام شماره " & lbl_vam_no.Text, "1", moshtari)
+            If karmozd > 0 Then ejra(insert, daftar.hesab_sandogh, tarikh, karmozd, daftar.variz, "کارمزد وام شماره " & lbl_vam_no.Text, "1", moshtari)
             MessageBox.Show(msg_str.save_msg, msg_str.title_msg_info)
             btn_save.Enabled = False
             btn_zamen.Enabled = True
@@ -85,7 +85,7 @@ Public Class vam_pardakht
     ''' </summary>
     Private Sub btn_zamen_Click(sender As Object, e As EventArgs) Handles btn_zamen.Click
         If txt_zamen_name.Text = "" Then
-            MessageBox.Show("لطفا اطلاعات را بصورت کامل وارد نمایید", msg_str.title_msg_buzz)
+            MessageBox.Show(daftar.naghes, msg_str.title_msg_buzz)
             Exit Sub
         End If
         Try
