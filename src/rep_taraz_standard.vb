@@ -334,13 +334,12 @@ Public Class rep_taraz_standard
 
         ' The form is focused first and then drawn into a bitmap of its own size.
         Me.Focus()
-        Dim bmp As New Bitmap(Me.Width, Me.Height)
-        Me.DrawToBitmap(bmp, New Rectangle(0, 0, Me.Width, Me.Height))
-
-        Dim img As Image = bmp
-        ' The image is saved to a fixed path that the step above cleared. The saved file is then
-        ' opened with its default program.
-        img.Save("c:\ScreenShot.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+        Using bmp As New Bitmap(Me.Width, Me.Height)
+            Me.DrawToBitmap(bmp, New Rectangle(0, 0, Me.Width, Me.Height))
+            ' The image is saved to a fixed path that the step above cleared. The saved file is then
+            ' opened with its default program.
+            bmp.Save("c:\ScreenShot.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
         Process.Start("c:\ScreenShot.jpg")
     End Sub
 End Class
