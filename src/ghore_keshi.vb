@@ -97,6 +97,7 @@ Public Class ghore_keshi
                 con.Close()
                 MessageBox.Show("اطلاعات فرد برنده ثبت شد", msg_str.title_msg_info)
             Catch ex As Exception
+                MessageBox.Show(msg_str.error_msg + Environment.NewLine + ex.Message, msg_str.title_msg_buzz)
                 con.Close()
             End Try
 
@@ -158,6 +159,7 @@ Public Class ghore_keshi
         Catch ex As Exception
             MessageBox.Show(msg_str.error_msg + Environment.NewLine + ex.Message, msg_str.title_msg_buzz)
             con.Close()
+            Exit Sub
         End Try
         Try
             Dim connectionString = connectiondb.con_str
