@@ -102,6 +102,10 @@ Public Class send_mail
         Catch ec As InvalidOperationException
             msg.Dispose()
             Return "Sending Email Failed. Check Port Number." + Environment.NewLine + "خطای زیر یافت شد" + ec.Message
+        Catch ea As Exception When TypeOf ea Is ArgumentException OrElse TypeOf ea Is FormatException
+            ' An empty or malformed address is logged for its member, and the batch goes on.
+            msg.Dispose()
+            Return "خطای زیر یافت شد" + Environment.NewLine + ea.Message
         End Try
     End Function
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -115,10 +119,8 @@ Public Class send_mail
                     per = per + 1
                 End If
             Next
-            ' With no row marked, per - 1 is -1, which ProgressBar rejects. The exception goes to
-            ' the message box, and Button1 stays disabled because its re-enable is inside the Try.
-            ' With 3 marked rows, Maximum is 2 and each send adds 1.
-            ProgressBar2.Maximum = per - 1
+            ' With 3 marked rows, Maximum is 3 and each send adds 1. With none it is 0.
+            ProgressBar2.Maximum = per
             'حلقه ارسال 
             For i = 0 To DataGridView1.RowCount - 1
                 If DataGridView1.Rows(i).Cells(0).Value = "ارسال شود" Then
@@ -126,10 +128,10 @@ Public Class send_mail
                     ' rep_taraz_aza text boxes that are read below.
                     rep_taraz_aza.lbl_moshtari_id.Text = DataGridView1.Rows(i).Cells(1).Value
                     rep_taraz_aza.load_data()
-                    ' CInt throws on non-integer or out-of-range text. That exception is not
-                    ' caught inside the loop, so the remaining marked rows are not sent.
-                    Dim bes As Integer = CInt(rep_taraz_aza.TextBox4.Text)
-                    Dim bed As Integer = CInt(rep_taraz_aza.TextBox2.Text)
+                    ' Doubles, as rep_taraz_aza adds them: a loan total beyond Integer's range
+                    ' would end the loop.
+                    Dim bes As Double = CDbl(rep_taraz_aza.TextBox4.Text)
+                    Dim bed As Double = CDbl(rep_taraz_aza.TextBox2.Text)
                     TextBox1.Text = "با سلام وضعیت حسابهای شما(" & DataGridView1.Rows(i).Cells(2).Value & " " & DataGridView1.Rows(i).Cells(3).Value & ") در صندوق قرض الحسنه " & main.lbl_name_gharzolhasane.Text & " در تاریخ: " & main.lbl_date.Text & " به شرح زیر میباشد: " & Environment.NewLine & "مانده حساب ها: " & Environment.NewLine & rep_taraz_aza.TextBox1.Text & My.Settings.vahed_pool & Environment.NewLine & Environment.NewLine & "وام های دریافتی: " & Environment.NewLine & rep_taraz_aza.TextBox2.Text & My.Settings.vahed_pool & Environment.NewLine & Environment.NewLine & "اقساط پرداختی: " & Environment.NewLine & rep_taraz_aza.TextBox4.Text & My.Settings.vahed_pool & Environment.NewLine & Environment.NewLine & "مانده وام: " & Environment.NewLine & (bed + bes) & My.Settings.vahed_pool & Environment.NewLine & Environment.NewLine & "تراز مالی: " & Environment.NewLine & rep_taraz_aza.txt_taraz.Text & My.Settings.vahed_pool & Environment.NewLine & Environment.NewLine
                     Dim recip As New List(Of String)
                     recip.Add(DataGridView1.Rows(i).Cells(7).Value)
@@ -154,10 +156,11 @@ Public Class send_mail
                     recip.Clear()
                 End If
             Next
-            Button1.Text = "ایمیل ها ارسال شود"
-            Button1.Enabled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            Button1.Text = "ایمیل ها ارسال شود"
+            Button1.Enabled = True
         End Try
     End Sub
 
@@ -187,16 +190,15 @@ Public Class send_mail
                     per = per + 1
                 End If
             Next
-            ProgressBar2.Maximum = per - 1
+            ProgressBar2.Maximum = per
             'حلقه ارسال 
             For i = 0 To DataGridView1.RowCount - 1
                 If DataGridView1.Rows(i).Cells(0).Value = "ارسال شود" Then
                     rep_taraz_aza.lbl_moshtari_id.Text = DataGridView1.Rows(i).Cells(1).Value
                     rep_taraz_aza.load_data()
-                    ' bes and bed are not used in this text, but CInt still throws on non-numeric
-                    ' totals and ends the loop.
-                    Dim bes As Integer = CInt(rep_taraz_aza.TextBox4.Text)
-                    Dim bed As Integer = CInt(rep_taraz_aza.TextBox2.Text)
+                    ' bes and bed are not used in this text.
+                    Dim bes As Double = CDbl(rep_taraz_aza.TextBox4.Text)
+                    Dim bed As Double = CDbl(rep_taraz_aza.TextBox2.Text)
                     TextBox1.Text = RichTextBox1.Text
                     My.Settings.mail = txt_mail.Text
                     My.Settings.mail_pass = txt_pass.Text
@@ -220,10 +222,12 @@ Public Class send_mail
                     DataGridView2.Rows(k).Cells(2).Value = DataGridView1.Rows(i).Cells(3).Value
                 End If
             Next
-            Button1.Enabled = True
-            Button2.Enabled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            Button1.Text = "ایمیل ها ارسال شود"
+            Button1.Enabled = True
+            Button2.Enabled = True
         End Try
     End Sub
 End Class

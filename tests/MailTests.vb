@@ -75,6 +75,34 @@ Public Class MailTests
     End Sub
 
     <Fact>
+    Public Sub A_bad_address_or_a_large_loan_stops_no_other_send_and_sending_to_nobody_leaves_the_buttons_ready()
+        WithMailServer(Sub(spool)
+                           Ui.Run(Sub()
+                                      Members()
+                                      Ui.Sql("update tbl_mail set mail = 'ali' where tbl_moshtari_id = 1")
+                                      Ui.Sql("update tbl_variz_bardasht set mablagh = -3000000000 where sh_hesab = 2 and noe_variz = ?", LoanPayout)
+                                      Ui.Settings.mail_pass = "secret"
+                                      Ui.Forms.main2.ToolStripMenuItem3.PerformClick()
+                                      Dim form = Ui.Forms.send_mail
+                                      form.Button1.PerformClick()
+                                      Assert.Equal(2, form.DataGridView2.RowCount - 1)
+                                      Assert.StartsWith("خطای زیر یافت شد", CStr(form.DataGridView2(0, 0).Value))
+                                      Assert.Equal("ارسال موفقیت آمیز بود", form.DataGridView2(0, 1).Value)
+                                      form.Button2.PerformClick()
+                                      For Each send In {form.Button1, form.Button4}
+                                          send.PerformClick()
+                                          Assert.True(form.Button1.Enabled AndAlso form.Button2.Enabled)
+                                          Assert.Equal("ایمیل ها ارسال شود", form.Button1.Text)
+                                      Next
+                                      Assert.Empty(Ui.Said)
+                                  End Sub)
+                           Dim body = Text.Encoding.UTF8.GetString(Convert.FromBase64String(String.Concat(IO.File.ReadAllLines(IO.Directory.GetFiles(spool & "/input", "*-D").Single()).Skip(1))))
+                           Assert.Contains("(مریم کریمی)", body)
+                           Assert.Contains("مانده وام: " & Environment.NewLine & "-2999998000", body)
+                       End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Prepared_text_logs_what_the_send_returned()
         WithMailServer(Sub(spool)
                            Ui.Run(Sub()
