@@ -128,8 +128,8 @@ Public Class send_mail
                     ' rep_taraz_aza text boxes that are read below.
                     rep_taraz_aza.lbl_moshtari_id.Text = DataGridView1.Rows(i).Cells(1).Value
                     rep_taraz_aza.load_data()
-                    ' Doubles, as rep_taraz_aza adds them: a loan total beyond Integer's range
-                    ' would end the loop.
+                    ' Doubles, as rep_taraz_aza adds them, since a loan total can pass Integer's
+                    ' range.
                     Dim bes As Double = CDbl(rep_taraz_aza.TextBox4.Text)
                     Dim bed As Double = CDbl(rep_taraz_aza.TextBox2.Text)
                     TextBox1.Text = "با سلام وضعیت حسابهای شما(" & DataGridView1.Rows(i).Cells(2).Value & " " & DataGridView1.Rows(i).Cells(3).Value & ") در صندوق قرض الحسنه " & main.lbl_name_gharzolhasane.Text & " در تاریخ: " & main.lbl_date.Text & " به شرح زیر میباشد: " & Environment.NewLine & "مانده حساب ها: " & Environment.NewLine & rep_taraz_aza.TextBox1.Text & My.Settings.vahed_pool & Environment.NewLine & Environment.NewLine & "وام های دریافتی: " & Environment.NewLine & rep_taraz_aza.TextBox2.Text & My.Settings.vahed_pool & Environment.NewLine & Environment.NewLine & "اقساط پرداختی: " & Environment.NewLine & rep_taraz_aza.TextBox4.Text & My.Settings.vahed_pool & Environment.NewLine & Environment.NewLine & "مانده وام: " & Environment.NewLine & (bed + bes) & My.Settings.vahed_pool & Environment.NewLine & Environment.NewLine & "تراز مالی: " & Environment.NewLine & rep_taraz_aza.txt_taraz.Text & My.Settings.vahed_pool & Environment.NewLine & Environment.NewLine

@@ -30,7 +30,7 @@ Public Class LotteryTests
     End Sub
 
     <Fact>
-    Public Sub Cancelling_a_new_round_keeps_the_current_one()
+    Public Sub Cancelling_or_a_refused_new_round_keeps_the_current_one_and_a_refused_winner_says_so()
         Ui.Run(Sub()
                    Ui.LogIn()
                    NewMember("علی", "رضایی", "حسن", "11", "0011111111", "1")
@@ -43,27 +43,18 @@ Public Class LotteryTests
                    Assert.Equal(0, Waiting())
                    Assert.Equal(1, Ui.Sql("select id from tbl_ghore_keshi").Rows.Count)
                    Assert.Equal(1, Ui.Said.Where(Function(m) m = "قرعه کشی جدید ایجاد شد").Count)
-               End Sub)
-    End Sub
 
-    <Fact>
-    Public Sub A_refused_winner_or_new_round_says_so_and_keeps_the_round()
-        Ui.Run(Sub()
-                   Ui.LogIn()
-                   NewMember("علی", "رضایی", "حسن", "11", "0011111111", "1")
-                   Ui.Forms.main2.ToolStripButton11.PerformClick()
-                   Dim form = Ui.Forms.ghore_keshi
-                   form.Button2.PerformClick()
+                   Ui.Sql("update tbl_ghore_keshi set vaziat = '-'")
                    For Each change In {"update", "delete"}
                        Ui.Sql("create trigger refuse_" & change & " before " & change & " on tbl_ghore_keshi begin select raise(abort, 'locked'); end")
                    Next
-                   Ui.Said.Clear()
                    form.Button3.PerformClick()
                    form.Button2.PerformClick()
                    Assert.Equal(1, Waiting())
                    Assert.Equal(1, Ui.Sql("select id from tbl_ghore_keshi").Rows.Count)
                    Assert.Equal(2, Ui.Said.Where(Function(m) m.StartsWith("متاسفانه در انجام عملیات مورد نظر خطایی رخ داده است")).Count)
-                   Assert.DoesNotContain("اطلاعات فرد برنده ثبت شد", Ui.Said)
+                   Assert.Equal(1, Ui.Said.Where(Function(m) m = "اطلاعات فرد برنده ثبت شد").Count)
+                   Assert.Equal(1, Ui.Said.Where(Function(m) m = "قرعه کشی جدید ایجاد شد").Count)
                End Sub)
     End Sub
 
