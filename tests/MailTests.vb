@@ -38,6 +38,11 @@ Public Class MailTests
         End Try
     End Sub
 
+    ' The text of a message kept in the spool: its data file holds the base64 body after an id line.
+    Private Shared Function MessageText(dataFile As String) As String
+        Return Text.Encoding.UTF8.GetString(Convert.FromBase64String(String.Concat(IO.File.ReadAllLines(dataFile).Skip(1))))
+    End Function
+
     ' Signs in with the fund's two members, Ali's address known, and the fund's mail on the server.
     Private Shared Sub Members()
         Ui.LogIn()
@@ -67,7 +72,7 @@ Public Class MailTests
                            Dim kept = IO.Directory.GetFiles(spool & "/input", "*-D")
                            Assert.Single(kept)
                            Assert.Contains(vbLf & "ali@members.ir" & vbLf, IO.File.ReadAllText(kept(0).Replace("-D", "-H")))
-                           Dim body = Text.Encoding.UTF8.GetString(Convert.FromBase64String(String.Concat(IO.File.ReadAllLines(kept(0)).Skip(1))))
+                           Dim body = MessageText(kept(0))
                            Assert.Contains("(علی رضایی)", body)
                            Assert.Contains("مانده حساب ها: " & Environment.NewLine & "4000", body)
                            Assert.Contains("تراز مالی: " & Environment.NewLine & "2,000", body)
@@ -96,7 +101,7 @@ Public Class MailTests
                                       Next
                                       Assert.Empty(Ui.Said)
                                   End Sub)
-                           Dim body = Text.Encoding.UTF8.GetString(Convert.FromBase64String(String.Concat(IO.File.ReadAllLines(IO.Directory.GetFiles(spool & "/input", "*-D").Single()).Skip(1))))
+                           Dim body = MessageText(IO.Directory.GetFiles(spool & "/input", "*-D").Single())
                            Assert.Contains("(مریم کریمی)", body)
                            Assert.Contains("مانده وام: " & Environment.NewLine & "-2999998000", body)
                        End Sub)
